@@ -50,7 +50,7 @@ Public Class Screen3
         Try
             ' Overwrite is True, so an existing folder is merged into and same-named files are
             ' replaced.
-            My.Computer.FileSystem.CopyDirectory(path & "\Syvovex ArcadeBase", "c:\programdata\Syvovex Arcadebase", True)
+            My.Computer.FileSystem.CopyDirectory(path & "/Syvovex ArcadeBase", "c:/programdata/Syvovex Arcadebase", True)
             doneyet.Value = 100
 
             InstallIcons()
@@ -65,17 +65,17 @@ Public Class Screen3
 
     Private Sub Upgrade()
 
-        ' Path is changed in place, and the trailing backslash is needed because the file names
+        ' Path is changed in place, and the trailing slash is needed because the file names
         ' below are appended directly.
-        path = path + "\Syvovex arcadebase\"
+        path = path + "/Syvovex arcadebase/"
         Try
             ' Five steps of 20 take the bar from 0 to exactly 100; a value above Maximum throws
             ' inside these Try blocks.
             doneyet.Value = doneyet.Value + 20
-            If My.Computer.FileSystem.FileExists("c:\programdata\syvovex Arcadebase\Repairs DB.exe") Then
+            If My.Computer.FileSystem.FileExists("c:/programdata/syvovex Arcadebase/Repairs DB.exe") Then
                 ' RenameFile takes only the new file name, so the old executable stays in the same
                 ' folder as a .old file.
-                My.Computer.FileSystem.RenameFile("c:\programdata\syvovex arcadebase\Repairs DB.exe", "Repairs DB.old")
+                My.Computer.FileSystem.RenameFile("c:/programdata/syvovex arcadebase/Repairs DB.exe", "Repairs DB.old")
             End If
         Catch ex As Exception
 
@@ -84,13 +84,13 @@ Public Class Screen3
         Try
             doneyet.Value = doneyet.Value + 20
 
-            If My.Computer.FileSystem.FileExists("c:\programdata\syvovex arcadebase\Arcade Base.exe") Then
+            If My.Computer.FileSystem.FileExists("c:/programdata/syvovex arcadebase/Arcade Base.exe") Then
                 ' RenameFile fails if the target name already exists, so any older .v11 copy is
                 ' deleted first.
-                If My.Computer.FileSystem.FileExists("c:\programdata\syvovex arcadebase\Arcade Base.v11") Then
-                    My.Computer.FileSystem.DeleteFile("c:\programdata\syvovex arcadebase\Arcade Base.v11")
+                If My.Computer.FileSystem.FileExists("c:/programdata/syvovex arcadebase/Arcade Base.v11") Then
+                    My.Computer.FileSystem.DeleteFile("c:/programdata/syvovex arcadebase/Arcade Base.v11")
                 End If
-                My.Computer.FileSystem.RenameFile("c:\programdata\syvovex arcadebase\Arcade Base.exe", "Arcade Base.v11")
+                My.Computer.FileSystem.RenameFile("c:/programdata/syvovex arcadebase/Arcade Base.exe", "Arcade Base.v11")
             End If
 
         Catch ex As Exception
@@ -100,7 +100,7 @@ Public Class Screen3
         Try
             doneyet.Value = doneyet.Value + 20
 
-            My.Computer.FileSystem.CopyFile(path + "Arcade Base.exe", "c:\Programdata\Syvovex Arcadebase\Arcade Base.exe", True)
+            My.Computer.FileSystem.CopyFile(path + "Arcade Base.exe", "c:/Programdata/Syvovex Arcadebase/Arcade Base.exe", True)
 
         Catch ex As Exception
             MessageBox.Show("There has been an error copying the main exe over - Cant continue - Sorry !" + Chr(13) + Chr(10) + Chr(13) + Chr(10) + ex.Message, "Upgrade Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -110,13 +110,13 @@ Public Class Screen3
         Try
             doneyet.Value = doneyet.Value + 20
 
-            My.Computer.FileSystem.CopyFile(path + "Instructions.pdf", "c:\Programdata\Syvovex Arcadebase\Instructions.pdf", True)
+            My.Computer.FileSystem.CopyFile(path + "Instructions.pdf", "c:/Programdata/Syvovex Arcadebase/Instructions.pdf", True)
         Catch ex As Exception
 
         End Try
         Try
             doneyet.Value = doneyet.Value + 20
-            My.Computer.FileSystem.CopyFile(path + "Remote.exe", "c:\Programdata\Syvovex Arcadebase\Remote.exe", True)
+            My.Computer.FileSystem.CopyFile(path + "Remote.exe", "c:/Programdata/Syvovex Arcadebase/Remote.exe", True)
 
         Catch ex As Exception
 
@@ -133,8 +133,8 @@ Public Class Screen3
                 Dim shell As IWshRuntimeLibrary.WshShellClass = New IWshRuntimeLibrary.WshShellClass
                 Dim lnk As IWshRuntimeLibrary.IWshShortcut
                 Dim Usershortcutfolder As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-                lnk = CType(shell.CreateShortcut(Usershortcutfolder & "\" & "Arcade Base.lnk"), IWshRuntimeLibrary.IWshShortcut)
-                lnk.TargetPath = "c:\programdata\Syvovex Arcadebase\Arcade Base.exe"
+                lnk = CType(shell.CreateShortcut(Usershortcutfolder & "/" & "Arcade Base.lnk"), IWshRuntimeLibrary.IWshShortcut)
+                lnk.TargetPath = "c:/programdata/Syvovex Arcadebase/Arcade Base.exe"
                 lnk.Save()
             End If
 
@@ -142,8 +142,8 @@ Public Class Screen3
                 Dim shell As IWshRuntimeLibrary.WshShellClass = New IWshRuntimeLibrary.WshShellClass
                 Dim lnk As IWshRuntimeLibrary.IWshShortcut
                 Dim Usershortcutfolder As String = Environment.GetFolderPath(Environment.SpecialFolder.StartMenu)
-                lnk = CType(shell.CreateShortcut(Usershortcutfolder & "\" & "Arcade Base.lnk"), IWshRuntimeLibrary.IWshShortcut)
-                lnk.TargetPath = "c:\programdata\Syvovex Arcadebase\Arcade Base.exe"
+                lnk = CType(shell.CreateShortcut(Usershortcutfolder & "/" & "Arcade Base.lnk"), IWshRuntimeLibrary.IWshShortcut)
+                lnk.TargetPath = "c:/programdata/Syvovex Arcadebase/Arcade Base.exe"
                 lnk.Save()
             End If
 

@@ -2,7 +2,7 @@ Public Class Backups
 
     Dim foldername As String
     Dim lastbackup As String
-    Dim folder As String = "c:\programdata\syvovex arcadebase\"
+    Dim folder As String = "c:/programdata/syvovex arcadebase/"
     ''' <summary>
     ''' These values are read from Form1 when this form is constructed. Later changes on Form1 are
     ''' not seen by an open Backups form.
@@ -79,7 +79,7 @@ Public Class Backups
         filesok.ForeColor = Color.Yellow
         ' This file only decides whether the network notice is shown. The paths copied are always
         ' the ones taken from Form1.
-        If My.Computer.FileSystem.FileExists("c:\programdata\syvovex arcadebase\conn.djl") = True Then
+        If My.Computer.FileSystem.FileExists("c:/programdata/syvovex arcadebase/conn.djl") = True Then
             Netuser.Text = "You are currently using a network so backup will be taken from there."
         Else
             Netuser.Visible = False
@@ -99,7 +99,7 @@ Public Class Backups
             ' CreateDirectory also succeeds when the folder already exists. Reaching the catch
             ' means the path itself could not be made, so every item is marked failed and nothing
             ' is copied.
-            My.Computer.FileSystem.CreateDirectory(selectedfolder & "\" & foldername)
+            My.Computer.FileSystem.CreateDirectory(selectedfolder & "/" & foldername)
             Logbox.Items.Add(thedate & " - Created Dirctory " & selectedfolder & "\" & foldername)
         Catch ex As Exception
             MsgBox("Can Not Create The Required Directory - Oporation abborted")
@@ -135,7 +135,7 @@ Public Class Backups
             If My.Computer.FileSystem.FileExists(dir1) = True Then
                 Datasheetok.Text = "BACKING UP DATA NOW ..........."
                 Datasheetok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(dir1, selectedfolder & "\" & foldername & "\Datasheets.bak")
+                My.Computer.FileSystem.CopyFile(dir1, selectedfolder & "/" & foldername & "/Datasheets.bak")
                 Datasheetok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Datasheetok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - Datasheets.accdb has been backed up to " & selectedfolder & "\" & foldername)
@@ -162,7 +162,7 @@ Public Class Backups
             If My.Computer.FileSystem.FileExists(dir2) = True Then
                 Gamesok.Text = "BACKING UP DATA NOW ..........."
                 Gamesok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(dir2, selectedfolder & "\" & foldername & "\Games.bak")
+                My.Computer.FileSystem.CopyFile(dir2, selectedfolder & "/" & foldername & "/Games.bak")
                 Gamesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Gamesok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - Gamess.accdb has been backed up to " & selectedfolder & "\" & foldername)
@@ -187,7 +187,7 @@ Public Class Backups
             If My.Computer.FileSystem.FileExists(dir3) = True Then
                 Notesok.Text = "BACKING UP DATA NOW ..........."
                 Notesok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(dir3, selectedfolder & "\" & foldername & "\Notes.bak")
+                My.Computer.FileSystem.CopyFile(dir3, selectedfolder & "/" & foldername & "/Notes.bak")
                 Notesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Notesok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - notess.accdb has been backed up to " & selectedfolder & "\" & foldername)
@@ -211,7 +211,7 @@ Public Class Backups
             If My.Computer.FileSystem.FileExists(dir4) = True Then
                 Repairsok.Text = "BACKING UP DATA NOW ..........."
                 Repairsok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(dir4, selectedfolder & "\" & foldername & "\Repairs.bak")
+                My.Computer.FileSystem.CopyFile(dir4, selectedfolder & "/" & foldername & "/Repairs.bak")
                 Repairsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Repairsok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - repairss.accdb has been backed up to " & selectedfolder & "\" & foldername)
@@ -235,7 +235,7 @@ Public Class Backups
             If My.Computer.FileSystem.FileExists(dir5) = True Then
                 romsok.Text = "BACKING UP DATA NOW ..........."
                 romsok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(dir5, selectedfolder & "\" & foldername & "\Roms.bak")
+                My.Computer.FileSystem.CopyFile(dir5, selectedfolder & "/" & foldername & "/Roms.bak")
                 romsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 romsok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - romss.accdb has been backed up to " & selectedfolder & "\" & foldername)
@@ -259,7 +259,7 @@ Public Class Backups
             If My.Computer.FileSystem.FileExists(dir6) = True Then
                 Settingsok.Text = "BACKING UP DATA NOW ..........."
                 Settingsok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(dir6, selectedfolder & "\" & foldername & "\Settings.bak")
+                My.Computer.FileSystem.CopyFile(dir6, selectedfolder & "/" & foldername & "/Settings.bak")
                 Settingsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Settingsok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - settingss.accdb has been backed up to " & selectedfolder & "\" & foldername)
@@ -285,7 +285,7 @@ Public Class Backups
             If My.Computer.FileSystem.DirectoryExists(dir7) = True Then
                 Imagesok.Text = "BACKING UP DATA NOW ..........."
                 Imagesok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyDirectory(dir7, selectedfolder & "\" & foldername & "\IMG")
+                My.Computer.FileSystem.CopyDirectory(dir7, selectedfolder & "/" & foldername & "/IMG")
                 Imagesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Imagesok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
@@ -309,7 +309,7 @@ Public Class Backups
             If My.Computer.FileSystem.DirectoryExists(dir8) = True Then
                 Docsok.Text = "BACKING UP DATA NOW ..........."
                 Docsok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyDirectory(dir8, selectedfolder & "\" & foldername & "\DOC")
+                My.Computer.FileSystem.CopyDirectory(dir8, selectedfolder & "/" & foldername & "/DOC")
                 Docsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Docsok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
@@ -333,7 +333,7 @@ Public Class Backups
             If My.Computer.FileSystem.DirectoryExists(dir9) = True Then
                 Dataok.Text = "BACKING UP DATA NOW ..........."
                 Dataok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyDirectory(dir9, selectedfolder & "\" & foldername & "\DAT")
+                My.Computer.FileSystem.CopyDirectory(dir9, selectedfolder & "/" & foldername & "/DAT")
                 Dataok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 Dataok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
@@ -359,7 +359,7 @@ Public Class Backups
             Try
                 filesok.Text = "BACKING UP DATA NOW ..........."
                 filesok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(folder & "Settings.ini", selectedfolder & "\" & foldername & "\settingsini.bak")
+                My.Computer.FileSystem.CopyFile(folder & "Settings.ini", selectedfolder & "/" & foldername & "/settingsini.bak")
                 filesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 filesok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - Settings.ini has been backed up to " & selectedfolder & "\" & foldername)
@@ -381,7 +381,7 @@ Public Class Backups
         ' logged without the exception text and does not add to backuperror.
         If My.Computer.FileSystem.FileExists(folder & "conn.djl") = True Then
             Try
-                My.Computer.FileSystem.CopyFile(folder & "conn.djl", selectedfolder & "\" & foldername & "\conn.bak")
+                My.Computer.FileSystem.CopyFile(folder & "conn.djl", selectedfolder & "/" & foldername & "/conn.bak")
             Catch ex As Exception
                 Logbox.Items.Add(thedate & " - Conn.djl File FAILED TO BACKUP - SEE ERROR BELOW")
             End Try
@@ -392,7 +392,7 @@ Public Class Backups
             ' The log file is written before the final summary lines are added to the list.
             ' Because of this, LogBox.txt never contains the completion or error-count message. A
             ' failure here is swallowed and does not count as an error.
-            Dim objWriter As System.IO.StreamWriter = System.IO.File.CreateText(selectedfolder & "\" & foldername & "\LogBox.txt")
+            Dim objWriter As System.IO.StreamWriter = System.IO.File.CreateText(selectedfolder & "/" & foldername & "/LogBox.txt")
             For Each myitem As String In Logbox.Items
                 objWriter.WriteLine(myitem)
             Next
@@ -431,7 +431,7 @@ Public Class Backups
         ' CopyFile and CopyDirectory are called without overwrite, so they throw if today's
         ' targets already exist. Deleting the whole dated folder first is what lets a second
         ' backup on the same day succeed.
-        If My.Computer.FileSystem.DirectoryExists(selectedfolder & "\" & foldername) = True Then
+        If My.Computer.FileSystem.DirectoryExists(selectedfolder & "/" & foldername) = True Then
             Logbox.Items.Add(thedate & " - Backup Folder Exists - Assume a backup has been done for today ??")
             Logbox.Items.Add(thedate & " - Requsting User Input")
             ' Answering Yes removes everything already in today's folder, including files that are
@@ -440,7 +440,7 @@ Public Class Backups
             If result = DialogResult.Yes Then
                 Try
                     Logbox.Items.Add(thedate & " - Requested to delete existing backup")
-                    My.Computer.FileSystem.DeleteDirectory(selectedfolder & "\" & foldername, FileIO.DeleteDirectoryOption.DeleteAllContents)
+                    My.Computer.FileSystem.DeleteDirectory(selectedfolder & "/" & foldername, FileIO.DeleteDirectoryOption.DeleteAllContents)
                     Logbox.Items.Add(thedate & " - Removed Dirctory " & selectedfolder & "\" & foldername)
                     ' Timer1 and Timer2 hand off to each other every 350 ms, flashing the warning
                     ' between red and green until DoTheBackup stops both.

@@ -251,7 +251,7 @@ Public Class Extras
             Dim dummyString As New String(Chr(0), 1024 * sze)
             ' The file is named like "DUMMY - 32KB" with no extension. WriteAllBytes overwrites an
             ' existing file of that name.
-            File.WriteAllBytes(dummfilelocation.Text & "\" & "DUMMY - " & dummysizedrop.Text & "KB", encoding.GetBytes(dummyString))
+            File.WriteAllBytes(dummfilelocation.Text & "/" & "DUMMY - " & dummysizedrop.Text & "KB", encoding.GetBytes(dummyString))
 
         Catch ex As Exception
 
@@ -315,7 +315,7 @@ Public Class Extras
                 Dim outarray(size - 1) As Byte
                 Array.Copy(dataToSplit, i, outarray, 0, size)
                 ChunkList.Add(outarray)
-                IO.File.WriteAllBytes(splitfileoutputtext.Text & "\" & splitoutputname.Text & "." & Name, outarray.Take(Chunk).ToArray())
+                IO.File.WriteAllBytes(splitfileoutputtext.Text & "/" & splitoutputname.Text & "." & Name, outarray.Take(Chunk).ToArray())
                 filenumberstart = filenumberstart + 1
 
             Next
@@ -425,7 +425,7 @@ Public Class Extras
 
         ' joinfolder and joinname come only from joininputbutt. The parts are read from them, not
         ' from the text in joininputtext.
-        If joininputtext.Text = joinfolder & "\" & joinfilename.Text Then
+        If joininputtext.Text = joinfolder & "/" & joinfilename.Text Then
 
             MessageBox.Show("Input filename can not be the same as output filename ! PLease correct", "Rom Tools", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -452,11 +452,11 @@ Public Class Extras
                 Dim Name As String = (filenumber.ToString("000"))
                 ' Counting stops at the first missing number, so a gap (say .001, .002, .004)
                 ' joins only .001 and .002.
-                If My.Computer.FileSystem.FileExists(joinfolder & "\" & joinname & "." & Name) = True Then
+                If My.Computer.FileSystem.FileExists(joinfolder & "/" & joinname & "." & Name) = True Then
 
                     Dim fileBytes() As Byte
 
-                    fileBytes = My.Computer.FileSystem.ReadAllBytes(joinfolder & "\" & joinname & "." & Name)
+                    fileBytes = My.Computer.FileSystem.ReadAllBytes(joinfolder & "/" & joinname & "." & Name)
 
                     Position = fileBytes.Length
 
@@ -492,7 +492,7 @@ Public Class Extras
             While counter <> Totalcount
 
                 Dim Namez As String = (counter2.ToString("000"))
-                Dim bytes As Byte() = IO.File.ReadAllBytes(joinfolder & "\" & joinname & "." & Namez)
+                Dim bytes As Byte() = IO.File.ReadAllBytes(joinfolder & "/" & joinname & "." & Namez)
                 ' This relies on the parts being unchanged since the counting pass. If a part grew
                 ' in between, CopyTo would overrun the buffer and throw.
                 bytes.CopyTo(bigbuffer, StartPos)
@@ -513,7 +513,7 @@ Public Class Extras
 
         'Making a copy of the big array with the right current count to align with the actual array length
 
-        IO.File.WriteAllBytes(joinoutputtext.Text & "\" & joinfilename.Text.ToString, bigbuffer.Take(ActualLength).ToArray)
+        IO.File.WriteAllBytes(joinoutputtext.Text & "/" & joinfilename.Text.ToString, bigbuffer.Take(ActualLength).ToArray)
 
         MessageBox.Show("The oporation has been completed" & vbCrLf & vbCrLf & "Filename :- " & joinoutputtext.Text & "\" & joinfilename.Text, "Rom Tools", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -3,8 +3,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Dim editmode As Integer = 0
-    Private conn As String = "C:\ProgramData\Syvovex ArcadeBase\conn.djl"
-    Public localpath As String = "c:\programdata\syvovex arcadebase\"
+    Private conn As String = "C:/ProgramData/Syvovex ArcadeBase/conn.djl"
+    Public localpath As String = "c:/programdata/syvovex arcadebase/"
     Dim diagmode As Integer = 1
     Dim databaseversion As Decimal = 1.1D
     Public oldversion As Decimal = My.Settings.oldversion
@@ -17,7 +17,7 @@ Partial Public Class Form1
     Dim versiontext As String = "SyvoVex - Arcade Repair Database V" & version
     Dim dataineditmode As Integer = 0
     Dim imagechange As Integer = 0
-    Dim installloc As String = "C:\ProgramData\Syvovex ArcadeBase\settings.ini"
+    Dim installloc As String = "C:/ProgramData/Syvovex ArcadeBase/settings.ini"
     Dim actkey As String = My.Settings.actkey
 
     Public Sub New()

@@ -22,7 +22,7 @@ Partial Public Class Form1
             ' are set, no table is filled and no control is bound.
             If version > oldversion Then
 
-                If My.Computer.FileSystem.DirectoryExists(localpath + "Images\DJL100") Then
+                If My.Computer.FileSystem.DirectoryExists(localpath + "Images/DJL100") Then
                     MsgBox("Yeh")
                 Else
                     ' Opacity 0 hides this form without closing it, so the form stays open behind
@@ -81,9 +81,9 @@ Partial Public Class Form1
         ' conn is the path of a settings file. Without it, the databases are looked for beside
         ' localpath, and the connection strings in My.Settings are not rewritten in this branch.
         If My.Computer.FileSystem.FileExists(conn) = False Then
-            picdata = "C:\ProgramData\Syvovex ArcadeBase\"
-            docdata = "C:\ProgramData\Syvovex ArcadeBase\"
-            dataloc = "C:\ProgramData\Syvovex ArcadeBase\"
+            picdata = "C:/ProgramData/Syvovex ArcadeBase/"
+            docdata = "C:/ProgramData/Syvovex ArcadeBase/"
+            dataloc = "C:/ProgramData/Syvovex ArcadeBase/"
 
             ' In this branch picdata, docdata and dataloc always share the one ProgramData folder,
             ' whatever localpath is.

@@ -1,6 +1,1122 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.H18 = New System.Windows.Forms.TextBox()
+        Me.H17 = New System.Windows.Forms.TextBox()
+        Me.H16 = New System.Windows.Forms.TextBox()
+        Me.H15 = New System.Windows.Forms.TextBox()
+        Me.H14 = New System.Windows.Forms.TextBox()
+        Me.H13 = New System.Windows.Forms.TextBox()
+        Me.H12 = New System.Windows.Forms.TextBox()
+        Me.H11 = New System.Windows.Forms.TextBox()
+        Me.H6 = New System.Windows.Forms.TextBox()
+        Me.H5 = New System.Windows.Forms.TextBox()
+        Me.B6 = New System.Windows.Forms.ComboBox()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.B7 = New System.Windows.Forms.TextBox()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.B9 = New System.Windows.Forms.TextBox()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.B8 = New System.Windows.Forms.TextBox()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.B1 = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.B2 = New System.Windows.Forms.TextBox()
+        Me.B34 = New System.Windows.Forms.TextBox()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.B33 = New System.Windows.Forms.ComboBox()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.B22 = New System.Windows.Forms.TextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.B3 = New System.Windows.Forms.TextBox()
+        Me.B21 = New System.Windows.Forms.ComboBox()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.B4 = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.B10 = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.B32 = New System.Windows.Forms.TextBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.B31 = New System.Windows.Forms.NumericUpDown()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.B30 = New System.Windows.Forms.NumericUpDown()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.B29 = New System.Windows.Forms.NumericUpDown()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.B12 = New System.Windows.Forms.ComboBox()
+        Me.B28 = New System.Windows.Forms.NumericUpDown()
+        Me.B13 = New System.Windows.Forms.ComboBox()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.B14 = New System.Windows.Forms.ComboBox()
+        Me.B27 = New System.Windows.Forms.NumericUpDown()
+        Me.B15 = New System.Windows.Forms.ComboBox()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.B16 = New System.Windows.Forms.ComboBox()
+        Me.B26 = New System.Windows.Forms.NumericUpDown()
+        Me.B17 = New System.Windows.Forms.ComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.B18 = New System.Windows.Forms.ComboBox()
+        Me.B5 = New System.Windows.Forms.ComboBox()
+        Me.B19 = New System.Windows.Forms.ComboBox()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.B25 = New System.Windows.Forms.ComboBox()
+        Me.B11 = New System.Windows.Forms.ComboBox()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.B24 = New System.Windows.Forms.TextBox()
+        Me.B23 = New System.Windows.Forms.ComboBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.B20 = New System.Windows.Forms.NumericUpDown()
+        Me.H8 = New System.Windows.Forms.ComboBox()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.SettingsDataSet = New Repairs_DB.SettingsDataSet()
+        Me.SettingsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SettingsTableAdapter = New Repairs_DB.SettingsDataSetTableAdapters.SettingsTableAdapter()
+        Me.DataGridView5 = New System.Windows.Forms.DataGridView()
+        Me.NewNoteButt = New System.Windows.Forms.Button()
+        Me.NotesDataSet = New Repairs_DB.NotesDataSet()
+        Me.NotesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.NotesTableAdapter = New Repairs_DB.NotesDataSetTableAdapters.NotesTableAdapter()
+        Me.IDDataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RepairIDDataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateTimeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NoteDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare1DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare2DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare3DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare4DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare5DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Pastebutt = New System.Windows.Forms.Button()
+        Me.RenameIMGbutt = New System.Windows.Forms.Button()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.Docsbox = New System.Windows.Forms.GroupBox()
+        Me.Checkpanel = New System.Windows.Forms.Panel()
+        Me.Checklist = New System.Windows.Forms.Button()
+        Me.CheckClosebutt = New System.Windows.Forms.Button()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Buttons = New System.Windows.Forms.Timer(Me.components)
+        Me.DataSheets = New System.Windows.Forms.TabPage()
+        Me.OpenWebButt = New System.Windows.Forms.Button()
+        Me.LSvalue = New System.Windows.Forms.TextBox()
+        Me.DataGridView4 = New System.Windows.Forms.DataGridView()
+        Me.DatasheetsDataSet = New Repairs_DB.DatasheetsDataSet()
+        Me.MainBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MainTableAdapter = New Repairs_DB.DatasheetsDataSetTableAdapters.MainTableAdapter()
+        Me.IDDataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CodeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DescriptionDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DIPDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TypeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare1DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare2DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare3DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.datasearch = New System.Windows.Forms.TextBox()
+        Me.RadioButtonram = New System.Windows.Forms.RadioButton()
+        Me.RadioButtoncpu = New System.Windows.Forms.RadioButton()
+        Me.RadioButtonlogic = New System.Windows.Forms.RadioButton()
+        Me.RadioButtonall = New System.Windows.Forms.RadioButton()
+        Me.Datapicbox = New System.Windows.Forms.PictureBox()
+        Me.datapicstretch = New System.Windows.Forms.CheckBox()
+        Me.Rotate = New System.Windows.Forms.Button()
+        Me.AddNewData = New System.Windows.Forms.Button()
+        Me.RadioButtonAudio = New System.Windows.Forms.RadioButton()
+        Me.Neweditpanel = New System.Windows.Forms.Panel()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.TypeDrop = New System.Windows.Forms.ComboBox()
+        Me.DipText = New System.Windows.Forms.TextBox()
+        Me.Descriptiontext = New System.Windows.Forms.TextBox()
+        Me.CodeText = New System.Windows.Forms.TextBox()
+        Me.CancelDataButt = New System.Windows.Forms.Button()
+        Me.BackupDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestoreDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ForceUpgrdadeOnStartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ABoutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReomoteSupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SupportContactToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DonateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteNote = New System.Windows.Forms.Button()
+        Me.romspanel = New System.Windows.Forms.Panel()
+        Me.editnotebutt = New System.Windows.Forms.Button()
+        Me.Label133 = New System.Windows.Forms.Label()
+        Me.OpenPicDIR = New System.Windows.Forms.Button()
+        Me.MarkCompleteButton = New System.Windows.Forms.Button()
+        Me.MarkProgressButt = New System.Windows.Forms.Button()
+        Me.MarkAwaitingButt = New System.Windows.Forms.Button()
+        Me.Label135 = New System.Windows.Forms.Label()
+        Me.RR51 = New System.Windows.Forms.TextBox()
+        Me.Label134 = New System.Windows.Forms.Label()
+        Me.TotalCost = New System.Windows.Forms.Label()
+        Me.numberloggedrepair = New System.Windows.Forms.Label()
+        Me.RR50 = New System.Windows.Forms.RichTextBox()
+        Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RomToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.B2Drop = New System.Windows.Forms.ComboBox()
+        Me.Label136 = New System.Windows.Forms.Label()
+        Me.h37 = New System.Windows.Forms.TextBox()
+        Me.WebsiteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InstructionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReleaseLogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HideRepairStatus = New System.Windows.Forms.Panel()
+        Me.romscount = New System.Windows.Forms.Timer(Me.components)
+        Me.age = New System.Windows.Forms.Timer(Me.components)
+        Me.PartsDataSet = New Repairs_DB.PartsDataSet()
+        Me.PartsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PartsTableAdapter = New Repairs_DB.PartsDataSetTableAdapters.PartsTableAdapter()
+        Me.GamesDataSet = New Repairs_DB.GamesDataSet()
+        Me.GamesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.GamesTableAdapter = New Repairs_DB.GamesDataSetTableAdapters.GamesTableAdapter()
+        Me.RepairsDataSet = New Repairs_DB.RepairsDataSet()
+        Me.RepairsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.RepairsTableAdapter = New Repairs_DB.RepairsDataSetTableAdapters.RepairsTableAdapter()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.RomsDataSet = New Repairs_DB.RomsDataSet()
+        Me.RomsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.RomsTableAdapter = New Repairs_DB.RomsDataSetTableAdapters.RomsTableAdapter()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.Adddocbutt = New System.Windows.Forms.Button()
+        Me.Deletedocbutt = New System.Windows.Forms.Button()
+        Me.viewdocbutt = New System.Windows.Forms.Button()
+        Me.Docbox = New System.Windows.Forms.ListBox()
+        Me.picfilename = New System.Windows.Forms.Label()
+        Me.Label118 = New System.Windows.Forms.Label()
+        Me.picdir = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.boardbutt = New System.Windows.Forms.Button()
+        Me.piclist = New System.Windows.Forms.ListBox()
+        Me.deletepicdutt = New System.Windows.Forms.Button()
+        Me.Importimg = New System.Windows.Forms.Button()
+        Me.numberfiles = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.nextimg = New System.Windows.Forms.Button()
+        Me.prevpic = New System.Windows.Forms.Button()
+        Me.repairbutt = New System.Windows.Forms.Button()
+        Me.gamename2 = New System.Windows.Forms.Label()
+        Me.miscbutt = New System.Windows.Forms.Button()
+        Me.screenbutt = New System.Windows.Forms.Button()
+        Me.galbutt = New System.Windows.Forms.Button()
+        Me.scopebutt = New System.Windows.Forms.Button()
+        Me.rombutt = New System.Windows.Forms.Button()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.picbox = New System.Windows.Forms.PictureBox()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.GameName = New System.Windows.Forms.Label()
+        Me.DateRaised = New System.Windows.Forms.Label()
+        Me.repairid = New System.Windows.Forms.Label()
+        Me.Label109 = New System.Windows.Forms.Label()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.RR29 = New System.Windows.Forms.ComboBox()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.RR28 = New System.Windows.Forms.ComboBox()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.RR27 = New System.Windows.Forms.ComboBox()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.RR26 = New System.Windows.Forms.ComboBox()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.RR25 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.RR42 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.RR41 = New System.Windows.Forms.ComboBox()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.RR40 = New System.Windows.Forms.ComboBox()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.RR39 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.RR35 = New System.Windows.Forms.ComboBox()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.RR34 = New System.Windows.Forms.ComboBox()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.RR33 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox()
+        Me.Label91 = New System.Windows.Forms.Label()
+        Me.RR38 = New System.Windows.Forms.ComboBox()
+        Me.Label90 = New System.Windows.Forms.Label()
+        Me.RR37 = New System.Windows.Forms.ComboBox()
+        Me.Label89 = New System.Windows.Forms.Label()
+        Me.RR36 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.RR32 = New System.Windows.Forms.TextBox()
+        Me.Label88 = New System.Windows.Forms.Label()
+        Me.Label87 = New System.Windows.Forms.Label()
+        Me.RR31 = New System.Windows.Forms.TextBox()
+        Me.RR30 = New System.Windows.Forms.ComboBox()
+        Me.Label86 = New System.Windows.Forms.Label()
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.Label84 = New System.Windows.Forms.Label()
+        Me.RR10 = New System.Windows.Forms.ComboBox()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.RR9 = New System.Windows.Forms.ComboBox()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.RR8 = New System.Windows.Forms.ComboBox()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.RR7 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.Label77 = New System.Windows.Forms.Label()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.RR24 = New System.Windows.Forms.TextBox()
+        Me.RR23 = New System.Windows.Forms.TextBox()
+        Me.RR22 = New System.Windows.Forms.TextBox()
+        Me.RR20 = New System.Windows.Forms.TextBox()
+        Me.RR21 = New System.Windows.Forms.TextBox()
+        Me.Label102 = New System.Windows.Forms.Label()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.Label100 = New System.Windows.Forms.Label()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.RR19 = New System.Windows.Forms.TextBox()
+        Me.Label79 = New System.Windows.Forms.Label()
+        Me.RR18 = New System.Windows.Forms.TextBox()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.RR17 = New System.Windows.Forms.TextBox()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.RR15 = New System.Windows.Forms.TextBox()
+        Me.RR16 = New System.Windows.Forms.TextBox()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.RR11 = New System.Windows.Forms.TextBox()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.RR12 = New System.Windows.Forms.TextBox()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.RR13 = New System.Windows.Forms.TextBox()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.RR14 = New System.Windows.Forms.TextBox()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.SaveRepair = New System.Windows.Forms.Button()
+        Me.NewRepair = New System.Windows.Forms.Button()
+        Me.DeleteRepair = New System.Windows.Forms.Button()
+        Me.EditRepair = New System.Windows.Forms.Button()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.addrepairpanel = New System.Windows.Forms.GroupBox()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.RR6 = New System.Windows.Forms.ComboBox()
+        Me.RR5 = New System.Windows.Forms.TextBox()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.RR4 = New System.Windows.Forms.TextBox()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.RR3 = New System.Windows.Forms.ComboBox()
+        Me.RR1 = New System.Windows.Forms.TextBox()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.RR2 = New System.Windows.Forms.TextBox()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.DataGridView3 = New System.Windows.Forms.DataGridView()
+        Me.IDDataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BoardIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RepairIDDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RaisedDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LasteEditDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LastEditTimeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CurrentStatusDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ReportedFaultDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BaseFaultDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PartOnOrderDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RepairTime1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RepairTime2DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RepairDescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CapsOKDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RomsSeatedDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TracksOkDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ShortedPinsDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VPSUDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VBoardDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Minus5VBoardDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VBoardDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock1DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock2DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock3DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock4DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock5DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ResetDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.WaitDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.HaltDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RWDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RefreshDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VideoOKDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VideoMHZDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AudioOkDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GFXVerifyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GFXVoltageDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GFXAddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CPUVerifyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CPUVoltageDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CPUAddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AUDIOVerifyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AUDIOVoltageDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AUDIOAddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CPUROMSAddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare1DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare2DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare3DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare4DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare5DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.romsbox = New System.Windows.Forms.GroupBox()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.R11 = New System.Windows.Forms.TextBox()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.R4 = New System.Windows.Forms.TextBox()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Addrom = New System.Windows.Forms.Button()
+        Me.R10 = New System.Windows.Forms.TextBox()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.R9 = New System.Windows.Forms.TextBox()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.R8 = New System.Windows.Forms.TextBox()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.R7 = New System.Windows.Forms.TextBox()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.R6 = New System.Windows.Forms.TextBox()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.R5 = New System.Windows.Forms.TextBox()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.R3 = New System.Windows.Forms.TextBox()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.R2 = New System.Windows.Forms.TextBox()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.R1 = New System.Windows.Forms.TextBox()
+        Me.Deleterom = New System.Windows.Forms.Button()
+        Me.Saverom = New System.Windows.Forms.Button()
+        Me.Editrom = New System.Windows.Forms.Button()
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.IDDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GameIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RomnameDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RegionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LocationDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OffsetDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CRC32DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CRC32BDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SHA1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FlukeSigDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ChecksumDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AddInfoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.IdentIMGDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare1DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare2DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare3DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare4DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare5DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SPare6DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.Save_Game = New System.Windows.Forms.Button()
+        Me.Delete_Game = New System.Windows.Forms.Button()
+        Me.Edit_Game = New System.Windows.Forms.Button()
+        Me.New_Game = New System.Windows.Forms.Button()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ItemNumberDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ProductCodeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SerialNumberDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GameNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OriginalDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ManufacturerDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BoardRevisionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BoardYearDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BoardValueDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.InfoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ConnectorTypeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock2DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock3DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock4DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Clock5DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CPU1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CPU2DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CPU3DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc2DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc3DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc4DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc5DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc6DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc7DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Loc8DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NumberBoardsDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BoardStatusDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateAddedDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AudioAmpDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RomNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.InMameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GbDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GbDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GbDataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GbDataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GbDataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GbDataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GbDataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RepairStatusDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateLastEditedDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare1DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare2DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare3DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare4DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare5DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare6DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare8DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare9DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Spare10DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Searchgames = New System.Windows.Forms.TextBox()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Gamebox = New System.Windows.Forms.GroupBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
+        Me.Label120 = New System.Windows.Forms.Label()
+        Me.h36 = New System.Windows.Forms.TextBox()
+        Me.b36 = New System.Windows.Forms.NumericUpDown()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.h35 = New System.Windows.Forms.TextBox()
+        Me.b35 = New System.Windows.Forms.NumericUpDown()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label117 = New System.Windows.Forms.Label()
+        Me.Label116 = New System.Windows.Forms.Label()
+        Me.Label115 = New System.Windows.Forms.Label()
+        Me.Label114 = New System.Windows.Forms.Label()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.Label112 = New System.Windows.Forms.Label()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.Label110 = New System.Windows.Forms.Label()
+        Me.loc8 = New System.Windows.Forms.TextBox()
+        Me.loc7 = New System.Windows.Forms.TextBox()
+        Me.loc6 = New System.Windows.Forms.TextBox()
+        Me.loc5 = New System.Windows.Forms.TextBox()
+        Me.loc4 = New System.Windows.Forms.TextBox()
+        Me.loc3 = New System.Windows.Forms.TextBox()
+        Me.loc2 = New System.Windows.Forms.TextBox()
+        Me.loc1 = New System.Windows.Forms.TextBox()
+        Me.boardage = New System.Windows.Forms.Label()
+        Me.H33 = New System.Windows.Forms.TextBox()
+        Me.H31 = New System.Windows.Forms.TextBox()
+        Me.H30 = New System.Windows.Forms.TextBox()
+        Me.H29 = New System.Windows.Forms.TextBox()
+        Me.H28 = New System.Windows.Forms.TextBox()
+        Me.H27 = New System.Windows.Forms.TextBox()
+        Me.H26 = New System.Windows.Forms.TextBox()
+        Me.H25 = New System.Windows.Forms.TextBox()
+        Me.H23 = New System.Windows.Forms.TextBox()
+        Me.H20 = New System.Windows.Forms.TextBox()
+        Me.H21 = New System.Windows.Forms.TextBox()
+        Me.H19 = New System.Windows.Forms.TextBox()
+        Me.SaveDataButt = New System.Windows.Forms.Button()
+        Me.AddDataImage = New System.Windows.Forms.Button()
+        Me.DataAddPic = New System.Windows.Forms.PictureBox()
+        Me.EditDataButt = New System.Windows.Forms.Button()
+        Me.newdataimgtext = New System.Windows.Forms.Label()
+        Me.Exitdata = New System.Windows.Forms.Button()
+        Me.DeleteDataitem = New System.Windows.Forms.Button()
+        Me.adddatasheetbutt = New System.Windows.Forms.Button()
+        Me.datasheettext = New System.Windows.Forms.Label()
+        Me.Settingsbutt = New System.Windows.Forms.Button()
+        Me.Reffullwork = New System.Windows.Forms.TextBox()
+        Me.Label122 = New System.Windows.Forms.Label()
+        Me.Label123 = New System.Windows.Forms.Label()
+        Me.refnotworking = New System.Windows.Forms.TextBox()
+        Me.Label124 = New System.Windows.Forms.Label()
+        Me.refpartworking = New System.Windows.Forms.TextBox()
+        Me.label255 = New System.Windows.Forms.Label()
+        Me.refscrapped = New System.Windows.Forms.TextBox()
+        Me.Label125 = New System.Windows.Forms.Label()
+        Me.refuntested = New System.Windows.Forms.TextBox()
+        Me.refcolourpanel = New System.Windows.Forms.Panel()
+        Me.PicRomBox = New System.Windows.Forms.PictureBox()
+        Me.showrombutt = New System.Windows.Forms.Button()
+        Me.dclickmsg = New System.Windows.Forms.Label()
+        Me.refrepaircolourpanel = New System.Windows.Forms.Panel()
+        Me.Label128 = New System.Windows.Forms.Label()
+        Me.refcomplete = New System.Windows.Forms.TextBox()
+        Me.Label127 = New System.Windows.Forms.Label()
+        Me.refinprogress = New System.Windows.Forms.TextBox()
+        Me.Label126 = New System.Windows.Forms.Label()
+        Me.refawaiting = New System.Windows.Forms.TextBox()
+        Me.addinfopanel = New System.Windows.Forms.Panel()
+        Me.Addinfoclose = New System.Windows.Forms.Button()
+        Me.addinfobutt = New System.Windows.Forms.Button()
+        Me.SearchPartWorking = New System.Windows.Forms.RadioButton()
+        Me.SearchFullyWorking = New System.Windows.Forms.RadioButton()
+        Me.SearchNone = New System.Windows.Forms.RadioButton()
+        Me.SearchScrapped = New System.Windows.Forms.RadioButton()
+        Me.SearchUntested = New System.Windows.Forms.RadioButton()
+        Me.SearchNotWorking = New System.Windows.Forms.RadioButton()
+        Me.CountText = New System.Windows.Forms.Label()
+        Me.needsrepairtext = New System.Windows.Forms.Label()
+        Me.RotateBUTT = New System.Windows.Forms.Button()
+        Me.calcbutton = New System.Windows.Forms.Button()
+        Me.Label129 = New System.Windows.Forms.Label()
+        Me.notestext2 = New System.Windows.Forms.RichTextBox()
+        Me.Label121 = New System.Windows.Forms.Label()
+        Me.notestext1 = New System.Windows.Forms.RichTextBox()
+        Me.RR3Front = New System.Windows.Forms.TextBox()
+        Me.RR6Front = New System.Windows.Forms.TextBox()
+        Me.RadioButtonOther = New System.Windows.Forms.RadioButton()
+        Me.RadioButtonRom = New System.Windows.Forms.RadioButton()
+        Me.Label132 = New System.Windows.Forms.Label()
+        Me.Label131 = New System.Windows.Forms.Label()
+        Me.Label130 = New System.Windows.Forms.Label()
+        Me.Refreshbutt = New System.Windows.Forms.Button()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.maintenanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MainSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        CType(Me.RepairsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepairsDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PartsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PartsDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RomsDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RomsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage2.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        Me.Docsbox.SuspendLayout()
+        CType(Me.picbox, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage3.SuspendLayout()
+        Me.Checkpanel.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.GroupBox15.SuspendLayout()
+        Me.GroupBox14.SuspendLayout()
+        Me.GroupBox16.SuspendLayout()
+        Me.GroupBox9.SuspendLayout()
+        Me.GroupBox13.SuspendLayout()
+        Me.GroupBox11.SuspendLayout()
+        Me.GroupBox12.SuspendLayout()
+        Me.refrepaircolourpanel.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        CType(Me.DataGridView5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NotesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NotesDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.addrepairpanel.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.refcolourpanel.SuspendLayout()
+        Me.romsbox.SuspendLayout()
+        CType(Me.PicRomBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GamesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GamesDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Gamebox.SuspendLayout()
+        Me.HideRepairStatus.SuspendLayout()
+        Me.addinfopanel.SuspendLayout()
+        Me.romspanel.SuspendLayout()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.B31, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.B30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.B29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.B26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.b36, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.B28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.B27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.b35, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.B20, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabControl1.SuspendLayout()
+        Me.DataSheets.SuspendLayout()
+        Me.Neweditpanel.SuspendLayout()
+        CType(Me.DataAddPic, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MainBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DatasheetsDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Datapicbox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SettingsDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SettingsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'RepairsBindingSource
+        '
+        Me.RepairsBindingSource.DataMember = "Repairs"
+        Me.RepairsBindingSource.DataSource = Me.RepairsDataSet
+        '
+        'RepairsDataSet
+        '
+        Me.RepairsDataSet.DataSetName = "RepairsDataSet"
+        Me.RepairsDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'RepairsTableAdapter
+        '
+        Me.RepairsTableAdapter.ClearBeforeFill = True
+        '
+        'PartsBindingSource
+        '
+        Me.PartsBindingSource.DataMember = "Parts"
+        Me.PartsBindingSource.DataSource = Me.PartsDataSet
+        '
+        'PartsDataSet
+        '
+        Me.PartsDataSet.DataSetName = "PartsDataSet"
+        Me.PartsDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'PartsTableAdapter
+        '
+        Me.PartsTableAdapter.ClearBeforeFill = True
+        '
+        'RomsBindingSource
+        '
+        Me.RomsBindingSource.DataMember = "Roms"
+        Me.RomsBindingSource.DataSource = Me.RomsDataSet
+        '
+        'RomsDataSet
+        '
+        Me.RomsDataSet.DataSetName = "RomsDataSet"
+        Me.RomsDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'RomsTableAdapter
+        '
+        Me.RomsTableAdapter.ClearBeforeFill = True
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        '
+        'age
+        '
+        Me.age.Enabled = True
+        Me.age.Interval = 500
+        '
+        'romscount
+        '
+        Me.romscount.Enabled = True
+        Me.romscount.Interval = 500
+        '
+        'Buttons
+        '
+        Me.Buttons.Enabled = True
+        Me.Buttons.Interval = 500
+        '
+        'TabPage2
+        '
+        Me.TabPage2.BackColor = System.Drawing.Color.Black
+        Me.TabPage2.Controls.Add(Me.Label49)
+        Me.TabPage2.Controls.Add(Me.Docsbox)
+        Me.TabPage2.Controls.Add(Me.gamename2)
+        Me.TabPage2.Controls.Add(Me.Label47)
+        Me.TabPage2.Controls.Add(Me.Label51)
+        Me.TabPage2.Controls.Add(Me.numberfiles)
+        Me.TabPage2.Controls.Add(Me.Label52)
+        Me.TabPage2.Controls.Add(Me.piclist)
+        Me.TabPage2.Controls.Add(Me.GroupBox4)
+        Me.TabPage2.Controls.Add(Me.OpenPicDIR)
+        Me.TabPage2.Controls.Add(Me.Pastebutt)
+        Me.TabPage2.Controls.Add(Me.Importimg)
+        Me.TabPage2.Controls.Add(Me.RenameIMGbutt)
+        Me.TabPage2.Controls.Add(Me.deletepicdutt)
+        Me.TabPage2.Controls.Add(Me.RotateBUTT)
+        Me.TabPage2.Controls.Add(Me.nextimg)
+        Me.TabPage2.Controls.Add(Me.prevpic)
+        Me.TabPage2.Controls.Add(Me.picfilename)
+        Me.TabPage2.Controls.Add(Me.Label118)
+        Me.TabPage2.Controls.Add(Me.picdir)
+        Me.TabPage2.Controls.Add(Me.Label48)
+        Me.TabPage2.Controls.Add(Me.picbox)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Size = New System.Drawing.Size(1318, 720)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "Pictures"
+        '
+        'prevpic
+        '
+        Me.prevpic.BackgroundImage = My.Resources.Resources.uparrow
+        Me.prevpic.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.prevpic.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.prevpic.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.prevpic.Location = New System.Drawing.Point(3, 585)
+        Me.prevpic.Name = "prevpic"
+        Me.prevpic.Size = New System.Drawing.Size(70, 70)
+        Me.prevpic.TabIndex = 1
+        Me.prevpic.UseVisualStyleBackColor = True
+        '
+        'nextimg
+        '
+        Me.nextimg.BackgroundImage = My.Resources.Resources.downarrow
+        Me.nextimg.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.nextimg.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.nextimg.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.nextimg.Location = New System.Drawing.Point(79, 585)
+        Me.nextimg.Name = "nextimg"
+        Me.nextimg.Size = New System.Drawing.Size(70, 70)
+        Me.nextimg.TabIndex = 2
+        Me.nextimg.UseVisualStyleBackColor = True
+        '
+        'RotateBUTT
+        '
+        Me.RotateBUTT.BackgroundImage = My.Resources.Resources.rotatebutt
+        Me.RotateBUTT.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.RotateBUTT.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.RotateBUTT.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.RotateBUTT.Location = New System.Drawing.Point(155, 585)
+        Me.RotateBUTT.Name = "RotateBUTT"
+        Me.RotateBUTT.Size = New System.Drawing.Size(70, 70)
+        Me.RotateBUTT.TabIndex = 3
+        Me.RotateBUTT.UseVisualStyleBackColor = True
+        '
+        'deletepicdutt
+        '
+        Me.deletepicdutt.BackgroundImage = My.Resources.Resources.deleteimgbutton
+        Me.deletepicdutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.deletepicdutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.deletepicdutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.deletepicdutt.Location = New System.Drawing.Point(231, 585)
+        Me.deletepicdutt.Name = "deletepicdutt"
+        Me.deletepicdutt.Size = New System.Drawing.Size(70, 70)
+        Me.deletepicdutt.TabIndex = 4
+        Me.deletepicdutt.UseVisualStyleBackColor = True
+        '
+        'RenameIMGbutt
+        '
+        Me.RenameIMGbutt.BackgroundImage = My.Resources.Resources.renamebutton
+        Me.RenameIMGbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.RenameIMGbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.RenameIMGbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.RenameIMGbutt.Location = New System.Drawing.Point(307, 585)
+        Me.RenameIMGbutt.Name = "RenameIMGbutt"
+        Me.RenameIMGbutt.Size = New System.Drawing.Size(70, 70)
+        Me.RenameIMGbutt.TabIndex = 5
+        Me.RenameIMGbutt.UseVisualStyleBackColor = True
+        '
+        'Importimg
+        '
+        Me.Importimg.BackgroundImage = My.Resources.Resources.importbutton
+        Me.Importimg.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Importimg.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Importimg.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Importimg.Location = New System.Drawing.Point(383, 585)
+        Me.Importimg.Name = "Importimg"
+        Me.Importimg.Size = New System.Drawing.Size(70, 70)
+        Me.Importimg.TabIndex = 6
+        Me.Importimg.UseVisualStyleBackColor = True
+        '
+        'Pastebutt
+        '
+        Me.Pastebutt.BackgroundImage = My.Resources.Resources.pastebutton
+        Me.Pastebutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Pastebutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Pastebutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Pastebutt.Location = New System.Drawing.Point(459, 585)
+        Me.Pastebutt.Name = "Pastebutt"
+        Me.Pastebutt.Size = New System.Drawing.Size(70, 70)
+        Me.Pastebutt.TabIndex = 7
+        Me.Pastebutt.UseVisualStyleBackColor = True
+        '
+        'OpenPicDIR
+        '
+        Me.OpenPicDIR.BackgroundImage = My.Resources.Resources.OpenDir
+        Me.OpenPicDIR.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.OpenPicDIR.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.OpenPicDIR.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.OpenPicDIR.Location = New System.Drawing.Point(535, 585)
+        Me.OpenPicDIR.Name = "OpenPicDIR"
+        Me.OpenPicDIR.Size = New System.Drawing.Size(70, 70)
+        Me.OpenPicDIR.TabIndex = 8
+        Me.OpenPicDIR.UseVisualStyleBackColor = True
+        '
+        'Label118
+        '
+        Me.Label118.AutoSize = True
+        Me.Label118.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label118.Location = New System.Drawing.Point(3, 690)
+        '
+        'picfilename
+        '
+        Me.picfilename.AutoSize = True
+        Me.picfilename.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.picfilename.Location = New System.Drawing.Point(102, 690)
+        Me.picfilename.Name = "picfilename"
+        Me.picfilename.Size = New System.Drawing.Size(0, 13)
+        Me.picfilename.TabIndex = 9
+        Me.picfilename.Text = ""
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.screenbutt)
+        Me.GroupBox4.Controls.Add(Me.scopebutt)
+        Me.GroupBox4.Controls.Add(Me.rombutt)
+        Me.GroupBox4.Controls.Add(Me.repairbutt)
+        Me.GroupBox4.Controls.Add(Me.miscbutt)
+        Me.GroupBox4.Controls.Add(Me.galbutt)
+        Me.GroupBox4.Controls.Add(Me.boardbutt)
+        Me.GroupBox4.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.GroupBox4.Location = New System.Drawing.Point(720, 40)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(590, 100)
+        Me.GroupBox4.TabIndex = 10
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Picture Category"
+        '
+        'boardbutt
+        '
+        Me.boardbutt.BackgroundImage = My.Resources.Resources.boardfolder
+        Me.boardbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.boardbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.boardbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.boardbutt.Location = New System.Drawing.Point(6, 19)
+        Me.boardbutt.Name = "boardbutt"
+        Me.boardbutt.Size = New System.Drawing.Size(76, 70)
+        Me.boardbutt.TabIndex = 11
+        Me.boardbutt.UseVisualStyleBackColor = True
+        '
+        'galbutt
+        '
+        Me.galbutt.BackgroundImage = My.Resources.Resources.galfolder
+        Me.galbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.galbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.galbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.galbutt.Location = New System.Drawing.Point(89, 19)
+        Me.galbutt.Name = "galbutt"
+        Me.galbutt.Size = New System.Drawing.Size(76, 70)
+        Me.galbutt.TabIndex = 12
+        Me.galbutt.UseVisualStyleBackColor = True
+        '
+        'miscbutt
+        '
+        Me.miscbutt.BackgroundImage = My.Resources.Resources.miscfolder
+        Me.miscbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.miscbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.miscbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.miscbutt.Location = New System.Drawing.Point(172, 19)
+        Me.miscbutt.Name = "miscbutt"
+        Me.miscbutt.Size = New System.Drawing.Size(76, 70)
+        Me.miscbutt.TabIndex = 13
+        Me.miscbutt.UseVisualStyleBackColor = True
+        '
+        'repairbutt
+        '
+        Me.repairbutt.BackgroundImage = My.Resources.Resources.repairfolder
+        Me.repairbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.repairbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.repairbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.repairbutt.Location = New System.Drawing.Point(255, 19)
+        Me.repairbutt.Name = "repairbutt"
+        Me.repairbutt.Size = New System.Drawing.Size(76, 70)
+        Me.repairbutt.TabIndex = 14
+        Me.repairbutt.UseVisualStyleBackColor = True
+        '
+        'rombutt
+        '
+        Me.rombutt.BackgroundImage = My.Resources.Resources.romsfolder
+        Me.rombutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.rombutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.rombutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.rombutt.Location = New System.Drawing.Point(338, 19)
+        Me.rombutt.Name = "rombutt"
+        Me.rombutt.Size = New System.Drawing.Size(76, 70)
+        Me.rombutt.TabIndex = 15
+        Me.rombutt.UseVisualStyleBackColor = True
+        '
+        'scopebutt
+        '
+        Me.scopebutt.BackgroundImage = My.Resources.Resources.scopefolder
+        Me.scopebutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.scopebutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.scopebutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.scopebutt.Location = New System.Drawing.Point(421, 19)
+        Me.scopebutt.Name = "scopebutt"
+        Me.scopebutt.Size = New System.Drawing.Size(76, 70)
+        Me.scopebutt.TabIndex = 16
+        Me.scopebutt.UseVisualStyleBackColor = True
+        '
+        'screenbutt
+        '
+        Me.screenbutt.BackgroundImage = My.Resources.Resources.screenfolder
+        Me.screenbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.screenbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.screenbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.screenbutt.Location = New System.Drawing.Point(504, 19)
+        Me.screenbutt.Name = "screenbutt"
+        Me.screenbutt.Size = New System.Drawing.Size(76, 70)
+        Me.screenbutt.TabIndex = 17
+        Me.screenbutt.UseVisualStyleBackColor = True
+        '
+        'Label47
+        '
+        Me.Label47.AutoSize = True
+        Me.Label47.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label47.Location = New System.Drawing.Point(720, 15)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(41, 13)
+        Me.Label47.TabIndex = 18
+        Me.Label47.Text = "Game :-"
+        '
+        'gamename2
+        '
+        Me.gamename2.AutoSize = True
+        Me.gamename2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gamename2.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.gamename2.Location = New System.Drawing.Point(767, 13)
+        Me.gamename2.Name = "gamename2"
+        Me.gamename2.Size = New System.Drawing.Size(0, 16)
+        Me.gamename2.TabIndex = 19
+        '
+        'Label52
+        '
+        Me.Label52.AutoSize = True
+        Me.Label52.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label52.Location = New System.Drawing.Point(720, 150)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(57, 13)
+        Me.Label52.TabIndex = 20
+        Me.Label52.Text = "Pictures :-"
+        '
+        'piclist
+        '
+        Me.piclist.FormattingEnabled = True
+        Me.piclist.Location = New System.Drawing.Point(720, 168)
+        Me.piclist.Name = "piclist"
+        Me.piclist.Size = New System.Drawing.Size(300, 394)
+        Me.piclist.TabIndex = 21
+        '
+        'Label51
+        '
+        Me.Label51.AutoSize = True
+        Me.Label51.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label51.Location = New System.Drawing.Point(720, 570)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(92, 13)
+        Me.Label51.TabIndex = 22
+        Me.Label51.Text = "Number Of Files :-"
+        '
+        'numberfiles
+        '
+        Me.numberfiles.AutoSize = True
+        Me.numberfiles.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.numberfiles.Location = New System.Drawing.Point(818, 570)
+        Me.numberfiles.Name = "numberfiles"
+        Me.numberfiles.Size = New System.Drawing.Size(13, 13)
+        Me.numberfiles.TabIndex = 23
+        Me.numberfiles.Text = "0"
+        '
+        'Docsbox
+        '
+        Me.Docsbox.Controls.Add(Me.viewdocbutt)
+        Me.Docsbox.Controls.Add(Me.Deletedocbutt)
+        Me.Docsbox.Controls.Add(Me.Adddocbutt)
+        Me.Docsbox.Controls.Add(Me.Docbox)
+        Me.Docsbox.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Docsbox.Location = New System.Drawing.Point(1030, 150)
+        Me.Docsbox.Name = "Docsbox"
+        Me.Docsbox.Size = New System.Drawing.Size(280, 435)
+        Me.Docsbox.TabIndex = 24
+        Me.Docsbox.TabStop = False
+        Me.Docsbox.Text = "Documents"
+        '
+        'Docbox
+        '
+        Me.Docbox.FormattingEnabled = True
+        Me.Docbox.Location = New System.Drawing.Point(6, 19)
+        Me.Docbox.Name = "Docbox"
+        Me.Docbox.Size = New System.Drawing.Size(268, 329)
+        Me.Docbox.TabIndex = 25
+        '
+        'Adddocbutt
+        '
+        Me.Adddocbutt.BackgroundImage = My.Resources.Resources.adddoc
+        Me.Adddocbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Adddocbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Adddocbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Adddocbutt.Location = New System.Drawing.Point(6, 357)
+        Me.Adddocbutt.Name = "Adddocbutt"
+        Me.Adddocbutt.Size = New System.Drawing.Size(70, 70)
+        Me.Adddocbutt.TabIndex = 26
+        Me.Adddocbutt.UseVisualStyleBackColor = True
+        '
+        'Deletedocbutt
+        '
+        Me.Deletedocbutt.BackgroundImage = My.Resources.Resources.deletedoc
+        Me.Deletedocbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Deletedocbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Deletedocbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Deletedocbutt.Location = New System.Drawing.Point(82, 357)
+        Me.Deletedocbutt.Name = "Deletedocbutt"
+        Me.Deletedocbutt.Size = New System.Drawing.Size(70, 70)
+        Me.Deletedocbutt.TabIndex = 27
+        Me.Deletedocbutt.UseVisualStyleBackColor = True
+        '
+        'viewdocbutt
+        '
+        Me.viewdocbutt.BackgroundImage = My.Resources.Resources.viewdoc
+        Me.viewdocbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.viewdocbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.viewdocbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.viewdocbutt.Location = New System.Drawing.Point(158, 357)
+        Me.viewdocbutt.Name = "viewdocbutt"
+        Me.viewdocbutt.Size = New System.Drawing.Size(70, 70)
+        Me.viewdocbutt.TabIndex = 28
+        Me.viewdocbutt.UseVisualStyleBackColor = True
+        '
+        'Label49
+        '
+        Me.Label49.AutoSize = True
+        Me.Label49.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Label49.Location = New System.Drawing.Point(455, 690)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(255, 13)
+        Me.Label49.TabIndex = 29
+        Me.Label49.Text = "DOUBLE CLICK IMAGE TO SHOW FULL SCREEN."
+        '
+        'DataGridView1 to DataGridView5 add no rows of their own: records are added through the boxes.
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView4.AllowUserToAddRows = False
+        Me.DataGridView5.AllowUserToAddRows = False
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -114,61 +114,61 @@ Public Class Restores
             Timer1.Start()
             bepatient.Visible = True
             ' PROCEED
-            If My.Computer.FileSystem.DirectoryExists(backupfolder + "\Dat") = False Then
+            If My.Computer.FileSystem.DirectoryExists(backupfolder + "/Dat") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING \Dat folder")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required \Dat folder")
             End If
-            If My.Computer.FileSystem.DirectoryExists(backupfolder + "\Doc") = False Then
+            If My.Computer.FileSystem.DirectoryExists(backupfolder + "/Doc") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING \Doc folder")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required \Dac folder")
             End If
-            If My.Computer.FileSystem.DirectoryExists(backupfolder + "\Img") = False Then
+            If My.Computer.FileSystem.DirectoryExists(backupfolder + "/Img") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING \Img folder")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required \Img folder")
             End If
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Datasheets.bak") = False Then
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Datasheets.bak") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING Datasheets.bak")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required Datasheet.bak file")
             End If
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Games.bak") = False Then
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Games.bak") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING Games.bak")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required Games.bak file")
             End If
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Notes.bak") = False Then
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Notes.bak") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING Notes.bak")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required Notes.bak file")
             End If
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Repairs.bak") = False Then
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Repairs.bak") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING Repairs.bak")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required Repairs.bak file")
             End If
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Roms.bak") = False Then
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Roms.bak") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING Roms.bak")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required Roms.bak file")
             End If
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Settings.bak") = False Then
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Settings.bak") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING Settings.bak")
                 errorcount += 1
             Else
                 Logbox.Items.Add(thedate & " Located " + backupfolder + " required Settings.bak file")
             End If
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Settingsini.bak") = False Then
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Settingsini.bak") = False Then
                 Logbox.Items.Add(thedate & " Folder " + backupfolder + " Is MISSING Settingsini.bak")
                 errorcount += 1
             Else
@@ -279,7 +279,7 @@ Public Class Restores
         End Try
         Try
             ' MOVE THE EXISTING OVER THE TOP
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "\data", "Data-Old")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/data", "Data-Old")
             Logbox.Items.Add(thedate & " - Old Data Folder Renamed to data-old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - DATA FOLDER COULD NOT BE MODIFIED !!")
@@ -288,7 +288,7 @@ Public Class Restores
         End Try
         Try
             ' MOVE THE EXISTING OVER THE TOP
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "\Images", "Images-Old")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Images", "Images-Old")
             Logbox.Items.Add(thedate & " - Old Images Folder Renamed to images-old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - IMAGES FOLDER COULD NOT BE MODIFIED !!")
@@ -297,7 +297,7 @@ Public Class Restores
         End Try
         Try
             ' MOVE THE EXISTING OVER THE TOP
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "\Documents", "Documents-Old")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Documents", "Documents-Old")
             Logbox.Items.Add(thedate & " - Old Documents Folder Renamed to Documents-old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - DOCUMENTS FOLDER COULD NOT BE MODIFIED !!")
@@ -334,7 +334,7 @@ Public Class Restores
             ' CopyFile is called without overwrite, so it throws if the destination already
             ' exists. This step relies on Backupupold having renamed the current file out of the
             ' way first.
-            My.Computer.FileSystem.CopyFile(backupfolder + "\Datasheets.bak", Form1.localpath + "\Datasheets.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Datasheets.bak", Form1.localpath + "/Datasheets.accdb")
             Datasheetok.Text = "STATUS - OK - File Has Been restored as requested"
             Datasheetok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Datasheets.accdb has been restored")
@@ -352,7 +352,7 @@ Public Class Restores
         Try
             Gamesok.Text = "RESTORING DATA NOW ..........."
             Gamesok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyFile(backupfolder + "\Games.bak", Form1.localpath + "\Games.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Games.bak", Form1.localpath + "/Games.accdb")
             Gamesok.Text = "STATUS - OK - File Has Been restored as requested"
             Gamesok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Games.accdb file has been restored")
@@ -367,7 +367,7 @@ Public Class Restores
         Try
             Notesok.Text = "RESTORING DATA NOW ..........."
             Notesok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyFile(backupfolder + "\Notes.bak", Form1.localpath + "\Notes.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Notes.bak", Form1.localpath + "/Notes.accdb")
             Notesok.Text = "STATUS - OK - File Has Been restored as requested"
             Notesok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Notes.accdb file has been restored")
@@ -382,7 +382,7 @@ Public Class Restores
         Try
             Repairsok.Text = "RESTORING DATA NOW ..........."
             Repairsok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyFile(backupfolder + "\Repairs.bak", Form1.localpath + "\Repairs.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Repairs.bak", Form1.localpath + "/Repairs.accdb")
             Repairsok.Text = "STATUS - OK - File Has Been restored as requested"
             Repairsok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Repairs.accdb file has been restored")
@@ -397,7 +397,7 @@ Public Class Restores
         Try
             romsok.Text = "RESTORING DATA NOW ..........."
             romsok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyFile(backupfolder + "\Roms.bak", Form1.localpath + "\Roms.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Roms.bak", Form1.localpath + "/Roms.accdb")
             romsok.Text = "STATUS - OK - File Has Been restored as requested"
             romsok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Roms.accdb file has been restored")
@@ -412,7 +412,7 @@ Public Class Restores
         Try
             Settingsok.Text = "RESTORING DATA NOW ..........."
             Settingsok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyFile(backupfolder + "\Settings.bak", Form1.localpath + "\Settings.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Settings.bak", Form1.localpath + "/Settings.accdb")
             Settingsok.Text = "STATUS - OK - File Has Been restored as requested"
             Settingsok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Settings.accdb file has been restored")
@@ -430,7 +430,7 @@ Public Class Restores
             ' CopyDirectory without overwrite merges into an existing folder but throws if any
             ' file it copies already exists there. It relies on the current folder having been
             ' renamed away first.
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "\Img", Form1.localpath + "\Images")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/Img", Form1.localpath + "/Images")
             Imagesok.Text = "STATUS - OK - File Has Been restored as requested"
             Imagesok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Images Folder has been restored")
@@ -445,7 +445,7 @@ Public Class Restores
         Try
             Docsok.Text = "RESTORING DATA NOW ..........."
             Docsok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "\Doc", Form1.localpath + "\Documents")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/Doc", Form1.localpath + "/Documents")
             Docsok.Text = "STATUS - OK - File Has Been restored as requested"
             Docsok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Documents Folder has been restored")
@@ -460,7 +460,7 @@ Public Class Restores
         Try
             Dataok.Text = "RESTORING DATA NOW ..........."
             Dataok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "\Dat", Form1.localpath + "\Data")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/Dat", Form1.localpath + "/Data")
             Dataok.Text = "STATUS - OK - File Has Been restored as requested"
             Dataok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Data Folder has been restored")
@@ -475,7 +475,7 @@ Public Class Restores
         Try
             filesok.Text = "RESTORING DATA NOW ..........."
             filesok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyFile(backupfolder + "\Settingsini.bak", Form1.localpath + "\settings.ini")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Settingsini.bak", Form1.localpath + "/settings.ini")
             filesok.Text = "STATUS - OK - File Has Been restored as requested"
             filesok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Settings.ini file has been restored")
@@ -489,8 +489,8 @@ Public Class Restores
         Try
             ' Conn.bak is optional. If it exists but cannot be copied, that counts as an error and
             ' is shown on filesok.
-            If My.Computer.FileSystem.FileExists(backupfolder + "\Conn.bak") Then
-                My.Computer.FileSystem.CopyFile(backupfolder + "\Conn.bak", Form1.localpath + "\Conn.djl")
+            If My.Computer.FileSystem.FileExists(backupfolder + "/Conn.bak") Then
+                My.Computer.FileSystem.CopyFile(backupfolder + "/Conn.bak", Form1.localpath + "/Conn.djl")
                 Logbox.Items.Add(thedate & " - conn.djl file has been restored")
             Else
                 Logbox.Items.Add(thedate & " - Conn file not found - NO big deal assume stand alone version")
@@ -579,7 +579,7 @@ Public Class Restores
             errorcount += 1
         End Try
         Try
-            My.Computer.FileSystem.DeleteFile(seldir + "\settingsini.old")
+            My.Computer.FileSystem.DeleteFile(seldir + "/settingsini.old")
             Logbox.Items.Add(thedate & " - Removed Our Backup of Settingsini.old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD Settings.OLD !!")
@@ -588,7 +588,7 @@ Public Class Restores
         End Try
         Try
             ' DeleteAllContents removes the folder along with everything below it.
-            My.Computer.FileSystem.DeleteDirectory(dataloc + "\Data-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteDirectory(dataloc + "/Data-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
             Logbox.Items.Add(thedate & " - Removed Our Backup of data folder")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD DATA-OLD")
@@ -596,7 +596,7 @@ Public Class Restores
             errorcount += 1
         End Try
         Try
-            My.Computer.FileSystem.DeleteDirectory(docdata + "\Documents-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteDirectory(docdata + "/Documents-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
             Logbox.Items.Add(thedate & " - Removed Our Backup of documents folder")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD Documents-OLD")
@@ -604,7 +604,7 @@ Public Class Restores
             errorcount += 1
         End Try
         Try
-            My.Computer.FileSystem.DeleteDirectory(picdata + "\Images-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteDirectory(picdata + "/Images-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
             Logbox.Items.Add(thedate & " - Removed Our Backup of Images folder")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD IMAGES-OLD")
@@ -703,21 +703,21 @@ Public Class Restores
             Logbox.Items.Add(ex.Message)
         End Try
         Try
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "\Data-old", "Data")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Data-old", "Data")
             Logbox.Items.Add(thedate & " - REVRETED Data Folder Renamed to data")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - DATA FOLDER COULD NOT BE MODIFIED !!")
             Logbox.Items.Add("Error includes :- " + ex.Message)
         End Try
         Try
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "\Images-old", "Images")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Images-old", "Images")
             Logbox.Items.Add(thedate & " - REVRETED Images Folder Renamed to images")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - IMAGES FOLDER COULD NOT BE MODIFIED !!")
             Logbox.Items.Add("Error includes :- " + ex.Message)
         End Try
         Try
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "\Documents-old", "Documents")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Documents-old", "Documents")
             Logbox.Items.Add(thedate & " - REVRETED Documents Folder Renamed to Documents")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - DOCUMENTS FOLDER COULD NOT BE MODIFIED !!")
@@ -743,7 +743,7 @@ Public Class Restores
         ' Saving the log is best effort. Any failure is swallowed and the restore carries on.
         Try
             ' CreateText replaces any earlier Restore.txt.
-            sw = IO.File.CreateText(localpath + "\Restore.txt")
+            sw = IO.File.CreateText(localpath + "/Restore.txt")
             For Each str As String In Logbox.Items
                 sw.WriteLine(str)
             Next

@@ -4,7 +4,7 @@ Imports System.IO
 ''' them all back to the settings file.
 ''' </summary>
 Public Class TheSettings
-    Dim installloc As String = "C:\ProgramData\Syvovex ArcadeBase\settings.ini"
+    Dim installloc As String = "C:/ProgramData/Syvovex ArcadeBase/settings.ini"
 
     Private Sub TheSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         loadthesettings()
