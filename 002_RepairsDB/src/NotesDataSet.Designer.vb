@@ -1,7 +1,7 @@
 '------------------------------------------------------------------------------
 ' Typed DataSet for Notes.accdb (table Notes) and its TableAdapter, written as the DataSet
-' designer generates them, with only the members the program calls. The adapter's work is
-' done in TableAdapterBase.
+' designer generates them, with only the members the program calls. What the sets, tables
+' and adapters share is in TableAdapterBase.vb.
 '------------------------------------------------------------------------------
 
 Option Strict Off
@@ -11,53 +11,24 @@ Option Explicit On
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
 Partial Public Class NotesDataSet
-    Inherits Global.System.Data.DataSet
-
-    Private tableNotes As NotesDataTable
+    Inherits Global.Repairs_DB.SingleTableDataSet
 
     Public Sub New()
-        MyBase.New
-        Me.BeginInit
-        Me.InitClass
-        Me.EndInit
+        MyBase.New("NotesDataSet", New NotesDataTable())
     End Sub
 
     Public ReadOnly Property Notes() As NotesDataTable
         Get
-            Return Me.tableNotes
+            Return CType(Me.Tables("Notes"), NotesDataTable)
         End Get
     End Property
 
-    Private Sub InitClass()
-        Me.DataSetName = "NotesDataSet"
-        Me.tableNotes = New NotesDataTable()
-        MyBase.Tables.Add(Me.tableNotes)
-    End Sub
-
     Partial Public Class NotesDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.Repairs_DB.KeyedDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Notes"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-
-        Private Sub InitClass()
-            Dim columnID As New Global.System.Data.DataColumn("ID", GetType(Integer))
-            columnID.AutoIncrement = True
-            columnID.AutoIncrementSeed = -1
-            columnID.AutoIncrementStep = -1
-            columnID.AllowDBNull = False
-            Me.Columns.Add(columnID)
-            Me.Columns.Add("Repair_ID", GetType(Integer))
-            For Each name As String In New String() { _
-                    "Date_Time", "Note", "Spare1", "Spare2", "Spare3", "Spare4", "Spare5"}
-                Me.Columns.Add(name, GetType(String))
-            Next
-            Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
+            MyBase.New("Notes", New String() {"Repair_ID"}, New String() { _
+                    "Date_Time", "Note", "Spare1", "Spare2", "Spare3", "Spare4", "Spare5"})
         End Sub
     End Class
 End Class

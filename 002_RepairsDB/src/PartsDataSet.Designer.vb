@@ -1,7 +1,7 @@
 '------------------------------------------------------------------------------
 ' Typed DataSet for Parts.accdb (table Parts) and its TableAdapter, written as the DataSet
-' designer generates them, with only the members the program calls. The adapter's work is
-' done in TableAdapterBase.
+' designer generates them, with only the members the program calls. What the sets, tables
+' and adapters share is in TableAdapterBase.vb.
 '------------------------------------------------------------------------------
 
 Option Strict Off
@@ -11,48 +11,23 @@ Option Explicit On
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
 Partial Public Class PartsDataSet
-    Inherits Global.System.Data.DataSet
-
-    Private tableParts As PartsDataTable
+    Inherits Global.Repairs_DB.SingleTableDataSet
 
     Public Sub New()
-        MyBase.New
-        Me.BeginInit
-        Me.InitClass
-        Me.EndInit
+        MyBase.New("PartsDataSet", New PartsDataTable())
     End Sub
 
     Public ReadOnly Property Parts() As PartsDataTable
         Get
-            Return Me.tableParts
+            Return CType(Me.Tables("Parts"), PartsDataTable)
         End Get
     End Property
 
-    Private Sub InitClass()
-        Me.DataSetName = "PartsDataSet"
-        Me.tableParts = New PartsDataTable()
-        MyBase.Tables.Add(Me.tableParts)
-    End Sub
-
     Partial Public Class PartsDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.Repairs_DB.KeyedDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Parts"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-
-        Private Sub InitClass()
-            Dim columnID As New Global.System.Data.DataColumn("ID", GetType(Integer))
-            columnID.AutoIncrement = True
-            columnID.AutoIncrementSeed = -1
-            columnID.AutoIncrementStep = -1
-            columnID.AllowDBNull = False
-            Me.Columns.Add(columnID)
-            Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
+            MyBase.New("Parts", New String() {}, New String() {})
         End Sub
     End Class
 End Class

@@ -1,7 +1,7 @@
 '------------------------------------------------------------------------------
 ' Typed DataSet for Repairs.accdb (table Repairs) and its TableAdapter, written as the DataSet
-' designer generates them, with only the members the program calls. The adapter's work is
-' done in TableAdapterBase.
+' designer generates them, with only the members the program calls. What the sets, tables
+' and adapters share is in TableAdapterBase.vb.
 '------------------------------------------------------------------------------
 
 Option Strict Off
@@ -11,50 +11,23 @@ Option Explicit On
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
 Partial Public Class RepairsDataSet
-    Inherits Global.System.Data.DataSet
-
-    Private tableRepairs As RepairsDataTable
+    Inherits Global.Repairs_DB.SingleTableDataSet
 
     Public Sub New()
-        MyBase.New
-        Me.BeginInit
-        Me.InitClass
-        Me.EndInit
+        MyBase.New("RepairsDataSet", New RepairsDataTable())
     End Sub
 
     Public ReadOnly Property Repairs() As RepairsDataTable
         Get
-            Return Me.tableRepairs
+            Return CType(Me.Tables("Repairs"), RepairsDataTable)
         End Get
     End Property
 
-    Private Sub InitClass()
-        Me.DataSetName = "RepairsDataSet"
-        Me.tableRepairs = New RepairsDataTable()
-        MyBase.Tables.Add(Me.tableRepairs)
-    End Sub
-
     Partial Public Class RepairsDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.Repairs_DB.KeyedDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Repairs"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-
-        Private Sub InitClass()
-            Dim columnID As New Global.System.Data.DataColumn("ID", GetType(Integer))
-            columnID.AutoIncrement = True
-            columnID.AutoIncrementSeed = -1
-            columnID.AutoIncrementStep = -1
-            columnID.AllowDBNull = False
-            Me.Columns.Add(columnID)
-            Me.Columns.Add("Board_ID", GetType(Integer))
-            Me.Columns.Add("Repair_ID", GetType(Integer))
-            For Each name As String In New String() { _
+            MyBase.New("Repairs", New String() {"Board_ID", "Repair_ID"}, New String() { _
                     "Raised_Date", "Laste_Edit_Date", "Last_Edit_Time", "Current_Status", "Reported_Fault", _
                     "Base_Fault", "Part_On_Order", "Repair_Time1", "Repair_Time2", "Repair_Description", _
                     "Caps_OK", "Roms_Seated", "Tracks_Ok", "Shorted_Pins", "5V_PSU", "5V_Board", _
@@ -62,10 +35,7 @@ Partial Public Class RepairsDataSet
                     "Wait", "Halt", "RW", "Refresh", "Video_OK", "Video_MHZ", "Audio_Ok", "GFX_Verify", _
                     "GFX_Voltage", "GFX_Address", "CPU_Verify", "CPU_Voltage", "CPU_Address", "AUDIO_Verify", _
                     "AUDIO_Voltage", "AUDIO_Address", "CPU_ROMS_Address", "Spare1", "Spare2", "Spare3", _
-                    "Spare4", "Spare5"}
-                Me.Columns.Add(name, GetType(String))
-            Next
-            Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
+                    "Spare4", "Spare5"})
         End Sub
     End Class
 End Class

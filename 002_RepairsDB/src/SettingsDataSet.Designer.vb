@@ -1,7 +1,7 @@
 '------------------------------------------------------------------------------
 ' Typed DataSet for Settings.accdb (table Settings) and its TableAdapter, written as the DataSet
-' designer generates them, with only the members the program calls. The adapter's work is
-' done in TableAdapterBase.
+' designer generates them, with only the members the program calls. What the sets, tables
+' and adapters share is in TableAdapterBase.vb.
 '------------------------------------------------------------------------------
 
 Option Strict Off
@@ -11,48 +11,23 @@ Option Explicit On
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
 Partial Public Class SettingsDataSet
-    Inherits Global.System.Data.DataSet
-
-    Private tableSettings As SettingsDataTable
+    Inherits Global.Repairs_DB.SingleTableDataSet
 
     Public Sub New()
-        MyBase.New
-        Me.BeginInit
-        Me.InitClass
-        Me.EndInit
+        MyBase.New("SettingsDataSet", New SettingsDataTable())
     End Sub
 
     Public ReadOnly Property Settings() As SettingsDataTable
         Get
-            Return Me.tableSettings
+            Return CType(Me.Tables("Settings"), SettingsDataTable)
         End Get
     End Property
 
-    Private Sub InitClass()
-        Me.DataSetName = "SettingsDataSet"
-        Me.tableSettings = New SettingsDataTable()
-        MyBase.Tables.Add(Me.tableSettings)
-    End Sub
-
     Partial Public Class SettingsDataTable
-        Inherits Global.System.Data.DataTable
+        Inherits Global.Repairs_DB.KeyedDataTable
 
         Public Sub New()
-            MyBase.New
-            Me.TableName = "Settings"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-
-        Private Sub InitClass()
-            Dim columnID As New Global.System.Data.DataColumn("ID", GetType(Integer))
-            columnID.AutoIncrement = True
-            columnID.AutoIncrementSeed = -1
-            columnID.AutoIncrementStep = -1
-            columnID.AllowDBNull = False
-            Me.Columns.Add(columnID)
-            Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
+            MyBase.New("Settings", New String() {}, New String() {})
         End Sub
     End Class
 End Class

@@ -78,3 +78,42 @@ Public MustInherit Class TableAdapterBase
         Return Me.Adapter.Update(dataSet, Me._tableName)
     End Function
 End Class
+
+' What the seven typed DataSets share: one table, added as the DataSet designer's InitClass adds it.
+<Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public MustInherit Class SingleTableDataSet
+    Inherits Global.System.Data.DataSet
+
+    Friend Sub New(ByVal dataSetName As String, ByVal table As Global.System.Data.DataTable)
+        MyBase.New
+        Me.BeginInit
+        Me.DataSetName = dataSetName
+        MyBase.Tables.Add(table)
+        Me.EndInit
+    End Sub
+End Class
+
+' What the seven typed tables share: the key ID, an Integer that counts down from -1 for new rows as
+' the designer writes it, then the table's Integer and text columns in their order.
+Public MustInherit Class KeyedDataTable
+    Inherits Global.System.Data.DataTable
+
+    Friend Sub New(ByVal tableName As String, ByVal integerColumns() As String, ByVal textColumns() As String)
+        MyBase.New(tableName)
+        Me.BeginInit
+        Dim columnID As New Global.System.Data.DataColumn("ID", GetType(Integer))
+        columnID.AutoIncrement = true
+        columnID.AutoIncrementSeed = -1
+        columnID.AutoIncrementStep = -1
+        columnID.AllowDBNull = false
+        Me.Columns.Add(columnID)
+        For Each name As String In integerColumns
+            Me.Columns.Add(name, GetType(Integer))
+        Next
+        For Each name As String In textColumns
+            Me.Columns.Add(name, GetType(String))
+        Next
+        Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
+        Me.EndInit
+    End Sub
+End Class
