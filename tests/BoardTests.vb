@@ -120,9 +120,13 @@ Public Class BoardTests
     End Sub
 
     <Fact>
-    Sub AgeTotalAndValueOfTheBoards()
+    Sub ExtraInfoAgeTotalAndValueOfTheBoards()
         Dim main = Start()
         Dim texts = Answer("OK")
+        main.addinfobutt.PerformClick()
+        Assert.True(main.addinfopanel.Visible)
+        main.Addinfoclose.PerformClick()
+        Assert.False(main.addinfopanel.Visible)
         Pump(600)
         main.calcbutton.PerformClick()
         Pump()
