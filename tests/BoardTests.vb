@@ -32,19 +32,6 @@ Public Class BoardTests
     End Sub
 
     <Fact>
-    Sub GameWithNoNameIsRefused()
-        Dim main = Start()
-        Dim texts = Answer("OK")
-        main.New_Game.PerformClick()
-        main.Save_Game.PerformClick()
-        Pump()
-
-        Assert.Equal({"Please enter a Game Name"}, texts)
-        Assert.Equal({"6"}, Query("Games", "SELECT COUNT(*) FROM Games"))
-        Assert.True(main.Save_Game.Visible)
-    End Sub
-
-    <Fact>
     Sub EditedGameIsSavedWithItsDate()
         Dim main = Start()
         main.GamesBindingSource.Position = 1

@@ -23,15 +23,11 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the new or edited game to Games.accdb with its date, and reads the games again so a
-    ''' new game gets its ID. A game needs a name.
+    ''' new game gets its ID.
     ''' </summary>
     Private Sub Save_Game_Click(sender As Object, e As EventArgs) Handles Save_Game.Click
         If GamesBindingSource.Current Is Nothing Then Exit Sub
         Validate()
-        If B4.Text = "" Then
-            MsgBox("Please enter a Game Name")
-            Exit Sub
-        End If
         GamesBindingSource.Current("1024gb") = B32.Text
         GamesBindingSource.EndEdit()
         If editmode = 1 Then
