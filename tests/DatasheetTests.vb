@@ -8,8 +8,8 @@ Public Class DatasheetTests
     Sub New()
         NewData()
         Directory.CreateDirectory(Home & "Data")
-        Using picture As New Bitmap(2, 1)
-            picture.Save(Home & "pic.png")
+        Using picture As New Bitmap(40, 20)
+            picture.Save(Home & "pic.jpg", Imaging.ImageFormat.Jpeg)
         End Using
         File.WriteAllText(Home & "sheet.pdf", "pdf")
     End Sub
@@ -35,15 +35,15 @@ Public Class DatasheetTests
         Type(main.TypeDrop, "CPU")
         Type(main.CodeText, "Z80")
         Type(main.Descriptiontext, "8-bit CPU")
-        main.newdataimgtext.Text = Home & "pic.png"
+        main.newdataimgtext.Text = Home & "pic.jpg"
         main.datasheettext.Text = Home & "sheet.pdf"
         main.SaveDataButt.PerformClick()
 
         Assert.Equal({"Z80|8-bit CPU|CPU"}, Query("Datasheets", "SELECT Code || '|' || Description || '|' || Type FROM Main"))
-        Assert.Equal(File.ReadAllBytes(Home & "pic.png"), File.ReadAllBytes(Home & "Data/Z80.jpg"))
+        Assert.Equal(File.ReadAllBytes(Home & "pic.jpg"), File.ReadAllBytes(Home & "Data/Z80.jpg"))
         Assert.Equal("pdf", File.ReadAllText(Home & "Data/Z80.pdf"))
         Assert.False(main.Neweditpanel.Visible)
-        Assert.Equal(2, main.Datapicbox.BackgroundImage.Width)
+        Assert.Equal(40, main.Datapicbox.BackgroundImage.Width)
         Assert.Equal(ImageLayout.Stretch, main.Datapicbox.BackgroundImageLayout)
     End Sub
 
@@ -70,15 +70,16 @@ Public Class DatasheetTests
     <Fact>
     Sub PictureOpensFullScreenAndRotates()
         Sql("Datasheets", "INSERT INTO Main (Code, Type) VALUES ('Z80', 'CPU')")
-        File.Copy(Home & "pic.png", Home & "Data/Z80.jpg")
+        File.Copy(Home & "pic.jpg", Home & "Data/Z80.jpg")
         Dim main = StartOnDatasheets()
         main.datapicstretch.Checked = False
+        Pump()
         main.Rotate.PerformClick()
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.Datapicbox, {EventArgs.Empty})
         Pump()
 
         Assert.Equal(ImageLayout.Zoom, main.Datapicbox.BackgroundImageLayout)
-        Assert.Equal(1, main.Datapicbox.BackgroundImage.Width)
+        Assert.Equal(20, main.Datapicbox.BackgroundImage.Width)
         Assert.True(Repairs_DB.My.MyProject.Forms.FullScreen.Visible)
         Assert.Equal(Home & "Data/Z80.jpg", Repairs_DB.My.MyProject.Forms.FullScreen.filename)
     End Sub
@@ -102,7 +103,7 @@ Public Class DatasheetTests
         Dim main = StartOnDatasheets()
         main.AddNewData.PerformClick()
         Type(main.CodeText, "6502")
-        main.newdataimgtext.Text = Home & "pic.png"
+        main.newdataimgtext.Text = Home & "pic.jpg"
         main.CancelDataButt.PerformClick()
         main.EditDataButt.PerformClick()
         Type(main.CodeText, "Z80A")
@@ -124,7 +125,7 @@ Public Class DatasheetTests
     <Fact>
     Sub DeleteOnlyWhenTheUserAgrees()
         Sql("Datasheets", "INSERT INTO Main (Code, Type) VALUES ('Z80', 'CPU')")
-        File.Copy(Home & "pic.png", Home & "Data/Z80.jpg")
+        File.Copy(Home & "pic.jpg", Home & "Data/Z80.jpg")
         Dim main = StartOnDatasheets()
         Dim texts = Answer("No", "Yes")
         main.DeleteDataitem.PerformClick()

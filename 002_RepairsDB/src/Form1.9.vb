@@ -33,7 +33,8 @@ Partial Public Class Form1
     Private Sub ShowDataPic()
         Datapicbox.BackgroundImage = Nothing
         If My.Computer.FileSystem.FileExists(dataloc & "Data/" & LSvalue.Text & ".jpg") Then
-            Datapicbox.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(dataloc & "Data/" & LSvalue.Text & ".jpg")))
+            ' A 32-bit copy: turning a drawn 24-bit image (as a JPEG loads) frees it twice in libgdiplus.
+            Datapicbox.BackgroundImage = New Bitmap(Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(dataloc & "Data/" & LSvalue.Text & ".jpg"))))
         End If
         If datapicstretch.Checked Then
             Datapicbox.BackgroundImageLayout = ImageLayout.Stretch
