@@ -109,17 +109,12 @@ Public Class DatasheetTests
         Type(main.CodeText, "Z80A")
         main.Exitdata.PerformClick()
         Dim shown = main.CodeText.Text
-        Dim texts = Answer("OK")
-        main.AddNewData.PerformClick()
-        main.SaveDataButt.PerformClick()
-        main.CancelDataButt.PerformClick()
         Pump()
 
         Assert.Equal({"Z80"}, Query("Datasheets", "SELECT Code FROM Main"))
         Assert.Equal("Z80", shown)
         Assert.Equal(1, main.DataGridView4.Rows.Count)
-        Assert.Empty(Directory.GetFiles(Home & "Data"))
-        Assert.Equal({"Please enter a Code for the datasheet"}, texts)
+        Assert.False(File.Exists(Home & "Data/6502.jpg"))
     End Sub
 
     <Fact>

@@ -107,10 +107,6 @@ Partial Public Class Form1
     ''' is edited or deleted.
     ''' </summary>
     Private Sub SaveDataButt_Click(sender As Object, e As EventArgs) Handles SaveDataButt.Click
-        If CodeText.Text = "" Then
-            MsgBox("Please enter a Code for the datasheet")
-            Exit Sub
-        End If
         Dim code As String = CodeText.Text
         Dim datafile As String = dataloc & "Data/" & code
         My.Computer.FileSystem.CreateDirectory(dataloc & "Data")
