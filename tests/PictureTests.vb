@@ -15,7 +15,7 @@ Public Class PictureTests
     ''' <summary>A blank picture file of this size in the tests' folder, with its full path.</summary>
     Function Picture(name As String, width As Integer, height As Integer) As String
         Using image As New Bitmap(width, height)
-            image.Save(name, Imaging.ImageFormat.Png)
+            image.Save(name, If(name.EndsWith(".jpg"), Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Png))
         End Using
         Return Path.GetFullPath(name)
     End Function
@@ -108,12 +108,14 @@ Public Class PictureTests
     <Fact>
     Sub RotateSavesThePictureAndPasteNeedsOne()
         Directory.CreateDirectory(board)
-        File.Copy(Picture("a.png", 40, 20), board & "a.png")
+        File.Copy(Picture("a.jpg", 40, 20), board & "a.jpg")
         Dim main = PicturesTab()
         main.RotateBUTT.PerformClick()
-        Using saved = Image.FromFile(board & "a.png")
+        Using saved = Image.FromFile(board & "a.jpg")
             Assert.Equal(New Size(20, 40), saved.Size)
+            Assert.Equal(Imaging.ImageFormat.Jpeg, saved.RawFormat)
         End Using
+        Assert.Equal(New Size(20, 40), main.picbox.BackgroundImage.Size)
 
         Dim texts = Answer("OK")
         Clipboard.SetImage(New Bitmap(30, 10))
@@ -144,14 +146,14 @@ Public Class PictureTests
     Sub DoubleClickShowsThePictureFullScreenAndRotateTurnsIt()
         Sql("Roms", "INSERT INTO Roms (Game_ID, Romname, IdentIMG) VALUES (1, 'pacman.6e', '" & Picture("rom.png", 30, 10) & "')")
         Directory.CreateDirectory(board)
-        File.Copy(Picture("a.png", 40, 20), board & "a.png")
+        File.Copy(Picture("a.jpg", 40, 20), board & "a.jpg")
         Dim main = PicturesTab()
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.picbox, {EventArgs.Empty})
         Pump()
 
         Dim full = Repairs_DB.My.MyProject.Forms.FullScreen
         Assert.True(full.Visible)
-        Assert.Equal(board & "a.png", full.filename)
+        Assert.Equal(board & "a.jpg", full.filename)
         Assert.Equal(New Size(40, 20), full.picbox.Image.Size)
         full.RotateBUTT.PerformClick()
         Assert.Equal(New Size(20, 40), full.picbox.Image.Size)

@@ -3,8 +3,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The picture category last picked (Board, Gallery, Misc, Repair, Rom, Scope, Screen); each game
-    ''' keeps its pictures in picdata\Images\DJL(game ID)\(category) and its documents in
-    ''' docdata\Documents\DJL(game ID).
+    ''' keeps its pictures in picdata/Images/DJL(game ID)/(category) and its documents in
+    ''' docdata/Documents/DJL(game ID).
     ''' </summary>
     Dim piccategory As String = ""
     Dim docfolder As String
@@ -79,7 +79,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Shows the selected picture. The file is read through a stream that is closed again, so it
-    ''' stays free to rename, rotate or delete.
+    ''' stays free to rename, rotate or delete; the picture shown is a copy, since an image keeps
+    ''' needing the stream it was read from.
     ''' </summary>
     Private Sub piclist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles piclist.SelectedIndexChanged
         If piclist.SelectedIndex < 0 Then Exit Sub
@@ -87,7 +88,7 @@ Partial Public Class Form1
         picfilename.Text = piclist.SelectedItem
         Try
             Dim fs As New System.IO.FileStream(lastimg, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            picbox.BackgroundImage = System.Drawing.Image.FromStream(fs)
+            picbox.BackgroundImage = New Bitmap(System.Drawing.Image.FromStream(fs))
             fs.Close()
         Catch ex As Exception
             picbox.BackgroundImage = Nothing
@@ -176,17 +177,20 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Turns the shown picture a quarter turn clockwise and saves it so.
+    ''' Turns the shown picture's file a quarter turn counter-clockwise, as FullScreen's Rotate does,
+    ''' saves it in its own format and shows it again. The file is read into memory so that it can
+    ''' be written back at once.
     ''' </summary>
     Private Sub RotateBUTT_Click(sender As Object, e As EventArgs) Handles RotateBUTT.Click
         If picbox.BackgroundImage Is Nothing Then Exit Sub
-        picbox.BackgroundImage.RotateFlip(RotateFlipType.Rotate90FlipNone)
         Try
-            picbox.BackgroundImage.Save(lastimg)
+            Dim turned As Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(lastimg)))
+            turned.RotateFlip(RotateFlipType.Rotate270FlipNone)
+            turned.Save(lastimg, turned.RawFormat)
         Catch ex As Exception
             MsgBox("Unable to save the turned picture." & vbCrLf & vbCrLf & ex.Message)
         End Try
-        picbox.Refresh()
+        piclist_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub OpenPicDIR_Click(sender As Object, e As EventArgs) Handles OpenPicDIR.Click

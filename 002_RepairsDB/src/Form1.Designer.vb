@@ -1011,6 +1011,7 @@ Partial Class Form1
         'piclist
         '
         Me.piclist.FormattingEnabled = True
+        Me.piclist.BackColor = System.Drawing.SystemColors.Window
         Me.piclist.Location = New System.Drawing.Point(720, 168)
         Me.piclist.Name = "piclist"
         Me.piclist.Size = New System.Drawing.Size(300, 394)

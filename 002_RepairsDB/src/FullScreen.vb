@@ -14,7 +14,7 @@ Public Class FullScreen
 
         If My.Computer.FileSystem.FileExists(filename) Then
             Dim fs As New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            picbox.Image = System.Drawing.Image.FromStream(fs)
+            picbox.Image = New Bitmap(System.Drawing.Image.FromStream(fs))
             fs.Close()
 
         End If
