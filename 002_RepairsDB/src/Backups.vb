@@ -24,7 +24,7 @@ Public Class Backups
     ''' Plain concatenation with no separator, so picdata, docdata and dataloc must already end with
     ''' a backslash.
     ''' </summary>
-    Dim dir7 As String = Form1.picdata & "images"
+    Dim dir7 As String = Form1.picdata & "Images"
     Dim dir8 As String = Form1.docdata & "Documents"
     Dim dir9 As String = Form1.dataloc & "Data"
     Dim maindir As String = Form1.localpath
@@ -359,7 +359,7 @@ Public Class Backups
             Try
                 filesok.Text = "BACKING UP DATA NOW ..........."
                 filesok.ForeColor = Color.Yellow
-                My.Computer.FileSystem.CopyFile(folder & "Settings.ini", selectedfolder & "/" & foldername & "/settingsini.bak")
+                My.Computer.FileSystem.CopyFile(folder & "settings.ini", selectedfolder & "/" & foldername & "/settingsini.bak")
                 filesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                 filesok.ForeColor = Color.Green
                 Logbox.Items.Add(thedate & " - Settings.ini has been backed up to " & selectedfolder & "\" & foldername)

@@ -249,7 +249,7 @@ Public Class Restores
         End Try
         Try
             ' MOVE THE EXISTING OVER THE TOP
-            My.Computer.FileSystem.RenameFile(Form1.settingsdata, "settings.old")
+            My.Computer.FileSystem.RenameFile(Form1.settingsdata, "Settings.old")
             Logbox.Items.Add(thedate & " - Old Datasheets Data Renamed to settings.old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - SETTINGS DATA COULD NOT BE MODIFIED !!")
@@ -279,7 +279,7 @@ Public Class Restores
         End Try
         Try
             ' MOVE THE EXISTING OVER THE TOP
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/data", "Data-Old")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Data", "Data-old")
             Logbox.Items.Add(thedate & " - Old Data Folder Renamed to data-old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - DATA FOLDER COULD NOT BE MODIFIED !!")
@@ -288,7 +288,7 @@ Public Class Restores
         End Try
         Try
             ' MOVE THE EXISTING OVER THE TOP
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Images", "Images-Old")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Images", "Images-old")
             Logbox.Items.Add(thedate & " - Old Images Folder Renamed to images-old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - IMAGES FOLDER COULD NOT BE MODIFIED !!")
@@ -297,7 +297,7 @@ Public Class Restores
         End Try
         Try
             ' MOVE THE EXISTING OVER THE TOP
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Documents", "Documents-Old")
+            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Documents", "Documents-old")
             Logbox.Items.Add(thedate & " - Old Documents Folder Renamed to Documents-old")
         Catch ex As Exception
             Logbox.Items.Add(thedate & " ERROR - DOCUMENTS FOLDER COULD NOT BE MODIFIED !!")
@@ -430,7 +430,7 @@ Public Class Restores
             ' CopyDirectory without overwrite merges into an existing folder but throws if any
             ' file it copies already exists there. It relies on the current folder having been
             ' renamed away first.
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "/Img", Form1.localpath + "/Images")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/IMG", Form1.localpath + "/Images")
             Imagesok.Text = "STATUS - OK - File Has Been restored as requested"
             Imagesok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Images Folder has been restored")
@@ -445,7 +445,7 @@ Public Class Restores
         Try
             Docsok.Text = "RESTORING DATA NOW ..........."
             Docsok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "/Doc", Form1.localpath + "/Documents")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/DOC", Form1.localpath + "/Documents")
             Docsok.Text = "STATUS - OK - File Has Been restored as requested"
             Docsok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Documents Folder has been restored")
@@ -460,7 +460,7 @@ Public Class Restores
         Try
             Dataok.Text = "RESTORING DATA NOW ..........."
             Dataok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "/Dat", Form1.localpath + "/Data")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/DAT", Form1.localpath + "/Data")
             Dataok.Text = "STATUS - OK - File Has Been restored as requested"
             Dataok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Data Folder has been restored")
@@ -475,7 +475,7 @@ Public Class Restores
         Try
             filesok.Text = "RESTORING DATA NOW ..........."
             filesok.ForeColor = Color.Yellow
-            My.Computer.FileSystem.CopyFile(backupfolder + "/Settingsini.bak", Form1.localpath + "/settings.ini")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/settingsini.bak", Form1.localpath + "/settings.ini")
             filesok.Text = "STATUS - OK - File Has Been restored as requested"
             filesok.ForeColor = Color.Green
             Logbox.Items.Add(thedate & " - Settings.ini file has been restored")
@@ -490,7 +490,7 @@ Public Class Restores
             ' Conn.bak is optional. If it exists but cannot be copied, that counts as an error and
             ' is shown on filesok.
             If My.Computer.FileSystem.FileExists(backupfolder + "/Conn.bak") Then
-                My.Computer.FileSystem.CopyFile(backupfolder + "/Conn.bak", Form1.localpath + "/Conn.djl")
+                My.Computer.FileSystem.CopyFile(backupfolder + "/conn.bak", Form1.localpath + "/conn.djl")
                 Logbox.Items.Add(thedate & " - conn.djl file has been restored")
             Else
                 Logbox.Items.Add(thedate & " - Conn file not found - NO big deal assume stand alone version")
@@ -619,7 +619,7 @@ Public Class Restores
         ' Restore.txt is written before the completion line below is added, so the file ends with
         ' the tidy-up entries.
         Savelog()
-        If Logbox.Items.Count > 0 Then Logbox.SelectedIndex = Logbox.Items.Count - 1
+        If Logbox.Items.Count > 0 Then Logbox.Invoke(Sub() Logbox.SelectedIndex = Logbox.Items.Count - 1)
         ' TELL USER EVERYTHING IA OK AND COMPLETE
         Logbox.Items.Add(thedate & " ********************** OPORATION COMPLETE *************************")
         MessageBox.Show("Restore has been completed successfully", "Restore Console", MessageBoxButtons.OK, MessageBoxIcon.Information)
