@@ -144,7 +144,8 @@ Public Class PictureTests
 
     <Fact>
     Sub DoubleClickShowsThePictureFullScreenAndRotateTurnsIt()
-        Sql("Roms", "INSERT INTO Roms (Game_ID, Romname, IdentIMG) VALUES (1, 'pacman.6e', '" & Picture("rom.png", 30, 10) & "')")
+        Directory.CreateDirectory(Home & "Images/DJL1/Rom")
+        File.Copy(Picture("rom.jpg", 30, 10), Home & "Images/DJL1/Rom/Roms.jpg")
         Directory.CreateDirectory(board)
         File.Copy(Picture("a.jpg", 40, 20), board & "a.jpg")
         Dim main = PicturesTab()
@@ -161,7 +162,7 @@ Public Class PictureTests
         main.TabControl1.SelectTab("TabPage1")
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.PicRomBox, {EventArgs.Empty})
         Pump()
-        Assert.Equal(Path.GetFullPath("rom.png"), Repairs_DB.My.MyProject.Forms.FullScreen.filename)
+        Assert.Equal(Home & "Images/DJL1/Rom/Roms.jpg", Repairs_DB.My.MyProject.Forms.FullScreen.filename)
         Assert.Equal(New Size(30, 10), Repairs_DB.My.MyProject.Forms.FullScreen.picbox.Image.Size)
     End Sub
 

@@ -36,15 +36,14 @@ Partial Public Class Form1
             colcomplete = getsettingitem(installloc, "Complete")
             backupfolder = getsettingitem(installloc, "Backup Folder")
 
-            Reffullwork.BackColor = Color.FromName(colfullwork)
-            refpartworking.BackColor = Color.FromName(colpartwork)
-            refnotworking.BackColor = Color.FromName(colnotwork)
-            refscrapped.BackColor = Color.FromName(colscrapped)
-            refuntested.BackColor = Color.FromName(coluntested)
-            refawaiting.BackColor = Color.FromName(colawaitingrepair)
-            refinprogress.BackColor = Color.FromName(colinprogress)
-            refcomplete.BackColor = Color.FromName(colcomplete)
         End If
+        ' A colour left empty in the settings leaves its key box as it is: a text box takes no
+        ' transparent colour.
+        Dim keys As New Dictionary(Of TextBox, String) From {{Reffullwork, colfullwork}, {refpartworking, colpartwork}, {refnotworking, colnotwork}, {refscrapped, colscrapped},
+            {refuntested, coluntested}, {refawaiting, colawaitingrepair}, {refinprogress, colinprogress}, {refcomplete, colcomplete}}
+        For Each key In keys
+            If key.Value <> "" AndAlso Color.FromName(key.Value).IsKnownColor Then key.Key.BackColor = Color.FromName(key.Value)
+        Next
         refcolourpanel.Visible = showthecolours = "True"
         refrepaircolourpanel.Visible = showtherepaircolours = "True"
         colourgrid2()

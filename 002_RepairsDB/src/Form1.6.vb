@@ -145,16 +145,20 @@ Partial Public Class Form1
     ''' With the rom image setting on, the game's Roms.jpg (a picture of its Rom category) covers
     ''' the rom details.
     ''' </summary>
+    Private Function RomPicture() As String
+        Return picdata & "Images/" & GameFolder() & "Rom/Roms.jpg"
+    End Function
+
     Private Sub ShowRomImage()
         Dim romimage As String = ""
-        If GamesBindingSource.Current IsNot Nothing Then romimage = picdata & "Images/DJL" & GamesBindingSource.Current("ID").ToString & "/Rom/Roms.jpg"
+        If GamesBindingSource.Current IsNot Nothing Then romimage = RomPicture()
         PicRomBox.BackgroundImage = Nothing
         PicRomBox.Visible = showromimg = "True" AndAlso My.Computer.FileSystem.FileExists(romimage)
         dclickmsg.Visible = PicRomBox.Visible
         If PicRomBox.Visible Then
             PicRomBox.BackgroundImageLayout = ImageLayout.Zoom
             Dim fs As New System.IO.FileStream(romimage, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            PicRomBox.BackgroundImage = System.Drawing.Image.FromStream(fs)
+            PicRomBox.BackgroundImage = New Bitmap(System.Drawing.Image.FromStream(fs))
             fs.Close()
         End If
     End Sub

@@ -249,11 +249,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The rom picture (the current rom's IdentIMG) opens in FullScreen the same way.
+    ''' The rom picture (the game's Roms.jpg) opens in FullScreen the same way.
     ''' </summary>
     Private Sub PicRomBox_DoubleClick(sender As Object, e As EventArgs) Handles PicRomBox.DoubleClick
-        If RomsBindingSource.Current Is Nothing Then Exit Sub
-        ShowFullScreen(RomsBindingSource.Current("IdentIMG").ToString)
+        ShowFullScreen(RomPicture())
     End Sub
 
     Private Sub ShowFullScreen(file As String)
