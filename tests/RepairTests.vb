@@ -9,7 +9,7 @@ Public Class RepairTests
     Sub New()
         NewData()
         Sql("Games", "INSERT INTO Games (Game_Name) VALUES ('Pac-Man'), ('Galaxian')")
-        Sql("Repairs", "INSERT INTO Repairs (Board_ID, Repair_ID, Current_Status, Reported_Fault) VALUES (1, 1, 'Awaiting Repair', 'No sound'), (1, 2, 'In Progress', 'No picture')")
+        Sql("Repairs", "INSERT INTO Repairs (Board_ID, Repair_ID, Current_Status, Reported_Fault) VALUES (1, 1, 'Awaiting Repair', 'No sound'), (1, 2, 'In Progress', 'No picture'), (2, 3, 'Complete', 'Resets')")
         Sql("Notes", "INSERT INTO Notes (Repair_ID, Note) VALUES (1, 'Amp hot'), (2, 'Sync missing'), (2, 'Check 74LS74')")
     End Sub
 
@@ -60,21 +60,21 @@ Public Class RepairTests
         Assert.Equal({"Red", "Yellow"}, main.DataGridView3.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.DefaultCellStyle.BackColor.Name))
         Assert.Equal("Repairs Logged :- 2", main.numberloggedrepair.Text)
         Assert.True(main.refrepaircolourpanel.Visible)
-        Assert.Equal("Repairs Logged :- 0", Repairs(1).numberloggedrepair.Text)
+        Assert.Equal({"Green"}, Repairs(1).DataGridView3.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.DefaultCellStyle.BackColor.Name))
     End Sub
 
     <Fact>
     Sub NewRepairIsSavedUnderItsGameOnly()
         Repairs(0)
         main.NewRepair.PerformClick()
-        Type(main.RR4, "Resets")
+        Type(main.RR4, "Screen flickers")
         main.SaveRepair.PerformClick()
 
-        Assert.Equal({"1|1|Awaiting Repair|No sound||", "1|2|In Progress|No picture||", "1|3|Awaiting Repair|Resets|" & Now.ToString("dd/MM/yyyy") & "|1"}, Query("Repairs", "SELECT Board_ID || '|' || Repair_ID || '|' || Current_Status || '|' || Reported_Fault || '|' || ifnull(Raised_Date, '') || '|' || ifnull(Laste_Edit_Date = Raised_Date AND Last_Edit_Time <> '', '') FROM Repairs"))
+        Assert.Equal({"1|1|Awaiting Repair|No sound||", "1|2|In Progress|No picture||", "2|3|Complete|Resets||", "1|4|Awaiting Repair|Screen flickers|" & Now.ToString("dd/MM/yyyy") & "|1"}, Query("Repairs", "SELECT Board_ID || '|' || Repair_ID || '|' || Current_Status || '|' || Reported_Fault || '|' || ifnull(Raised_Date, '') || '|' || ifnull(Laste_Edit_Date = Raised_Date AND Last_Edit_Time <> '', '') FROM Repairs"))
         Assert.Equal(3, main.DataGridView3.Rows.Count)
         Assert.False(main.SaveRepair.Visible)
         Assert.True(main.RR4.ReadOnly)
-        Assert.Equal(0, Repairs(1).DataGridView3.Rows.Count)
+        Assert.Equal(1, Repairs(1).DataGridView3.Rows.Count)
     End Sub
 
     <Fact>
@@ -102,7 +102,7 @@ Public Class RepairTests
         main.DeleteRepair.PerformClick()
 
         Assert.Equal("Delete this repair and its notes ?", texts(1))
-        Assert.Equal({"2"}, Query("Repairs", "SELECT Repair_ID FROM Repairs"))
+        Assert.Equal({"2", "3"}, Query("Repairs", "SELECT Repair_ID FROM Repairs"))
         Assert.Equal({"2", "2"}, Query("Notes", "SELECT Repair_ID FROM Notes"))
         Assert.Equal(2, main.DataGridView5.Rows.Count)
     End Sub

@@ -14,7 +14,13 @@ Partial Public Class Form1
     Private Sub ShowRepairs()
         Dim boardid As String = "-1"
         If GamesBindingSource.Current IsNot Nothing Then boardid = GamesBindingSource.Current("ID").ToString
-        RepairsBindingSource.Filter = "Board_ID = " & boardid
+        ' Enter comes again whenever the focus comes back into the tab, even during an edit, so the
+        ' list is only filtered again for another game; from the first row, since Mono keeps a
+        ' later position, and rows past the new list, in the grid.
+        If RepairsBindingSource.Filter <> "Board_ID = " & boardid Then
+            RepairsBindingSource.Position = 0
+            RepairsBindingSource.Filter = "Board_ID = " & boardid
+        End If
         numberloggedrepair.Text = "Repairs Logged :- " & RepairsBindingSource.Count
 
         Dim cost As Decimal = 0
@@ -134,7 +140,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Checklist_Click(sender As Object, e As EventArgs) Handles Checklist.Click
-        Checkpanel.Size = New System.Drawing.Size(1318, 717)
+        Checkpanel.Dock = DockStyle.Fill
         Checkpanel.Visible = True
         Checkpanel.BringToFront()
     End Sub
