@@ -6,7 +6,6 @@ Public Class MenuTests
 
     Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     ReadOnly today As String = Now.ToString("ddMMyyyy")
-    Dim typing As Timer
 
     Sub New()
         NewData()
@@ -18,23 +17,6 @@ Public Class MenuTests
             File.WriteAllText(Home & folder & "/" & folder & ".txt", folder)
         Next
         If Directory.Exists("C:/Backups/menus") Then Directory.Delete("C:/Backups/menus", True)
-    End Sub
-
-    ''' <summary>Types this word into the next InputBox and clicks its OK.</summary>
-    Sub Type(word As String)
-        typing = New Timer With {.Interval = 50}
-        AddHandler typing.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms
-                    If box.Text = "CONFIRM" Then
-                        typing.Stop()
-                        box.Controls.OfType(Of TextBox).First().Text = word
-                        box.AcceptButton.PerformClick()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        typing.Start()
     End Sub
 
     Sub PumpUntil(done As Func(Of Boolean))
@@ -118,7 +100,7 @@ Public Class MenuTests
         Dim restores = Repairs_DB.My.MyProject.Forms.Restores
         restores.selecteddir.Text = "C:/Backups/menus/" & today
         Dim texts = Answer("OK", "OK")
-        Type("yes")
+        TypeIn("yes")
         restores.Restorenow.PerformClick()
         PumpUntil(Function() texts.Count > 0)
         Pump()
@@ -141,7 +123,7 @@ Public Class MenuTests
         restores.selecteddir.Text = "C:/Backups/menus/none"
         restores.Restorenow.PerformClick()
         restores.selecteddir.Text = "C:/Backups/menus/part"
-        Type("yes")
+        TypeIn("yes")
         restores.Restorenow.PerformClick()
         Pump()
 
@@ -238,7 +220,6 @@ Public Class MenuTests
     End Sub
 
     Sub Dispose() Implements IDisposable.Dispose
-        typing?.Dispose()
         Finish()
     End Sub
 End Class

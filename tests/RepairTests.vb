@@ -34,23 +34,6 @@ Public Class RepairTests
         main.SaveRepair.Select()
     End Sub
 
-    ''' <summary>Types the text into the coming InputBox and presses OK.</summary>
-    Sub Type(text As String)
-        Dim typing As New Timer With {.Interval = 50}
-        AddHandler typing.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms
-                    If box.GetType() Is GetType(Form) AndAlso box.Controls.OfType(Of TextBox).Any() Then
-                        typing.Dispose()
-                        box.Controls.OfType(Of TextBox).First().Text = text
-                        box.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        typing.Start()
-    End Sub
-
     <Fact>
     Sub EnteringTheTabShowsTheGamesRepairsColouredAndCounted()
         Colours()
@@ -128,11 +111,11 @@ Public Class RepairTests
         main.RepairsBindingSource.Position = 1
         Assert.Equal(2, main.DataGridView5.Rows.Count)
 
-        Type("Scope the sync")
+        TypeIn("Scope the sync")
         main.NewNoteButt.PerformClick()
         Assert.Equal({"2|Scope the sync|" & Now.ToString("dd/MM/yyyy")}, Query("Notes", "SELECT Repair_ID || '|' || Note || '|' || substr(Date_Time, 1, 10) FROM Notes WHERE ID = 4"))
         main.NotesBindingSource.Position = 2
-        Type("Sync fixed")
+        TypeIn("Sync fixed")
         main.editnotebutt.PerformClick()
         Assert.Equal({"Sync fixed"}, Query("Notes", "SELECT Note FROM Notes WHERE ID = 4"))
         main.NotesBindingSource.Position = 2

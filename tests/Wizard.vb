@@ -42,6 +42,23 @@ Module Wizard
         Return texts
     End Function
 
+    ''' <summary>Types the text into the coming input box (InputBox) and presses its OK.</summary>
+    Sub TypeIn(text As String)
+        Dim typing As New Timer With {.Interval = 50}
+        AddHandler typing.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms
+                    If box.GetType() Is GetType(Form) AndAlso box.Controls.OfType(Of TextBox).Any() Then
+                        typing.Dispose()
+                        box.Controls.OfType(Of TextBox).First().Text = text
+                        box.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        typing.Start()
+    End Sub
+
     ''' <summary>Disposes every default instance, so the next use builds it afresh as at the program's start.</summary>
     Sub Reset()
         answering?.Dispose()
