@@ -105,10 +105,6 @@ Public Class OleDbDataAdapter
     Public Function Update(dataTable As DataTable) As Integer
         Return Inner.Update(dataTable)
     End Function
-
-    Public Function Update(dataSet As DataSet, srcTable As String) As Integer
-        Return Inner.Update(dataSet, srcTable)
-    End Function
 End Class
 
 Public Class OleDbCommandBuilder

@@ -157,9 +157,7 @@ Partial Public Class Form1
         dclickmsg.Visible = PicRomBox.Visible
         If PicRomBox.Visible Then
             PicRomBox.BackgroundImageLayout = ImageLayout.Zoom
-            Dim fs As New System.IO.FileStream(romimage, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            PicRomBox.BackgroundImage = New Bitmap(System.Drawing.Image.FromStream(fs))
-            fs.Close()
+            PicRomBox.BackgroundImage = PictureCopy(romimage)
         End If
     End Sub
 

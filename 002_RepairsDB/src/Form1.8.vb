@@ -78,18 +78,22 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Shows the selected picture. The file is read through a stream that is closed again, so it
-    ''' stays free to rename, rotate or delete; the picture shown is a copy, since an image keeps
-    ''' needing the stream it was read from.
+    ''' A picture file read into memory, so the file stays free to rename, rotate or delete, and
+    ''' drawn into a 32-bit copy: libgdiplus frees a turned, drawn JPEG twice.
+    ''' </summary>
+    Private Function PictureCopy(file As String) As Image
+        Return New Bitmap(System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(file))))
+    End Function
+
+    ''' <summary>
+    ''' Shows the selected picture.
     ''' </summary>
     Private Sub piclist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles piclist.SelectedIndexChanged
         If piclist.SelectedIndex < 0 Then Exit Sub
         lastimg = picdir.Text & piclist.SelectedItem
         picfilename.Text = piclist.SelectedItem
         Try
-            Dim fs As New System.IO.FileStream(lastimg, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            picbox.BackgroundImage = New Bitmap(System.Drawing.Image.FromStream(fs))
-            fs.Close()
+            picbox.BackgroundImage = PictureCopy(lastimg)
         Catch ex As Exception
             picbox.BackgroundImage = Nothing
         End Try

@@ -33,8 +33,7 @@ Partial Public Class Form1
     Private Sub ShowDataPic()
         Datapicbox.BackgroundImage = Nothing
         If My.Computer.FileSystem.FileExists(dataloc & "Data/" & LSvalue.Text & ".jpg") Then
-            ' A 32-bit copy: turning a drawn 24-bit image (as a JPEG loads) frees it twice in libgdiplus.
-            Datapicbox.BackgroundImage = New Bitmap(Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(dataloc & "Data/" & LSvalue.Text & ".jpg"))))
+            Datapicbox.BackgroundImage = PictureCopy(dataloc & "Data/" & LSvalue.Text & ".jpg")
         End If
         If datapicstretch.Checked Then
             Datapicbox.BackgroundImageLayout = ImageLayout.Stretch
@@ -44,8 +43,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Datapicbox_DoubleClick(sender As Object, e As EventArgs) Handles Datapicbox.DoubleClick
-        FullScreen.filename = dataloc & "Data/" & LSvalue.Text & ".jpg"
-        FullScreen.Show()
+        ShowFullScreen(dataloc & "Data/" & LSvalue.Text & ".jpg")
     End Sub
 
     Private Sub Rotate_Click(sender As Object, e As EventArgs) Handles Rotate.Click
@@ -89,7 +87,7 @@ Partial Public Class Form1
         OpenFileDialog1.FileName = ""
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             newdataimgtext.Text = OpenFileDialog1.FileName
-            DataAddPic.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+            DataAddPic.Image = PictureCopy(OpenFileDialog1.FileName)
         End If
     End Sub
 

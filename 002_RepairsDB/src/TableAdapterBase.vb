@@ -73,10 +73,6 @@ Public MustInherit Class TableAdapterBase
     Public Function Update(ByVal dataTable As Global.System.Data.DataTable) As Integer
         Return Me.Adapter.Update(dataTable)
     End Function
-
-    Public Function Update(ByVal dataSet As Global.System.Data.DataSet) As Integer
-        Return Me.Adapter.Update(dataSet, Me._tableName)
-    End Function
 End Class
 
 ' What the seven typed DataSets share: one table, added as the DataSet designer's InitClass adds it.
