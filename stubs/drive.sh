@@ -43,5 +43,6 @@ fi
 if [ $# -gt 0 ]; then
   prog=$(cd "$(dirname "$1")" && pwd)/$(basename "$1"); shift
   cd "$dir"
+  export FONTCONFIG_FILE=$here/stubs/fonts.conf
   if [ -n "$DISPLAY" ]; then exec mono "$prog" "$@"; else exec xvfb-run -a mono "$prog" "$@"; fi
 fi

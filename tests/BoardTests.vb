@@ -112,6 +112,7 @@ Public Class BoardTests
         Dim texts = Answer("OK")
         main.addinfobutt.PerformClick()
         Assert.True(main.addinfopanel.Visible)
+        Assert.True(main.addinfopanel.ClientRectangle.Contains(main.Addinfoclose.Bounds))
         main.Addinfoclose.PerformClick()
         Assert.False(main.addinfopanel.Visible)
         Pump(600)

@@ -12,7 +12,7 @@ data=; [ -f "$root/002_RepairsDB/src/Schema.sql" ] && data=--data
 "$root/stubs/drive.sh" $data "$run"
 trap '"$root/stubs/drive.sh" --stop "$run"' EXIT
 cd "$run"
-DRIVE=$run XDG_DESKTOP_DIR=$run/Desktop XDG_DATA_HOME=$run/settings timeout 600 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
+FONTCONFIG_FILE=$root/stubs/fonts.conf DRIVE=$run XDG_DESKTOP_DIR=$run/Desktop XDG_DATA_HOME=$run/settings timeout 600 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
   "$root/tests/bin/Release/net48/Tests.dll" -noappdomain -xml "$run/results.xml" "$@" || true
 read passed failed < <(grep -so '<assembly [^>]*>' "$run/results.xml" |
   awk -F'"' '{for (i = 1; i < NF; i++) { if ($i ~ / passed=$/) p += $(i+1); if ($i ~ / failed=$/) f += $(i+1) }} END { print p+0, f+0 }')
