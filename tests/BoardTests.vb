@@ -51,15 +51,18 @@ Public Class BoardTests
         main.Delete_Game.PerformClick()
         Assert.Equal({"6"}, Query("Games", "SELECT COUNT(*) FROM Games"))
         main.Delete_Game.PerformClick()
+        Pump()
 
         Assert.Equal("Are you sure you want to delete Defender ?", texts(0))
         Assert.Equal({"0"}, Query("Games", "SELECT COUNT(*) FROM Games WHERE Game_Name = 'Defender'"))
         Assert.Equal("There is currently 5 games according to your criteria", main.CountText.Text)
+        Assert.Equal(main.B4.Text, main.DataGridView1.SelectedRows(0).Cells("GameNameDataGridViewTextBoxColumn").Value)
     End Sub
 
     <Fact>
     Sub StatusFiltersAndSearchCountTheGames()
         Dim main = Start()
+        main.GamesBindingSource.Position = 5
         For Each search In {(main.SearchFullyWorking, 1), (main.SearchPartWorking, 1), (main.SearchNotWorking, 1), (main.SearchScrapped, 1), (main.SearchUntested, 2)}
             search.Item1.Checked = True
             Pump(600)
@@ -76,8 +79,12 @@ Public Class BoardTests
     <Fact>
     Sub RomsFollowTheirGame()
         Dim main = Start()
+        Dim romnames = Function() main.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.Cells(3).Value.ToString)
+        Pump(600)
+        main.RomsBindingSource.Position = 1
         main.GamesBindingSource.Position = 1
         Pump(600)
+        Assert.Equal({"galmidw.u"}, romnames())
         main.Addrom.PerformClick()
         Type(main.R2, "galmidw.v")
         main.Saverom.PerformClick()
@@ -86,7 +93,7 @@ Public Class BoardTests
         Assert.Equal(2, main.DataGridView2.Rows.Count)
         main.GamesBindingSource.Position = 0
         Pump(600)
-        Assert.Equal({"pacman.6e", "pacman.6f"}, main.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.Cells(3).Value.ToString))
+        Assert.Equal({"pacman.6e", "pacman.6f"}, romnames())
     End Sub
 
     <Fact>

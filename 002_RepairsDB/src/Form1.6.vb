@@ -47,8 +47,11 @@ Partial Public Class Form1
     Private Sub Delete_Game_Click(sender As Object, e As EventArgs) Handles Delete_Game.Click
         If GamesBindingSource.Current Is Nothing Then Exit Sub
         If MsgBox("Are you sure you want to delete " & B4.Text & " ?", MsgBoxStyle.YesNo, "Delete Game") = MsgBoxResult.Yes Then
+            ' Mono moves the position one past the removed row; the grid keeps the row's place.
+            Dim row As Integer = GamesBindingSource.Position
             GamesBindingSource.RemoveCurrent()
             GamesTableAdapter.Update(GamesDataSet.Games)
+            GamesBindingSource.Position = Math.Min(row, GamesBindingSource.Count - 1)
             CountTheRows()
             colourgrid2()
         End If
@@ -92,6 +95,8 @@ Partial Public Class Form1
             filter = filter & "Game_Name LIKE '%" & Searchgames.Text.Replace("'", "''") & "%'"
         End If
         If GamesBindingSource.Filter <> filter Then
+            ' From the first row, since Mono keeps a later position past the filtered list.
+            GamesBindingSource.Position = 0
             GamesBindingSource.Filter = filter
             CountTheRows()
             colourgrid2()
@@ -134,6 +139,7 @@ Partial Public Class Form1
         Dim romfilter As String = "Game_ID = 0"
         If GamesBindingSource.Current IsNot Nothing Then romfilter = "Game_ID = " & GamesBindingSource.Current("ID").ToString
         If RomsBindingSource.Filter <> romfilter Then
+            RomsBindingSource.Position = 0
             RomsBindingSource.Filter = romfilter
             CountTheRows()
             ShowRomImage()
