@@ -51,6 +51,8 @@ Public Class DatasheetTests
     Sub TypesAndSearchFilterTheList()
         Sql("Datasheets", "INSERT INTO Main (Code, Description, Type) VALUES ('7400', 'NAND', 'Logic'), ('7404', 'NOT', 'Logic'), ('Z80', 'CPU', 'CPU'), ('2114', 'SRAM', 'Ram'), ('2716', 'EPROM', 'Rom'), ('AY-3-8910', 'PSG', 'Audio'), ('LM7805', 'Regulator', 'Other')")
         Dim main = StartOnDatasheets()
+        main.AddNewData.PerformClick()
+        main.CancelDataButt.PerformClick()
         Dim counts As New List(Of Integer)
         For Each radio In {main.RadioButtonlogic, main.RadioButtoncpu, main.RadioButtonram, main.RadioButtonRom, main.RadioButtonAudio, main.RadioButtonOther, main.RadioButtonall}
             radio.Checked = True

@@ -17,6 +17,9 @@ Partial Public Class Form1
                 filter = filter & "Type = '" & radio.Text & "'"
             End If
         Next
+        ' From the first row: a later position (as after Add, Cancel or Save) past the filtered list
+        ' leaves the grid unfiltered under Mono.
+        MainBindingSource.Position = 0
         MainBindingSource.Filter = filter
     End Sub
 
