@@ -42,15 +42,19 @@ Public Class StartTests
 
     <Fact>
     Sub VersionCheckFlattensTheNestedFolders()
-        Directory.CreateDirectory(Home & "images/images/Pac-Man")
-        File.WriteAllText(Home & "images/images/Pac-Man/board.png", "png")
+        Directory.CreateDirectory(Home & "Images/Images/Pac-Man")
+        File.WriteAllText(Home & "Images/Images/Pac-Man/board.png", "png")
+        Directory.CreateDirectory(Home & "Documents/Documents")
+        File.WriteAllText(Home & "Documents/Documents/doc1.pdf", "pdf")
         Repairs_DB.My.Settings.oldversion = "1.1"
         Dim texts = Answer("OK")
         Repairs_DB.My.MyProject.Forms.Form1.Show()
         Pump(1500)
 
         Assert.StartsWith("The software version is different", texts(0))
-        Assert.Equal("png", File.ReadAllText(Home & "images/Pac-Man/board.png"))
+        Assert.Equal("png", File.ReadAllText(Home & "Images/Pac-Man/board.png"))
+        Assert.Equal("pdf", File.ReadAllText(Home & "Documents/doc1.pdf"))
+        Assert.True(Directory.Exists(Home & "Images/OLD") AndAlso Directory.Exists(Home & "Documents/OLD"))
         Assert.Equal("1.2", Repairs_DB.My.Settings.oldversion)
     End Sub
 

@@ -72,16 +72,16 @@ Public Class VersionCheck
             Imagesok.Text = "Checking / Correcting please wait ...................."
             Imagesok.ForeColor = Color.Red
 
-            If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/images/images") Then
-                Dim source As String = "c:/programdata/syvovex arcadebase/images/images"
-                Dim destination As String = "c:/programdata/syvovex arcadebase/images"
+            If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/Images/Images") Then
+                Dim source As String = "c:/programdata/syvovex arcadebase/Images/Images"
+                Dim destination As String = "c:/programdata/syvovex arcadebase/Images"
                 ' Files from the nested folder are copied up into the parent. If the copy throws,
                 ' for example because a file of the same name already exists there, the rename
                 ' below is skipped and the nested folder stays in place.
                 My.Computer.FileSystem.CopyDirectory(source, destination)
                 ' The nested folder is kept under the parent as "OLD", not deleted. Another folder
                 ' already named OLD makes the rename throw, and the step shows ERROR.
-                My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/images/images", "OLD")
+                My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/Images/Images", "OLD")
                 imagestatus.Text = "OK"
                 imagestatus.ForeColor = Color.Green
                 Imagesok.Text = "Images Folder Incorrect (Has Now Been Fixed !)"
@@ -115,11 +115,11 @@ Public Class VersionCheck
         Try
             Docsok.Text = "Checking / Correcting please wait ...................."
             Docsok.ForeColor = Color.Red
-            If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/documents/documents") Then
-                Dim source As String = "c:/programdata/syvovex arcadebase/documents/documents"
-                Dim destination As String = "c:/programdata/syvovex arcadebase/documents"
+            If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/Documents/Documents") Then
+                Dim source As String = "c:/programdata/syvovex arcadebase/Documents/Documents"
+                Dim destination As String = "c:/programdata/syvovex arcadebase/Documents"
                 My.Computer.FileSystem.CopyDirectory(source, destination)
-                My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/documents/documents", "OLD")
+                My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/Documents/Documents", "OLD")
                 docsstatus.Text = "OK"
                 docsstatus.ForeColor = Color.Green
                 Docsok.Text = "Documents Folder Incorrect (Has Now Been Fixed !)"
@@ -148,11 +148,11 @@ Public Class VersionCheck
         Try
             Dataok.Text = "Checking / Correcting please wait ...................."
             Dataok.ForeColor = Color.Red
-            If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/data/data") Then
-                Dim source As String = "c:/programdata/syvovex arcadebase/data/data"
-                Dim destination As String = "c:/programdata/syvovex arcadebase/data"
+            If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/Data/Data") Then
+                Dim source As String = "c:/programdata/syvovex arcadebase/Data/Data"
+                Dim destination As String = "c:/programdata/syvovex arcadebase/Data"
                 My.Computer.FileSystem.CopyDirectory(source, destination)
-                My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/data/data", "OLD")
+                My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/Data/Data", "OLD")
                 datastatus.Text = "OK"
                 datastatus.ForeColor = Color.Green
                 Dataok.Text = "Data Folder Incorrect (Has Now Been Fixed !)"
