@@ -20,9 +20,10 @@ Public Class PictureTests
         Return Path.GetFullPath(name)
     End Function
 
-    ''' <summary>Form1 behind Registration, on the Pictures tab, with Board picked.</summary>
+    ''' <summary>Form1 behind Registration, on the Pictures tab, with Board picked once the first game is current.</summary>
     Function PicturesTab() As Repairs_DB.Form1
         Dim main = Start()
+        Pump(600)
         main.TabControl1.SelectTab("TabPage2")
         main.boardbutt.PerformClick()
         Return main
@@ -51,10 +52,14 @@ Public Class PictureTests
         Assert.NotNull(main.picbox.BackgroundImage)
         main.galbutt.PerformClick()
         Assert.Equal("0", main.numberfiles.Text)
+        Directory.CreateDirectory(Home & "Images/DJL2/Gallery")
+        Picture(Home & "Images/DJL2/Gallery/c.png", 4, 4)
+        Directory.CreateDirectory(Home & "Documents/DJL2")
+        File.WriteAllText(Home & "Documents/DJL2/d.pdf", "pdf")
         main.GamesBindingSource.Position = 1
-        main.boardbutt.PerformClick()
-        Assert.Empty(main.piclist.Items)
-        Assert.True(Directory.Exists(Home & "Images/DJL2/Board"))
+        Pump(600)
+        Assert.Equal({"c.png"}, Names(main.piclist.Items))
+        Assert.Equal({"d.pdf"}, Names(main.Docbox.Items))
     End Sub
 
     <Fact>

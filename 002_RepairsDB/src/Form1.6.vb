@@ -143,6 +143,7 @@ Partial Public Class Form1
             RomsBindingSource.Filter = romfilter
             CountTheRows()
             ShowRomImage()
+            If piccategory <> "" Then ShowPictures(piccategory)
         End If
         B32.Text = Val(B26.Text) + Val(B27.Text) + Val(B28.Text) + Val(B29.Text) + Val(B30.Text) + Val(B31.Text)
     End Sub
