@@ -96,6 +96,15 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
+    ''' Filters a list from its first row. Mono keeps a later position past the shorter list, and
+    ''' then Current, a click on the grid or the grid's next filter fails.
+    ''' </summary>
+    Private Sub FilterFromFirstRow(source As BindingSource, filter As String)
+        source.Position = 0
+        source.Filter = filter
+    End Sub
+
+    ''' <summary>
     ''' A click on a column header must not re-sort a grid: the rows keep the database's order.
     ''' </summary>
     Private Sub StopReOrdering()

@@ -95,9 +95,7 @@ Partial Public Class Form1
             filter = filter & "Game_Name LIKE '%" & Searchgames.Text.Replace("'", "''") & "%'"
         End If
         If GamesBindingSource.Filter <> filter Then
-            ' From the first row, since Mono keeps a later position past the filtered list.
-            GamesBindingSource.Position = 0
-            GamesBindingSource.Filter = filter
+            FilterFromFirstRow(GamesBindingSource, filter)
             CountTheRows()
             colourgrid2()
         End If
@@ -139,8 +137,7 @@ Partial Public Class Form1
         Dim romfilter As String = "Game_ID = 0"
         If GamesBindingSource.Current IsNot Nothing Then romfilter = "Game_ID = " & GamesBindingSource.Current("ID").ToString
         If RomsBindingSource.Filter <> romfilter Then
-            RomsBindingSource.Position = 0
-            RomsBindingSource.Filter = romfilter
+            FilterFromFirstRow(RomsBindingSource, romfilter)
             CountTheRows()
             ShowRomImage()
             If piccategory <> "" Then ShowPictures(piccategory)

@@ -15,11 +15,9 @@ Partial Public Class Form1
         Dim boardid As String = "-1"
         If GamesBindingSource.Current IsNot Nothing Then boardid = GamesBindingSource.Current("ID").ToString
         ' Enter comes again whenever the focus comes back into the tab, even during an edit, so the
-        ' list is only filtered again for another game; from the first row, since Mono keeps a
-        ' later position, and rows past the new list, in the grid.
+        ' list is only filtered again for another game.
         If RepairsBindingSource.Filter <> "Board_ID = " & boardid Then
-            RepairsBindingSource.Position = 0
-            RepairsBindingSource.Filter = "Board_ID = " & boardid
+            FilterFromFirstRow(RepairsBindingSource, "Board_ID = " & boardid)
         End If
         numberloggedrepair.Text = "Repairs Logged :- " & RepairsBindingSource.Count
 

@@ -17,10 +17,7 @@ Partial Public Class Form1
                 filter = filter & "Type = '" & radio.Text & "'"
             End If
         Next
-        ' From the first row: a later position (as after Add, Cancel or Save) past the filtered list
-        ' leaves the grid unfiltered under Mono.
-        MainBindingSource.Position = 0
-        MainBindingSource.Filter = filter
+        FilterFromFirstRow(MainBindingSource, filter)
     End Sub
 
     ''' <summary>
