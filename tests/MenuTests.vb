@@ -30,8 +30,14 @@ Public Class MenuTests
         main.BackupDatabaseToolStripMenuItem.PerformClick()
         Dim texts = Answer(answers)
         Repairs_DB.My.MyProject.Forms.Backups.Backupnow.PerformClick()
-        PumpUntil(Function() texts.Count = answers.Length)
+        PumpUntil(Function() texts.Count = answers.Length AndAlso Not Running(Repairs_DB.My.MyProject.Forms.Backups))
         Return texts
+    End Function
+
+    ''' <summary>Whether the backup's own thread is still at work.</summary>
+    Function Running(backups As Repairs_DB.Backups) As Boolean
+        Dim thread As Threading.Thread = GetType(Repairs_DB.Backups).GetField("thread", Hidden).GetValue(backups)
+        Return thread IsNot Nothing AndAlso thread.IsAlive
     End Function
 
     <Fact>
@@ -55,10 +61,20 @@ Public Class MenuTests
 
     <Fact>
     Sub BackupCopiesTheDataIntoTheDatedFolder()
-        Dim texts = Backup(Start(), "OK")
+        Start().BackupDatabaseToolStripMenuItem.PerformClick()
+        Dim backups = Repairs_DB.My.MyProject.Forms.Backups
+        Dim offThread = 0
+        AddHandler backups.Gamesok.TextChanged, Sub() If backups.InvokeRequired Then offThread += 1
+        Dim texts = Answer("OK")
+        backups.Backupnow.PerformClick()
+        ' A second click while the backup runs starts nothing.
+        backups.Backupnow.PerformClick()
+        PumpUntil(Function() texts.Count = 1 AndAlso Not Running(backups))
+        Pump(1000)
 
         Dim folder = "C:/Backups/menus/" & today & "/"
-        Assert.Equal("Backup Complete With No Errors !", texts(0))
+        Assert.Equal({"Backup Complete With No Errors !"}, texts)
+        Assert.Equal(0, offThread)
         For Each name In {"Games", "Repairs", "Roms", "Settings", "Notes", "Datasheets"}
             Assert.Equal(File.ReadAllBytes(Home & name & ".accdb"), File.ReadAllBytes(folder & name & ".bak"))
         Next
@@ -98,6 +114,8 @@ Public Class MenuTests
 
         main.RestoreDatabaseToolStripMenuItem.PerformClick()
         Dim restores = Repairs_DB.My.MyProject.Forms.Restores
+        Dim offThread = 0
+        AddHandler restores.Gamesok.TextChanged, Sub() If restores.InvokeRequired Then offThread += 1
         restores.selecteddir.Text = "C:/Backups/menus/" & today
         Dim texts = Answer("OK", "OK")
         TypeIn("yes")
@@ -106,10 +124,33 @@ Public Class MenuTests
         Pump()
 
         Assert.Equal({"Restore has been completed successfully"}, texts)
+        Assert.Equal(0, offThread)
         Assert.Equal({"Pac-Man"}, Query("Games", "SELECT Game_Name FROM Games"))
         Assert.Equal("Images", File.ReadAllText(Home & "Images/Images.txt"))
         Assert.Empty(Directory.GetFiles(Home, "*.old"))
         Assert.Equal(3, Directory.GetDirectories(Home).Length)
+    End Sub
+
+    <Fact>
+    Sub RestoreThatFailsKeepsTheDataItMovedAside()
+        Dim main = Start()
+        Backup(main, "OK")
+        Repairs_DB.My.MyProject.Forms.Backups = Nothing
+        Sql("Games", "INSERT INTO Games (Item_Number, Game_Name, Board_Status) VALUES ('2', 'Galaga', 'Untested')")
+        ' Left by an earlier restore: Settings.accdb can't be moved aside, so its copy fails.
+        File.WriteAllText(Home & "Settings.old", "")
+
+        main.RestoreDatabaseToolStripMenuItem.PerformClick()
+        Dim restores = Repairs_DB.My.MyProject.Forms.Restores
+        restores.selecteddir.Text = "C:/Backups/menus/" & today
+        Dim texts = Answer("OK", "OK", "OK")
+        TypeIn("yes")
+        restores.Restorenow.PerformClick()
+        PumpUntil(Function() texts.Count >= 2 AndAlso Not restores.Restorenow.Enabled)
+        Pump()
+
+        Assert.Equal({"There has been errors whilst trying to backup current data - System will continue as normal to see if its ok", "There has been error whilst trying to copy data across - Going to try and revert changes"}, texts)
+        Assert.True(File.ReadAllText(Home & "Games.old").Contains("Galaga"))
     End Sub
 
     <Fact>
@@ -151,13 +192,34 @@ Public Class MenuTests
         extras.compfile2text.Text = folder & "/DUMMY - 1KB"
         extras.CompareButt.PerformClick()
         extras.detailfiletext.Text = folder & "/a.bin"
-        extras.DetailsButt.PerformClick()
+        ' Another program has the file open for reading only.
+        Using File.Open(folder & "/a.bin", FileMode.Open, FileAccess.Read, FileShare.Read)
+            extras.DetailsButt.PerformClick()
+        End Using
 
         Assert.Equal(New Byte(1023) {}, File.ReadAllBytes(folder & "/DUMMY - 1KB"))
         Assert.Equal({"Nothing to compare", "These Files Are Exact And Match", "These File Are Differebt And Do Not Match"}, texts)
         Assert.Equal("25F9E794323B453885F5181F1B624D0B", extras.Checksumtext.Text)
         Assert.Equal("F7C3BC1D808E04732ADF679965CCC34CA7AE3441", extras.SHA1Text.Text)
         Assert.Equal("CBF43926", extras.CRC32btext.Text)
+    End Sub
+
+    <Fact>
+    Sub RomToolsReportBadInput()
+        Start().RomToolsToolStripMenuItem.PerformClick()
+        Dim extras = Repairs_DB.My.MyProject.Forms.Extras
+        Dim texts = Answer("OK", "OK")
+        extras.dummfilelocation.Text = "C:/Backups"
+        extras.dummysizedrop.Text = ""
+        extras.Createdummybutt.PerformClick()
+        extras.splitfiletext.Text = "C:/Backups/none.bin"
+        extras.splitfileoutputtext.Text = "C:/Backups"
+        extras.splitoutputname.Text = "none.bin"
+        extras.Splitbutt.PerformClick()
+        Pump()
+
+        Assert.StartsWith("There was an error trying to create the dummy file", texts(0))
+        Assert.StartsWith("There was an error splitting the file", texts(1))
     End Sub
 
     <Fact>

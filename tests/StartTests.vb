@@ -47,11 +47,15 @@ Public Class StartTests
         Directory.CreateDirectory(Home & "Documents/Documents")
         File.WriteAllText(Home & "Documents/Documents/doc1.pdf", "pdf")
         Repairs_DB.My.Settings.oldversion = "1.1"
+        Dim check = Repairs_DB.My.MyProject.Forms.VersionCheck
+        Dim offThread = 0
+        AddHandler check.Imagesok.TextChanged, Sub() If check.InvokeRequired Then offThread += 1
         Dim texts = Answer("OK")
         Repairs_DB.My.MyProject.Forms.Form1.Show()
         Pump(1500)
 
         Assert.StartsWith("The software version is different", texts(0))
+        Assert.Equal(0, offThread)
         Assert.Equal("png", File.ReadAllText(Home & "Images/Pac-Man/board.png"))
         Assert.Equal("pdf", File.ReadAllText(Home & "Documents/doc1.pdf"))
         Assert.True(Directory.Exists(Home & "Images/OLD") AndAlso Directory.Exists(Home & "Documents/OLD"))

@@ -39,9 +39,6 @@ Public Class Backups
     Private Sub Actualload()
         doneyet.Maximum = 100
         bepatient.Visible = False
-        ' Lets DoTheBackup, which runs on its own thread, set label text, colours, the progress
-        ' bar and the log list directly without Windows Forms raising a cross-thread exception.
-        CheckForIllegalCrossThreadCalls = False
         If My.Settings.lastbackup = Nothing Then
             lastbackup = "Never Backed up !"
         Else
@@ -87,45 +84,56 @@ Public Class Backups
         selfolder.Text = Form1.backupfolder
     End Sub
 
+    ''' <summary>
+    ''' Runs on its own thread. The controls belong to the form's thread, so every change to them
+    ''' goes through Invoke.
+    ''' </summary>
     Private Sub DoTheBackup()
         ' While cantclose is 1, Backups_FormClosing cancels every close attempt. Every exit path
         ' of this method must set it back to 0, or the form can never be closed.
-        cantclose = 1
-        bepatient.Visible = True
-        backuperror = 0
-        countcomplete = 0
-        Logbox.Items.Add(thedate & " - Backup Started ")
+        Invoke(Sub()
+                   cantclose = 1
+                   bepatient.Visible = True
+                   backuperror = 0
+                   countcomplete = 0
+                   Logbox.Items.Add(thedate & " - Backup Started ")
+               End Sub)
         Try
             ' CreateDirectory also succeeds when the folder already exists. Reaching the catch
             ' means the path itself could not be made, so every item is marked failed and nothing
             ' is copied.
             My.Computer.FileSystem.CreateDirectory(selectedfolder & "/" & foldername)
-            Logbox.Items.Add(thedate & " - Created Dirctory " & selectedfolder & "\" & foldername)
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Created Dirctory " & selectedfolder & "\" & foldername))
         Catch ex As Exception
-            MsgBox("Can Not Create The Required Directory - Oporation abborted")
-            Datasheetok.Text = "FAILED"
-            Datasheetok.ForeColor = Color.Red
-            Gamesok.Text = "FAILED"
-            Gamesok.ForeColor = Color.Red
-            Notesok.Text = "FAILED"
-            Notesok.ForeColor = Color.Red
-            Repairsok.Text = "FAILED"
-            Repairsok.ForeColor = Color.Red
-            romsok.Text = "FAILED"
-            romsok.ForeColor = Color.Red
-            Settingsok.Text = "FAILED"
-            Settingsok.ForeColor = Color.Red
-            Imagesok.Text = "FAILED"
-            Imagesok.ForeColor = Color.Red
-            Docsok.Text = "FAILED"
-            Docsok.ForeColor = Color.Red
-            Dataok.Text = "FAILED"
-            Dataok.ForeColor = Color.Red
-            filesok.Text = "FAILED"
-            filesok.ForeColor = Color.Red
-            ' Clears cantclose before leaving early so the form can still be closed after a failed
-            ' start.
-            cantclose = 0
+            Invoke(Sub()
+                       MsgBox("Can Not Create The Required Directory - Oporation abborted")
+                       Datasheetok.Text = "FAILED"
+                       Datasheetok.ForeColor = Color.Red
+                       Gamesok.Text = "FAILED"
+                       Gamesok.ForeColor = Color.Red
+                       Notesok.Text = "FAILED"
+                       Notesok.ForeColor = Color.Red
+                       Repairsok.Text = "FAILED"
+                       Repairsok.ForeColor = Color.Red
+                       romsok.Text = "FAILED"
+                       romsok.ForeColor = Color.Red
+                       Settingsok.Text = "FAILED"
+                       Settingsok.ForeColor = Color.Red
+                       Imagesok.Text = "FAILED"
+                       Imagesok.ForeColor = Color.Red
+                       Docsok.Text = "FAILED"
+                       Docsok.ForeColor = Color.Red
+                       Dataok.Text = "FAILED"
+                       Dataok.ForeColor = Color.Red
+                       filesok.Text = "FAILED"
+                       filesok.ForeColor = Color.Red
+                       ' Stops the flashing notice and clears cantclose before leaving early, so the
+                       ' form can still be closed after a failed start.
+                       Timer1.Stop()
+                       Timer2.Stop()
+                       bepatient.Visible = False
+                       cantclose = 0
+                   End Sub)
             Exit Sub
         End Try
         Try
@@ -133,249 +141,347 @@ Public Class Backups
             ' success. A missing source or any exception adds one to backuperror, turns the label
             ' red and writes a log line. One failed item never stops the items after it.
             If My.Computer.FileSystem.FileExists(dir1) = True Then
-                Datasheetok.Text = "BACKING UP DATA NOW ..........."
-                Datasheetok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Datasheetok.Text = "BACKING UP DATA NOW ..........."
+                           Datasheetok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyFile(dir1, selectedfolder & "/" & foldername & "/Datasheets.bak")
-                Datasheetok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Datasheetok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - Datasheets.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Datasheetok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Datasheetok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - Datasheets.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Datasheets.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Datasheets.accdb FILE DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Datasheetok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Datasheetok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Datasheets.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Datasheets.accdb FILE DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Datasheetok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Datasheetok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - Datasheets.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Datasheetok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Datasheetok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - Datasheets.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Datasheetok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Datasheetok.ForeColor = Color.Red
+                   End Sub)
         End Try
         ' Nine steps each add 11.11, and Convert.ToInt32 rounds the running total: 11, 22, 33 and
         ' so on up to 99.99, which becomes 100. The Settings.ini and conn.djl steps do not advance
         ' the bar.
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             If My.Computer.FileSystem.FileExists(dir2) = True Then
-                Gamesok.Text = "BACKING UP DATA NOW ..........."
-                Gamesok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Gamesok.Text = "BACKING UP DATA NOW ..........."
+                           Gamesok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyFile(dir2, selectedfolder & "/" & foldername & "/Games.bak")
-                Gamesok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Gamesok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - Gamess.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Gamesok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Gamesok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - Gamess.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Games.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Games.accdb FILE DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Gamesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Gamesok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Games.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Games.accdb FILE DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Gamesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Gamesok.ForeColor = Color.Red
+                       End Sub)
             End If
 
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - Games.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Gamesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Gamesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - Games.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Gamesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Gamesok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             If My.Computer.FileSystem.FileExists(dir3) = True Then
-                Notesok.Text = "BACKING UP DATA NOW ..........."
-                Notesok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Notesok.Text = "BACKING UP DATA NOW ..........."
+                           Notesok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyFile(dir3, selectedfolder & "/" & foldername & "/Notes.bak")
-                Notesok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Notesok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - notess.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Notesok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Notesok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - notess.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Notes.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Notes.accdb FILE DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Notesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Notesok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Notes.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Notes.accdb FILE DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Notesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Notesok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - notes.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Notesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Notesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - notes.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Notesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Notesok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             If My.Computer.FileSystem.FileExists(dir4) = True Then
-                Repairsok.Text = "BACKING UP DATA NOW ..........."
-                Repairsok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Repairsok.Text = "BACKING UP DATA NOW ..........."
+                           Repairsok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyFile(dir4, selectedfolder & "/" & foldername & "/Repairs.bak")
-                Repairsok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Repairsok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - repairss.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Repairsok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Repairsok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - repairss.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Repairs.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Repairs.accdb FILE DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Repairsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Repairsok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Repairs.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Repairs.accdb FILE DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Repairsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Repairsok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - repairs.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Repairsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Repairsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - repairs.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Repairsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Repairsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             If My.Computer.FileSystem.FileExists(dir5) = True Then
-                romsok.Text = "BACKING UP DATA NOW ..........."
-                romsok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           romsok.Text = "BACKING UP DATA NOW ..........."
+                           romsok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyFile(dir5, selectedfolder & "/" & foldername & "/Roms.bak")
-                romsok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                romsok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - romss.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           romsok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           romsok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - romss.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Roms.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Roms.accdb FILE DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                romsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                romsok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Roms.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Roms.accdb FILE DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           romsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           romsok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - roms.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            romsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            romsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - roms.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       romsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       romsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             If My.Computer.FileSystem.FileExists(dir6) = True Then
-                Settingsok.Text = "BACKING UP DATA NOW ..........."
-                Settingsok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Settingsok.Text = "BACKING UP DATA NOW ..........."
+                           Settingsok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyFile(dir6, selectedfolder & "/" & foldername & "/Settings.bak")
-                Settingsok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Settingsok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - settingss.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Settingsok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Settingsok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - settingss.accdb has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - setings.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - setings.accdb FILE DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Settingsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Settingsok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - setings.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - setings.accdb FILE DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Settingsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Settingsok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - settings.accdb FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Settingsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Settingsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - settings.accdb FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Settingsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Settingsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             ' The three folders are copied whole, with their subfolders, into IMG, DOC and DAT
             ' under the dated folder.
             If My.Computer.FileSystem.DirectoryExists(dir7) = True Then
-                Imagesok.Text = "BACKING UP DATA NOW ..........."
-                Imagesok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Imagesok.Text = "BACKING UP DATA NOW ..........."
+                           Imagesok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyDirectory(dir7, selectedfolder & "/" & foldername & "/IMG")
-                Imagesok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Imagesok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Imagesok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Imagesok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Images Directory FOLDER DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Imagesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Imagesok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Images Directory FOLDER DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Imagesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Imagesok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Imagesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Imagesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Imagesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Imagesok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             If My.Computer.FileSystem.DirectoryExists(dir8) = True Then
-                Docsok.Text = "BACKING UP DATA NOW ..........."
-                Docsok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Docsok.Text = "BACKING UP DATA NOW ..........."
+                           Docsok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyDirectory(dir8, selectedfolder & "/" & foldername & "/DOC")
-                Docsok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Docsok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Docsok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Docsok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Images Directory FOLDER DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Docsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Docsok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Images Directory FOLDER DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Docsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Docsok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Docsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Docsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Docsok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Docsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         Try
             If My.Computer.FileSystem.DirectoryExists(dir9) = True Then
-                Dataok.Text = "BACKING UP DATA NOW ..........."
-                Dataok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           Dataok.Text = "BACKING UP DATA NOW ..........."
+                           Dataok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyDirectory(dir9, selectedfolder & "/" & foldername & "/DAT")
-                Dataok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                Dataok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           Dataok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           Dataok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - Images Directory has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Else
-                Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - Images Directory FOLDER DOES NOT EXIST !")
-                backuperror = backuperror + 1
-                Dataok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                Dataok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - Images Directory FOLDER DOES NOT EXIST !")
+                           backuperror = backuperror + 1
+                           Dataok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           Dataok.ForeColor = Color.Red
+                       End Sub)
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - " & ex.Message)
-            backuperror = backuperror + 1
-            Dataok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Dataok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - Images Directory FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - " & ex.Message)
+                       backuperror = backuperror + 1
+                       Dataok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Dataok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        countcomplete = countcomplete + 11.11
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   countcomplete = countcomplete + 11.11
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
         ' Unlike the items above, the existence check here sits outside the Try. Only the copy
         ' itself is guarded.
         If My.Computer.FileSystem.FileExists(folder & "Settings.ini") = True Then
             Try
-                filesok.Text = "BACKING UP DATA NOW ..........."
-                filesok.ForeColor = Color.Yellow
+                Invoke(Sub()
+                           filesok.Text = "BACKING UP DATA NOW ..........."
+                           filesok.ForeColor = Color.Yellow
+                       End Sub)
                 My.Computer.FileSystem.CopyFile(folder & "settings.ini", selectedfolder & "/" & foldername & "/settingsini.bak")
-                filesok.Text = "STATUS - OK - File Has Been Backed up as requested"
-                filesok.ForeColor = Color.Green
-                Logbox.Items.Add(thedate & " - Settings.ini has been backed up to " & selectedfolder & "\" & foldername)
+                Invoke(Sub()
+                           filesok.Text = "STATUS - OK - File Has Been Backed up as requested"
+                           filesok.ForeColor = Color.Green
+                           Logbox.Items.Add(thedate & " - Settings.ini has been backed up to " & selectedfolder & "\" & foldername)
+                       End Sub)
             Catch ex As Exception
-                Logbox.Items.Add(thedate & " - Settings File FAILED TO BACKUP - SEE ERROR BELOW")
-                Logbox.Items.Add(thedate & " - " & ex.Message)
-                backuperror = backuperror + 1
-                filesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-                filesok.ForeColor = Color.Red
+                Invoke(Sub()
+                           Logbox.Items.Add(thedate & " - Settings File FAILED TO BACKUP - SEE ERROR BELOW")
+                           Logbox.Items.Add(thedate & " - " & ex.Message)
+                           backuperror = backuperror + 1
+                           filesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                           filesok.ForeColor = Color.Red
+                       End Sub)
             End Try
         Else
-            Logbox.Items.Add(thedate & " - Settings File FAILED TO BACKUP - SEE ERROR BELOW")
-            Logbox.Items.Add(thedate & " - Settings File FDoes Not Exist !")
-            backuperror = backuperror + 1
-            filesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            filesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - Settings File FAILED TO BACKUP - SEE ERROR BELOW")
+                       Logbox.Items.Add(thedate & " - Settings File FDoes Not Exist !")
+                       backuperror = backuperror + 1
+                       filesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       filesok.ForeColor = Color.Red
+                   End Sub)
         End If
         ' conn.djl is optional. If it is missing, that is logged as normal. A failed copy is
         ' logged without the exception text and does not add to backuperror.
@@ -383,10 +489,10 @@ Public Class Backups
             Try
                 My.Computer.FileSystem.CopyFile(folder & "conn.djl", selectedfolder & "/" & foldername & "/conn.bak")
             Catch ex As Exception
-                Logbox.Items.Add(thedate & " - Conn.djl File FAILED TO BACKUP - SEE ERROR BELOW")
+                Invoke(Sub() Logbox.Items.Add(thedate & " - Conn.djl File FAILED TO BACKUP - SEE ERROR BELOW"))
             End Try
         Else
-            Logbox.Items.Add(thedate & " - Conn File not available - No issues")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Conn File not available - No issues"))
         End If
         Try
             ' The log file is written before the final summary lines are added to the list.
@@ -400,30 +506,38 @@ Public Class Backups
         Catch ex As Exception
 
         End Try
-        bepatient.Visible = False
+        Invoke(Sub() bepatient.Visible = False)
         If backuperror = 0 Then
-            Logbox.Items.Add(thedate & " - Backup complete with no errors")
-            cantclose = 0
-            MessageBox.Show("Backup Complete With No Errors !", "Backup Center")
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - Backup complete with no errors")
+                       cantclose = 0
+                       MessageBox.Show("Backup Complete With No Errors !", "Backup Center")
+                   End Sub)
         Else
             ' The count covers only the nine data items and Settings.ini, at most ten.
-            Logbox.Items.Add(thedate & " - THERE WAS " & backuperror & " ERRORS WHILE ATTEMPTING TO BACK UP")
-            MessageBox.Show("Backup Complete WITH Errors - See log", "Backup Center")
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - THERE WAS " & backuperror & " ERRORS WHILE ATTEMPTING TO BACK UP")
+                       MessageBox.Show("Backup Complete WITH Errors - See log", "Backup Center")
+                   End Sub)
         End If
-        Timer1.Stop()
-        Timer2.Stop()
-        ' The current time is stored whether or not any item failed. Actualload shows it next time
-        ' as the last backup.
-        My.Settings.lastbackup = Now
-        cantclose = 0
-        ' Forces the bar to exactly 100 regardless of the rounded running total.
-        doneyet.Value = 100
+        Invoke(Sub()
+                   Timer1.Stop()
+                   Timer2.Stop()
+                   ' The current time is stored whether or not any item failed. Actualload shows it next time
+                   ' as the last backup.
+                   My.Settings.lastbackup = Now
+                   cantclose = 0
+                   ' Forces the bar to exactly 100 regardless of the rounded running total.
+                   doneyet.Value = 100
+               End Sub)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
     End Sub
 
     Private Sub Backupnow_Click(sender As Object, e As EventArgs) Handles Backupnow.Click
+        ' A click while a backup still runs is ignored: that run owns today's folder and counters.
+        If thread IsNot Nothing AndAlso thread.IsAlive Then Exit Sub
         Logbox.Items.Add(thedate & " - Backup Button Clicked")
         ' Day first, then month, then four-digit year, giving eight digits. All backups made on
         ' one calendar day share this folder name.

@@ -104,8 +104,8 @@ Public Class Extras
 
             Dim file As System.IO.FileStream
             Dim sha As System.Security.Cryptography.SHA1CryptoServiceProvider
-            ' This constructor opens the file for read and write access.
-            file = New System.IO.FileStream(detailfiletext.Text, System.IO.FileMode.Open)
+            ' Read access is enough, so a read-only file gets its SHA1 and CRC too.
+            file = New System.IO.FileStream(detailfiletext.Text, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             sha = New System.Security.Cryptography.SHA1CryptoServiceProvider
             Dim SB As New StringBuilder
             Dim hash() As Byte = sha.ComputeHash(file)
@@ -118,9 +118,7 @@ Public Class Extras
 
             SHA1Text.Text = SB.ToString
 
-            ' This stream must be closed before GetCRC32 runs. GetCRC32 opens the file for reading
-            ' with FileShare.Read, which is refused while a handle with write access is still
-            ' open.
+            ' This stream is closed before GetCRC32 opens the file again.
             file.Close()
 
             Dim crcvalue As String
@@ -240,11 +238,10 @@ Public Class Extras
             Exit Sub
         End If
 
-        ' The box must hold a whole number of KB. The conversion happens before the Try.
-        Dim sze As Integer = dummysizedrop.Text
-
         Dim encoding As New ASCIIEncoding
         Try
+            ' The box must hold a whole number of KB; other text ends in the error message below.
+            Dim sze As Integer = dummysizedrop.Text
 
             ' Each KB is 1024 characters of Chr(0), and ASCII encoding turns each one into a
             ' single zero byte. For example, 32 gives 32768 bytes.
@@ -292,16 +289,18 @@ Public Class Extras
 
         End If
 
-        Dim dataToSplit As Byte() = IO.File.ReadAllBytes(splitfiletext.Text)
-
-        Dim ChunkList As New List(Of Byte())
-
-        ' The box holds KB, so 32 becomes parts of 32768 bytes.
-        Dim Chunk As Integer = splitdrop.Text * 1024
-
         Dim filenumberstart As Integer = 1
 
         Try
+            ' A file that can't be read, or a split amount that is no number, ends in the error
+            ' message below.
+            Dim dataToSplit As Byte() = IO.File.ReadAllBytes(splitfiletext.Text)
+
+            Dim ChunkList As New List(Of Byte())
+
+            ' The box holds KB, so 32 becomes parts of 32768 bytes.
+            Dim Chunk As Integer = splitdrop.Text * 1024
+
             ' Every part is Chunk bytes except the last, which holds the remainder. A 100 KB file
             ' at 32 KB gives .001 to .004, with the last part 4096 bytes. An empty file writes
             ' nothing and reports 0 parts.
@@ -340,8 +339,8 @@ Public Class Extras
             splitfileoutputtext.Text = Path.GetDirectoryName(OpenFileDialog1.FileName)
             splitoutputname.Text = Path.GetFileName(OpenFileDialog1.FileName)
             Dim fileSize As FileInfo = New FileInfo(Path.GetFullPath(OpenFileDialog1.FileName))
-            ' Despite its name, this holds the size in KB. Long assignment rounds the quotient.
-            sizeInBytes = fileSize.Length / 1024
+            ' Despite its name, this holds the size in KB, rounded up as the last part holds the rest.
+            sizeInBytes = Ceiling(fileSize.Length / 1024)
             CalculateSplit()
         Else
             Exit Sub
@@ -353,10 +352,10 @@ Public Class Extras
 
         Try
 
-            ' The result is rounded to nearest, not up. For example, 100 KB / 32 = 3.125 shows 3.
-            ' Any failure, such as non-numeric or zero size text, is swallowed and leaves the
-            ' label unchanged.
-            Dim amount As Integer = sizeInBytes / splitdrop.Text
+            ' The result is rounded up, as the split writes the rest in a last part. For example,
+            ' 100 KB / 32 = 3.125 shows 4. Any failure, such as non-numeric or zero size text, is
+            ' swallowed and leaves the label unchanged.
+            Dim amount As Integer = Ceiling(sizeInBytes / splitdrop.Text)
             Splitsize.Text = "With the selected data file @ " & sizeInBytes & " It Would Be Split Into " & amount
 
         Catch ex As Exception
@@ -530,6 +529,8 @@ Public Class Extras
         OpenFileDialog1.FileName = ""
 
         Dim result As DialogResult = OpenFileDialog1.ShowDialog()
+        ' The other buttons share this dialog, so they list all files again.
+        OpenFileDialog1.Filter = ""
         If result = DialogResult.OK Then
 
             'need to check that user has selected a .001 file

@@ -135,12 +135,14 @@ Partial Public Class Form1
         DataAddPic.BorderStyle = Windows.Forms.BorderStyle.Fixed3D
 
         ' Games, Settings, Notes and Datasheets are treated as required and close the form if they
-        ' cannot be filled. Repairs and Roms only warn and leave their tables empty.
+        ' cannot be filled, with no setup after them. Repairs and Roms only warn and leave their
+        ' tables empty.
         Try
             Me.GamesTableAdapter.Fill(Me.GamesDataSet.Games)
         Catch ex As Exception
             MsgBox("There was an issue connecting to Games.accdb" + vbNewLine + "Database Open In access ??" + vbNewLine + vbNewLine + "Cant continue - Check Database.")
             Me.Close()
+            Exit Sub
         End Try
 
         Try
@@ -155,6 +157,7 @@ Partial Public Class Form1
         Catch ex As Exception
             MsgBox("There was an issue connecting to Settings.accdb" + vbNewLine + "Database Open In access ??" + vbNewLine + vbNewLine + "Cant continue - Check Database.")
             Me.Close()
+            Exit Sub
         End Try
 
         Try
@@ -168,6 +171,7 @@ Partial Public Class Form1
         Catch ex As Exception
             MsgBox("There was an issue connecting to Notes.accdb" + vbNewLine + "Database Open In access ??" + vbNewLine + vbNewLine + "Cant continue - Check Database.")
             Me.Close()
+            Exit Sub
         End Try
 
         Try
@@ -177,6 +181,7 @@ Partial Public Class Form1
             ' Only the Datasheets failure also shows the underlying exception text.
             MsgBox(ex.Message)
             Me.Close()
+            Exit Sub
         End Try
 
 

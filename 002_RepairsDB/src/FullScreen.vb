@@ -13,9 +13,9 @@ Public Class FullScreen
         picbox.SizeMode = PictureBoxSizeMode.Zoom
 
         If My.Computer.FileSystem.FileExists(filename) Then
-            Dim fs As New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            picbox.Image = New Bitmap(System.Drawing.Image.FromStream(fs))
-            fs.Close()
+            Using fs As New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                picbox.Image = New Bitmap(System.Drawing.Image.FromStream(fs))
+            End Using
 
         End If
     End Sub

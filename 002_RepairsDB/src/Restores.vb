@@ -28,10 +28,6 @@ Public Class Restores
     End Sub
 
     Private Sub Actualload()
-        ' CopyTheData runs on a worker thread and writes to the labels, progress bar and log
-        ' directly. This turns off the cross-thread check that would otherwise throw on those
-        ' writes under the debugger.
-        Control.CheckForIllegalCrossThreadCalls = False
         bepatient.Visible = False
         doneyet.Maximum = 100
         ' Timer3 refreshes thedate on every tick so log lines carry the current time. No Interval
@@ -322,192 +318,258 @@ Public Class Restores
         thread.Start()
     End Sub
 
+    ''' <summary>
+    ''' Runs on its own thread, as do TidyUp and revertchanges after it. The controls belong to the
+    ''' form's thread, so every change to them goes through Invoke.
+    ''' </summary>
     Private Sub CopyTheData()
         ' START TRANSFERINING
-        Logbox.Items.Add(thedate & " ********************** COPY DATA STARTED *************************")
+        Invoke(Sub() Logbox.Items.Add(thedate & " ********************** COPY DATA STARTED *************************"))
         Dim errorcount As Integer = 0
         ' Read again from the text box, this time on the worker thread.
         Dim backupfolder As String = selecteddir.Text
         Try
-            Datasheetok.Text = "RESTORING DATASHEETS NOW ..........."
-            Datasheetok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Datasheetok.Text = "RESTORING DATASHEETS NOW ..........."
+                       Datasheetok.ForeColor = Color.Yellow
+                   End Sub)
             ' CopyFile is called without overwrite, so it throws if the destination already
             ' exists. This step relies on Backupupold having renamed the current file out of the
             ' way first.
             My.Computer.FileSystem.CopyFile(backupfolder + "/Datasheets.bak", Form1.localpath + "/Datasheets.accdb")
-            Datasheetok.Text = "STATUS - OK - File Has Been restored as requested"
-            Datasheetok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Datasheets.accdb has been restored")
+            Invoke(Sub()
+                       Datasheetok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Datasheetok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Datasheets.accdb has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE DATASHEETS.ACCDB")
-            Logbox.Items.Add(ex.Message)
-            Datasheetok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Datasheetok.ForeColor = Color.Red
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE DATASHEETS.ACCDB")
+                       Logbox.Items.Add(ex.Message)
+                       Datasheetok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Datasheetok.ForeColor = Color.Red
+                       errorcount += 1
+                   End Sub)
         End Try
         ' Ten steps of 10 bring the bar exactly to its Maximum of 100. The settings.ini and Conn
         ' steps share the last one. A Value above Maximum throws, and Restorenow is disabled once
         ' a run ends.
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            Gamesok.Text = "RESTORING DATA NOW ..........."
-            Gamesok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Gamesok.Text = "RESTORING DATA NOW ..........."
+                       Gamesok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyFile(backupfolder + "/Games.bak", Form1.localpath + "/Games.accdb")
-            Gamesok.Text = "STATUS - OK - File Has Been restored as requested"
-            Gamesok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Games.accdb file has been restored")
+            Invoke(Sub()
+                       Gamesok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Gamesok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Games.accdb file has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE GAMES.ACCDB")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            Gamesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Gamesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE GAMES.ACCDB")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       Gamesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Gamesok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            Notesok.Text = "RESTORING DATA NOW ..........."
-            Notesok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Notesok.Text = "RESTORING DATA NOW ..........."
+                       Notesok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyFile(backupfolder + "/Notes.bak", Form1.localpath + "/Notes.accdb")
-            Notesok.Text = "STATUS - OK - File Has Been restored as requested"
-            Notesok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Notes.accdb file has been restored")
+            Invoke(Sub()
+                       Notesok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Notesok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Notes.accdb file has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE notes.ACCDB")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            Notesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
-            Notesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE notes.ACCDB")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       Notesok.Text = "FAILED - SEE NOTES FOR ERROR MESSASGE"
+                       Notesok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            Repairsok.Text = "RESTORING DATA NOW ..........."
-            Repairsok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Repairsok.Text = "RESTORING DATA NOW ..........."
+                       Repairsok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyFile(backupfolder + "/Repairs.bak", Form1.localpath + "/Repairs.accdb")
-            Repairsok.Text = "STATUS - OK - File Has Been restored as requested"
-            Repairsok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Repairs.accdb file has been restored")
+            Invoke(Sub()
+                       Repairsok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Repairsok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Repairs.accdb file has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE REPAIRS.ACCDB")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            Repairsok.Text = "FAILED - SEE repairs FOR ERROR MESSASGE"
-            Repairsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE REPAIRS.ACCDB")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       Repairsok.Text = "FAILED - SEE repairs FOR ERROR MESSASGE"
+                       Repairsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            romsok.Text = "RESTORING DATA NOW ..........."
-            romsok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       romsok.Text = "RESTORING DATA NOW ..........."
+                       romsok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyFile(backupfolder + "/Roms.bak", Form1.localpath + "/Roms.accdb")
-            romsok.Text = "STATUS - OK - File Has Been restored as requested"
-            romsok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Roms.accdb file has been restored")
+            Invoke(Sub()
+                       romsok.Text = "STATUS - OK - File Has Been restored as requested"
+                       romsok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Roms.accdb file has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE ROMS.ACCDB")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            romsok.Text = "FAILED - SEE roms FOR ERROR MESSASGE"
-            romsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE ROMS.ACCDB")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       romsok.Text = "FAILED - SEE roms FOR ERROR MESSASGE"
+                       romsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            Settingsok.Text = "RESTORING DATA NOW ..........."
-            Settingsok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Settingsok.Text = "RESTORING DATA NOW ..........."
+                       Settingsok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyFile(backupfolder + "/Settings.bak", Form1.localpath + "/Settings.accdb")
-            Settingsok.Text = "STATUS - OK - File Has Been restored as requested"
-            Settingsok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Settings.accdb file has been restored")
+            Invoke(Sub()
+                       Settingsok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Settingsok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Settings.accdb file has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE SETTINGS.ACCDB")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            Settingsok.Text = "FAILED - SEE SETTINGS FOR ERROR MESSASGE"
-            Settingsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE SETTINGS.ACCDB")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       Settingsok.Text = "FAILED - SEE SETTINGS FOR ERROR MESSASGE"
+                       Settingsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            Imagesok.Text = "RESTORING DATA NOW ..........."
-            Imagesok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Imagesok.Text = "RESTORING DATA NOW ..........."
+                       Imagesok.ForeColor = Color.Yellow
+                   End Sub)
             ' CopyDirectory without overwrite merges into an existing folder but throws if any
             ' file it copies already exists there. It relies on the current folder having been
             ' renamed away first.
             My.Computer.FileSystem.CopyDirectory(backupfolder + "/IMG", Form1.localpath + "/Images")
-            Imagesok.Text = "STATUS - OK - File Has Been restored as requested"
-            Imagesok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Images Folder has been restored")
+            Invoke(Sub()
+                       Imagesok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Imagesok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Images Folder has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO TRANFER IMAGES FOLDER")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            Imagesok.Text = "FAILED - SEE images FOR ERROR MESSASGE"
-            Imagesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO TRANFER IMAGES FOLDER")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       Imagesok.Text = "FAILED - SEE images FOR ERROR MESSASGE"
+                       Imagesok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            Docsok.Text = "RESTORING DATA NOW ..........."
-            Docsok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Docsok.Text = "RESTORING DATA NOW ..........."
+                       Docsok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyDirectory(backupfolder + "/DOC", Form1.localpath + "/Documents")
-            Docsok.Text = "STATUS - OK - File Has Been restored as requested"
-            Docsok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Documents Folder has been restored")
+            Invoke(Sub()
+                       Docsok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Docsok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Documents Folder has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO TRANFER DOCUMENTS FOLDER")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            Docsok.Text = "FAILED - SEE docs FOR ERROR MESSASGE"
-            Docsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO TRANFER DOCUMENTS FOLDER")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       Docsok.Text = "FAILED - SEE docs FOR ERROR MESSASGE"
+                       Docsok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            Dataok.Text = "RESTORING DATA NOW ..........."
-            Dataok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       Dataok.Text = "RESTORING DATA NOW ..........."
+                       Dataok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyDirectory(backupfolder + "/DAT", Form1.localpath + "/Data")
-            Dataok.Text = "STATUS - OK - File Has Been restored as requested"
-            Dataok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Data Folder has been restored")
+            Invoke(Sub()
+                       Dataok.Text = "STATUS - OK - File Has Been restored as requested"
+                       Dataok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Data Folder has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO TRANFER DATA FOLDER")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            Dataok.Text = "FAILED - SEE data FOR ERROR MESSASGE"
-            Dataok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO TRANFER DATA FOLDER")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       Dataok.Text = "FAILED - SEE data FOR ERROR MESSASGE"
+                       Dataok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
         Try
-            filesok.Text = "RESTORING DATA NOW ..........."
-            filesok.ForeColor = Color.Yellow
+            Invoke(Sub()
+                       filesok.Text = "RESTORING DATA NOW ..........."
+                       filesok.ForeColor = Color.Yellow
+                   End Sub)
             My.Computer.FileSystem.CopyFile(backupfolder + "/settingsini.bak", Form1.localpath + "/settings.ini")
-            filesok.Text = "STATUS - OK - File Has Been restored as requested"
-            filesok.ForeColor = Color.Green
-            Logbox.Items.Add(thedate & " - Settings.ini file has been restored")
+            Invoke(Sub()
+                       filesok.Text = "STATUS - OK - File Has Been restored as requested"
+                       filesok.ForeColor = Color.Green
+                       Logbox.Items.Add(thedate & " - Settings.ini file has been restored")
+                   End Sub)
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE SETTINGS.INI")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            filesok.Text = "FAILED - SEE images FOR ERROR MESSASGE"
-            filesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE SETTINGS.INI")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       filesok.Text = "FAILED - SEE images FOR ERROR MESSASGE"
+                       filesok.ForeColor = Color.Red
+                   End Sub)
         End Try
         Try
             ' Conn.bak is optional. If it exists but cannot be copied, that counts as an error and
             ' is shown on filesok.
             If My.Computer.FileSystem.FileExists(backupfolder + "/Conn.bak") Then
                 My.Computer.FileSystem.CopyFile(backupfolder + "/conn.bak", Form1.localpath + "/conn.djl")
-                Logbox.Items.Add(thedate & " - conn.djl file has been restored")
+                Invoke(Sub() Logbox.Items.Add(thedate & " - conn.djl file has been restored"))
             Else
-                Logbox.Items.Add(thedate & " - Conn file not found - NO big deal assume stand alone version")
+                Invoke(Sub() Logbox.Items.Add(thedate & " - Conn file not found - NO big deal assume stand alone version"))
             End If
 
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - FAILED TO RESTORE CONN.DJL")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
-            filesok.Text = "FAILED - SEE images FOR ERROR MESSASGE"
-            filesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - FAILED TO RESTORE CONN.DJL")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                       filesok.Text = "FAILED - SEE images FOR ERROR MESSASGE"
+                       filesok.ForeColor = Color.Red
+                   End Sub)
         End Try
-        doneyet.Value = doneyet.Value + 10
+        Invoke(Sub() doneyet.Value = doneyet.Value + 10)
 
         '--- DID ANYTHING FAIL ?????
         If errorcount > 0 Then
-            MessageBox.Show("There has been error whilst trying to copy data across - Going to try and revert changes", "Restore Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Invoke(Sub() MessageBox.Show("There has been error whilst trying to copy data across - Going to try and revert changes", "Restore Error", MessageBoxButtons.OK, MessageBoxIcon.Error))
             revertchanges()
         Else
             TidyUp()
@@ -517,7 +579,7 @@ Public Class Restores
 
     Private Sub TidyUp()
         ' OK THEN LETS DELETE OLD STUFF
-        Logbox.Items.Add(thedate & " ********************** BACKUP COMPLETE SUCCESSFULLY - TIDY UP STARTED *************************")
+        Invoke(Sub() Logbox.Items.Add(thedate & " ********************** BACKUP COMPLETE SUCCESSFULLY - TIDY UP STARTED *************************"))
         Dim thisdir As String
         Dim errorcount As Integer = 0
         Dim seldir As String = Form1.localpath
@@ -527,107 +589,129 @@ Public Class Restores
             ' "X\Datasheets.accdb" becomes "X\Datasheets.old".
             thisdir = datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
             My.Computer.FileSystem.DeleteFile(thisdir)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Datahseets.old")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Datahseets.old"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD DATASHEETS.OLD !!")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD DATASHEETS.OLD !!")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             thisdir = gamesdata.Replace("Games.accdb", "Games.old")
             My.Computer.FileSystem.DeleteFile(thisdir)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Games.old")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Games.old"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD GAMES.OLD !!")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD GAMES.OLD !!")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             thisdir = notesdata.Replace("Notes.accdb", "Notes.old")
             My.Computer.FileSystem.DeleteFile(thisdir)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Notes.old")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Notes.old"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD NOTES.OLD !!")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD NOTES.OLD !!")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             thisdir = repairdata.Replace("Repairs.accdb", "Repairs.old")
             My.Computer.FileSystem.DeleteFile(thisdir)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Repairs.old")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Repairs.old"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD OLD REPAIRS.OLD !!")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD OLD REPAIRS.OLD !!")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             thisdir = romsdata.Replace("Roms.accdb", "Roms.old")
             My.Computer.FileSystem.DeleteFile(thisdir)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Roms.old")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Roms.old"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD OLD Roms.OLD !!")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD OLD Roms.OLD !!")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             thisdir = settingsdata.Replace("Settings.accdb", "Settings.old")
             My.Computer.FileSystem.DeleteFile(thisdir)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Settings.old")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Settings.old"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD OLD Settings.OLD !!")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD OLD Settings.OLD !!")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             My.Computer.FileSystem.DeleteFile(seldir + "/settingsini.old")
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Settingsini.old")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Settingsini.old"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD Settings.OLD !!")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD Settings.OLD !!")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             ' DeleteAllContents removes the folder along with everything below it.
             My.Computer.FileSystem.DeleteDirectory(dataloc + "/Data-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of data folder")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of data folder"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD DATA-OLD")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD DATA-OLD")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             My.Computer.FileSystem.DeleteDirectory(docdata + "/Documents-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of documents folder")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of documents folder"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD Documents-OLD")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD Documents-OLD")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
         Try
             My.Computer.FileSystem.DeleteDirectory(picdata + "/Images-old", FileIO.DeleteDirectoryOption.DeleteAllContents)
-            Logbox.Items.Add(thedate & " - Removed Our Backup of Images folder")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Images folder"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD IMAGES-OLD")
-            Logbox.Items.Add(ex.Message)
-            errorcount += 1
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - COULD NOT REMOVE OLD IMAGES-OLD")
+                       Logbox.Items.Add(ex.Message)
+                       errorcount += 1
+                   End Sub)
         End Try
 
         ' OK WE ARE DONE HERE 
-        Timer1.Stop()
-        Timer2.Stop()
-        bepatient.Visible = False
-        ' Restore.txt is written before the completion line below is added, so the file ends with
-        ' the tidy-up entries.
-        Savelog()
-        If Logbox.Items.Count > 0 Then Logbox.Invoke(Sub() Logbox.SelectedIndex = Logbox.Items.Count - 1)
-        ' TELL USER EVERYTHING IA OK AND COMPLETE
-        Logbox.Items.Add(thedate & " ********************** OPORATION COMPLETE *************************")
-        MessageBox.Show("Restore has been completed successfully", "Restore Console", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        ' Disabled so the restore cannot run twice in this form. backupdone then makes closing
-        ' this form close Form1 as well.
-        Restorenow.Enabled = False
-        cantexitout = 0
-        backupdone = 1
+        Invoke(Sub()
+                   Timer1.Stop()
+                   Timer2.Stop()
+                   bepatient.Visible = False
+                   ' Restore.txt is written before the completion line below is added, so the file ends with
+                   ' the tidy-up entries.
+                   Savelog()
+                   If Logbox.Items.Count > 0 Then Logbox.SelectedIndex = Logbox.Items.Count - 1
+                   ' TELL USER EVERYTHING IA OK AND COMPLETE
+                   Logbox.Items.Add(thedate & " ********************** OPORATION COMPLETE *************************")
+                   MessageBox.Show("Restore has been completed successfully", "Restore Console", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                   ' Disabled so the restore cannot run twice in this form. backupdone then makes closing
+                   ' this form close Form1 as well.
+                   Restorenow.Enabled = False
+                   cantexitout = 0
+                   backupdone = 1
+               End Sub)
     End Sub
 
     Private Sub revertchanges()
@@ -638,104 +722,127 @@ Public Class Restores
             ' This throws if Games.accdb already exists, which happens when the copy step wrote it
             ' before another step failed. The error is only logged.
             My.Computer.FileSystem.RenameFile(thisdir, "Games.accdb")
-            Logbox.Items.Add(thedate & " - REVERTED Games Data Renamed to Games.accdb")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Games Data Renamed to Games.accdb"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - GAMES DATA COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - GAMES DATA COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             thisdir = Form1.datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Datasheets.accdb")
-            Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Datasheets.accdb")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Datasheets.accdb"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - DATASHEETS DATA COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - DATASHEETS DATA COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             thisdir = Form1.notesdata.Replace("Notes.accdb", "Notes.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Notes.accdb")
-            Logbox.Items.Add(thedate & " - REVERTED Notes Data Renamed to notes.accdb")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Notes Data Renamed to notes.accdb"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - NOTES DATA COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - NOTES DATA COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             thisdir = Form1.repairdata.Replace("Repairs.accdb", "Repairs.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Repairs.accdb")
-            Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Repairs.accdb")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Repairs.accdb"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - REPAIRS DATA COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - REPAIRS DATA COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             thisdir = Form1.romsdata.Replace("Roms.accdb", "Roms.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Roms.accdb")
-            Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Roms.accdb")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Roms.accdb"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - ROMS DATA COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - ROMS DATA COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             thisdir = Form1.settingsdata.Replace("Settings.accdb", "Settings.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Settings.accdb")
-            Logbox.Items.Add(thedate & " - REVERTED Settings Data Renamed to Settings.accdb")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Settings Data Renamed to Settings.accdb"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - SETTINGS DATA COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - SETTINGS DATA COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             My.Computer.FileSystem.RenameFile(Form1.localpath + "settingsini.old", "settings.ini")
-            Logbox.Items.Add(thedate & " - REVERTED settings Renamed to settings.ini")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED settings Renamed to settings.ini"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - SETTINGS.INI DATA COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - SETTINGS.INI DATA COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             ' PUT THE CONN FILE BACK
             If My.Computer.FileSystem.FileExists(Form1.localpath + "conn.old") Then
                 My.Computer.FileSystem.RenameFile(Form1.localpath + "conn.old", "conn.djl")
-                Logbox.Items.Add(thedate & " - REVRETED conn.old Renamed to conn.djl")
+                Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED conn.old Renamed to conn.djl"))
             Else
-                Logbox.Items.Add(thedate & " - Conn file not found so this is not a network version - No worries not needed")
+                Invoke(Sub() Logbox.Items.Add(thedate & " - Conn file not found so this is not a network version - No worries not needed"))
             End If
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " - ERROR - CONN COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add(ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " - ERROR - CONN COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add(ex.Message)
+                   End Sub)
         End Try
         Try
             My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Data-old", "Data")
-            Logbox.Items.Add(thedate & " - REVRETED Data Folder Renamed to data")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED Data Folder Renamed to data"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - DATA FOLDER COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add("Error includes :- " + ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - DATA FOLDER COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add("Error includes :- " + ex.Message)
+                   End Sub)
         End Try
         Try
             My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Images-old", "Images")
-            Logbox.Items.Add(thedate & " - REVRETED Images Folder Renamed to images")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED Images Folder Renamed to images"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - IMAGES FOLDER COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add("Error includes :- " + ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - IMAGES FOLDER COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add("Error includes :- " + ex.Message)
+                   End Sub)
         End Try
         Try
             My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Documents-old", "Documents")
-            Logbox.Items.Add(thedate & " - REVRETED Documents Folder Renamed to Documents")
+            Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED Documents Folder Renamed to Documents"))
         Catch ex As Exception
-            Logbox.Items.Add(thedate & " ERROR - DOCUMENTS FOLDER COULD NOT BE MODIFIED !!")
-            Logbox.Items.Add("Error includes :- " + ex.Message)
+            Invoke(Sub()
+                       Logbox.Items.Add(thedate & " ERROR - DOCUMENTS FOLDER COULD NOT BE MODIFIED !!")
+                       Logbox.Items.Add("Error includes :- " + ex.Message)
+                   End Sub)
         End Try
 
         ' END OF ATTEMPTS - OK FINISH OFF 
-        Logbox.Items.Add(thedate & " There may be errors if the syetem did not restore correctly - Restart the sytem and check its ok")
-        Timer1.Stop()
-        Timer2.Stop()
-        bepatient.Visible = False
-        Savelog()
-        ' Reset the closing state here; TidyUp sets the same values again.
-        cantexitout = 0
-        backupdone = 1
-        ' TidyUp then deletes whatever .old files and -old folders are still present. It saves the
-        ' log again and sets the same closing state as a successful run.
-        TidyUp()
+        Invoke(Sub()
+                   Logbox.Items.Add(thedate & " There may be errors if the syetem did not restore correctly - Restart the sytem and check its ok")
+                   Timer1.Stop()
+                   Timer2.Stop()
+                   bepatient.Visible = False
+                   Savelog()
+                   ' Whatever could not be renamed back stays as a .old file or -old folder, so no
+                   ' data is deleted after a failed copy. The closing state is that of a finished run.
+                   cantexitout = 0
+                   backupdone = 1
+                   Restorenow.Enabled = False
+               End Sub)
     End Sub
 
     Private Sub Savelog()

@@ -22,8 +22,6 @@ Public Class VersionCheck
     Private Sub Actualload()
         doneyet.Maximum = 100
 
-        CheckForIllegalCrossThreadCalls = False
-
         Dim replacetext As String = "Verison V1.1 - No upgrade or restructure needed to database"
         Datasheetok.Text = replacetext
         Datasheetok.ForeColor = Color.Green
@@ -63,14 +61,17 @@ Public Class VersionCheck
     End Sub
     ''' <summary>
     ''' Runs on updateThread. Each folder step has its own Try, so a failure marks that step ERROR
-    ''' and the later steps still run.
+    ''' and the later steps still run. The controls belong to the form's thread, so every change
+    ''' to them goes through Invoke.
     ''' </summary>
     Private Sub CorrectData()
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub() doneyet.Value = Convert.ToInt32(countcomplete))
 
         Try
-            Imagesok.Text = "Checking / Correcting please wait ...................."
-            Imagesok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Imagesok.Text = "Checking / Correcting please wait ...................."
+                       Imagesok.ForeColor = Color.Red
+                   End Sub)
 
             If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/Images/Images") Then
                 Dim source As String = "c:/programdata/syvovex arcadebase/Images/Images"
@@ -82,115 +83,141 @@ Public Class VersionCheck
                 ' The nested folder is kept under the parent as "OLD", not deleted. Another folder
                 ' already named OLD makes the rename throw, and the step shows ERROR.
                 My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/Images/Images", "OLD")
-                imagestatus.Text = "OK"
-                imagestatus.ForeColor = Color.Green
-                Imagesok.Text = "Images Folder Incorrect (Has Now Been Fixed !)"
-                Imagesok.ForeColor = Color.Green
-                countcomplete = countcomplete + 10
+                Invoke(Sub()
+                           imagestatus.Text = "OK"
+                           imagestatus.ForeColor = Color.Green
+                           Imagesok.Text = "Images Folder Incorrect (Has Now Been Fixed !)"
+                           Imagesok.ForeColor = Color.Green
+                           countcomplete = countcomplete + 10
 
-                doneyet.Value = Convert.ToInt32(countcomplete)
+                           doneyet.Value = Convert.ToInt32(countcomplete)
+                       End Sub)
             Else
 
-                Imagesok.Text = "Images Folder Correct No Action required"
-                Imagesok.ForeColor = Color.Green
-                imagestatus.Text = "OK"
-                imagestatus.ForeColor = Color.Green
-                countcomplete = countcomplete + 10
+                Invoke(Sub()
+                           Imagesok.Text = "Images Folder Correct No Action required"
+                           Imagesok.ForeColor = Color.Green
+                           imagestatus.Text = "OK"
+                           imagestatus.ForeColor = Color.Green
+                           countcomplete = countcomplete + 10
 
-                doneyet.Value = Convert.ToInt32(countcomplete)
+                           doneyet.Value = Convert.ToInt32(countcomplete)
+                       End Sub)
             End If
 
         Catch ex As Exception
-            Imagesok.Text = "ERROR"
-            Imagesok.ForeColor = Color.Red
-            imagestatus.Text = "ERROR"
-            imagestatus.ForeColor = Color.Red
-            ' Errors are flagged as 1, not counted, so several failures look the same as one.
-            errorcount = 1
-            MsgBox("There was a major error and the upgrade could not be done !!" & vbCrLf & vbCrLf & "Please take a screen shot of this error and email support@helpdesk.example" & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Sofwatre may not run correctly until this has been dealt with. This error should NOT have happened !")
+            Invoke(Sub()
+                       Imagesok.Text = "ERROR"
+                       Imagesok.ForeColor = Color.Red
+                       imagestatus.Text = "ERROR"
+                       imagestatus.ForeColor = Color.Red
+                       ' Errors are flagged as 1, not counted, so several failures look the same as one.
+                       errorcount = 1
+                       MsgBox("There was a major error and the upgrade could not be done !!" & vbCrLf & vbCrLf & "Please take a screen shot of this error and email support@helpdesk.example" & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Sofwatre may not run correctly until this has been dealt with. This error should NOT have happened !")
+                   End Sub)
         End Try
 
 
 
         Try
-            Docsok.Text = "Checking / Correcting please wait ...................."
-            Docsok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Docsok.Text = "Checking / Correcting please wait ...................."
+                       Docsok.ForeColor = Color.Red
+                   End Sub)
             If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/Documents/Documents") Then
                 Dim source As String = "c:/programdata/syvovex arcadebase/Documents/Documents"
                 Dim destination As String = "c:/programdata/syvovex arcadebase/Documents"
                 My.Computer.FileSystem.CopyDirectory(source, destination)
                 My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/Documents/Documents", "OLD")
-                docsstatus.Text = "OK"
-                docsstatus.ForeColor = Color.Green
-                Docsok.Text = "Documents Folder Incorrect (Has Now Been Fixed !)"
-                Docsok.ForeColor = Color.Green
-                countcomplete = countcomplete + 10
-                doneyet.Value = Convert.ToInt32(countcomplete)
+                Invoke(Sub()
+                           docsstatus.Text = "OK"
+                           docsstatus.ForeColor = Color.Green
+                           Docsok.Text = "Documents Folder Incorrect (Has Now Been Fixed !)"
+                           Docsok.ForeColor = Color.Green
+                           countcomplete = countcomplete + 10
+                           doneyet.Value = Convert.ToInt32(countcomplete)
+                       End Sub)
             Else
-                Docsok.Text = "Documents Folder Correct No Action required"
-                Docsok.ForeColor = Color.Green
-                docsstatus.Text = "OK"
-                docsstatus.ForeColor = Color.Green
-                countcomplete = countcomplete + 10
-                doneyet.Value = Convert.ToInt32(countcomplete)
+                Invoke(Sub()
+                           Docsok.Text = "Documents Folder Correct No Action required"
+                           Docsok.ForeColor = Color.Green
+                           docsstatus.Text = "OK"
+                           docsstatus.ForeColor = Color.Green
+                           countcomplete = countcomplete + 10
+                           doneyet.Value = Convert.ToInt32(countcomplete)
+                       End Sub)
             End If
 
         Catch ex As Exception
-            Docsok.Text = "ERROR"
-            Docsok.ForeColor = Color.Red
-            docsstatus.Text = "ERROR"
-            docsstatus.ForeColor = Color.Red
-            errorcount = 1
-            MsgBox("There was a major error and the upgrade could not be done !!" & vbCrLf & vbCrLf & "Please take a screen shot of this error and email support@helpdesk.example" & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Sofwatre may not run correctly until this has been dealt with. This error should NOT have happened !")
+            Invoke(Sub()
+                       Docsok.Text = "ERROR"
+                       Docsok.ForeColor = Color.Red
+                       docsstatus.Text = "ERROR"
+                       docsstatus.ForeColor = Color.Red
+                       errorcount = 1
+                       MsgBox("There was a major error and the upgrade could not be done !!" & vbCrLf & vbCrLf & "Please take a screen shot of this error and email support@helpdesk.example" & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Sofwatre may not run correctly until this has been dealt with. This error should NOT have happened !")
+                   End Sub)
         End Try
 
 
         Try
-            Dataok.Text = "Checking / Correcting please wait ...................."
-            Dataok.ForeColor = Color.Red
+            Invoke(Sub()
+                       Dataok.Text = "Checking / Correcting please wait ...................."
+                       Dataok.ForeColor = Color.Red
+                   End Sub)
             If My.Computer.FileSystem.DirectoryExists("c:/programdata/syvovex arcadebase/Data/Data") Then
                 Dim source As String = "c:/programdata/syvovex arcadebase/Data/Data"
                 Dim destination As String = "c:/programdata/syvovex arcadebase/Data"
                 My.Computer.FileSystem.CopyDirectory(source, destination)
                 My.Computer.FileSystem.RenameDirectory("c:/programdata/syvovex arcadebase/Data/Data", "OLD")
-                datastatus.Text = "OK"
-                datastatus.ForeColor = Color.Green
-                Dataok.Text = "Data Folder Incorrect (Has Now Been Fixed !)"
-                Dataok.ForeColor = Color.Green
-                countcomplete = countcomplete + 10
-                doneyet.Value = Convert.ToInt32(countcomplete)
+                Invoke(Sub()
+                           datastatus.Text = "OK"
+                           datastatus.ForeColor = Color.Green
+                           Dataok.Text = "Data Folder Incorrect (Has Now Been Fixed !)"
+                           Dataok.ForeColor = Color.Green
+                           countcomplete = countcomplete + 10
+                           doneyet.Value = Convert.ToInt32(countcomplete)
+                       End Sub)
             Else
-                Dataok.Text = "Data Folder Correct No Action required"
-                Dataok.ForeColor = Color.Green
-                datastatus.Text = "OK"
-                datastatus.ForeColor = Color.Green
-                countcomplete = countcomplete + 10
-                doneyet.Value = Convert.ToInt32(countcomplete)
+                Invoke(Sub()
+                           Dataok.Text = "Data Folder Correct No Action required"
+                           Dataok.ForeColor = Color.Green
+                           datastatus.Text = "OK"
+                           datastatus.ForeColor = Color.Green
+                           countcomplete = countcomplete + 10
+                           doneyet.Value = Convert.ToInt32(countcomplete)
+                       End Sub)
             End If
 
         Catch ex As Exception
-            Dataok.Text = "ERROR"
-            Dataok.ForeColor = Color.Red
-            datastatus.Text = "ERROR"
-            datastatus.ForeColor = Color.Red
-            errorcount = 1
-            MsgBox("There was a major error and the upgrade could not be done !!" & vbCrLf & vbCrLf & "Please take a screen shot of this error and email support@helpdesk.example" & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Sofwatre may not run correctly until this has been dealt with. This error should NOT have happened !")
+            Invoke(Sub()
+                       Dataok.Text = "ERROR"
+                       Dataok.ForeColor = Color.Red
+                       datastatus.Text = "ERROR"
+                       datastatus.ForeColor = Color.Red
+                       errorcount = 1
+                       MsgBox("There was a major error and the upgrade could not be done !!" & vbCrLf & vbCrLf & "Please take a screen shot of this error and email support@helpdesk.example" & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Sofwatre may not run correctly until this has been dealt with. This error should NOT have happened !")
+                   End Sub)
         End Try
 
-        filesok.Text = "Checking / Correcting please wait ...................."
-        filesok.ForeColor = Color.Red
-        filesok.Text = "Files Correct No Action required"
-        filesok.ForeColor = Color.Green
-        filesstatus.Text = "OK"
-        filesstatus.ForeColor = Color.Green
-        ' The files step always adds its 10, whatever the folder steps did.
-        countcomplete = countcomplete + 10
-        doneyet.Value = Convert.ToInt32(countcomplete)
+        Invoke(Sub()
+                   filesok.Text = "Checking / Correcting please wait ...................."
+                   filesok.ForeColor = Color.Red
+                   filesok.Text = "Files Correct No Action required"
+                   filesok.ForeColor = Color.Green
+                   filesstatus.Text = "OK"
+                   filesstatus.ForeColor = Color.Green
+                   ' The files step always adds its 10, whatever the folder steps did.
+                   countcomplete = countcomplete + 10
+                   doneyet.Value = Convert.ToInt32(countcomplete)
+               End Sub)
 
-        ' The version is saved even when a folder step failed, because errorcount is not checked
-        ' here.
-        My.Settings.oldversion = "1.2"
-        My.Settings.Save()
+        ' The version is saved only when every folder step worked, so a failed step runs again on
+        ' the next start.
+        If errorcount = 0 Then
+            My.Settings.oldversion = "1.2"
+            My.Settings.Save()
+        End If
 
     End Sub
 
