@@ -65,9 +65,10 @@ Public Class Screen3
 
     Private Sub Upgrade()
 
-        ' Path is changed in place, and the trailing slash is needed because the file names
-        ' below are appended directly.
-        path = path + "/Syvovex arcadebase/"
+        ' The trailing slash is needed because the file names below are appended directly. The
+        ' field stays as it was, so Install clicked again finds the same files.
+        Dim path As String = Me.path + "/Syvovex arcadebase/"
+        doneyet.Value = 0
         Try
             ' Five steps of 20 take the bar from 0 to exactly 100; a value above Maximum throws
             ' inside these Try blocks.
@@ -105,6 +106,7 @@ Public Class Screen3
         Catch ex As Exception
             MessageBox.Show("There has been an error copying the main exe over - Cant continue - Sorry !" + Chr(13) + Chr(10) + Chr(13) + Chr(10) + ex.Message, "Upgrade Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Screen1.Close()
+            Exit Sub
         End Try
 
         Try
