@@ -151,6 +151,7 @@ Public Class MenuTests
 
         Assert.Equal({"There has been errors whilst trying to backup current data - System will continue as normal to see if its ok", "There has been error whilst trying to copy data across - Going to try and revert changes"}, texts)
         Assert.True(File.ReadAllText(Home & "Games.old").Contains("Galaga"))
+        Assert.False(File.ReadAllText(Home & "Restore.txt").Contains("'/Data-old'"))
     End Sub
 
     <Fact>

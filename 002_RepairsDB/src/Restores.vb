@@ -320,7 +320,8 @@ Public Class Restores
 
     ''' <summary>
     ''' Runs on its own thread, as do TidyUp and revertchanges after it. The controls belong to the
-    ''' form's thread, so every change to them goes through Invoke.
+    ''' form's thread, so every change to them goes through Invoke. Form1 on this thread would be
+    ''' another, unloaded default instance, so the paths come from the fields borrowed above.
     ''' </summary>
     Private Sub CopyTheData()
         ' START TRANSFERINING
@@ -336,7 +337,7 @@ Public Class Restores
             ' CopyFile is called without overwrite, so it throws if the destination already
             ' exists. This step relies on Backupupold having renamed the current file out of the
             ' way first.
-            My.Computer.FileSystem.CopyFile(backupfolder + "/Datasheets.bak", Form1.localpath + "/Datasheets.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Datasheets.bak", localpath + "/Datasheets.accdb")
             Invoke(Sub()
                        Datasheetok.Text = "STATUS - OK - File Has Been restored as requested"
                        Datasheetok.ForeColor = Color.Green
@@ -360,7 +361,7 @@ Public Class Restores
                        Gamesok.Text = "RESTORING DATA NOW ..........."
                        Gamesok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyFile(backupfolder + "/Games.bak", Form1.localpath + "/Games.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Games.bak", localpath + "/Games.accdb")
             Invoke(Sub()
                        Gamesok.Text = "STATUS - OK - File Has Been restored as requested"
                        Gamesok.ForeColor = Color.Green
@@ -381,7 +382,7 @@ Public Class Restores
                        Notesok.Text = "RESTORING DATA NOW ..........."
                        Notesok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyFile(backupfolder + "/Notes.bak", Form1.localpath + "/Notes.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Notes.bak", localpath + "/Notes.accdb")
             Invoke(Sub()
                        Notesok.Text = "STATUS - OK - File Has Been restored as requested"
                        Notesok.ForeColor = Color.Green
@@ -402,7 +403,7 @@ Public Class Restores
                        Repairsok.Text = "RESTORING DATA NOW ..........."
                        Repairsok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyFile(backupfolder + "/Repairs.bak", Form1.localpath + "/Repairs.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Repairs.bak", localpath + "/Repairs.accdb")
             Invoke(Sub()
                        Repairsok.Text = "STATUS - OK - File Has Been restored as requested"
                        Repairsok.ForeColor = Color.Green
@@ -423,7 +424,7 @@ Public Class Restores
                        romsok.Text = "RESTORING DATA NOW ..........."
                        romsok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyFile(backupfolder + "/Roms.bak", Form1.localpath + "/Roms.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Roms.bak", localpath + "/Roms.accdb")
             Invoke(Sub()
                        romsok.Text = "STATUS - OK - File Has Been restored as requested"
                        romsok.ForeColor = Color.Green
@@ -444,7 +445,7 @@ Public Class Restores
                        Settingsok.Text = "RESTORING DATA NOW ..........."
                        Settingsok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyFile(backupfolder + "/Settings.bak", Form1.localpath + "/Settings.accdb")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/Settings.bak", localpath + "/Settings.accdb")
             Invoke(Sub()
                        Settingsok.Text = "STATUS - OK - File Has Been restored as requested"
                        Settingsok.ForeColor = Color.Green
@@ -468,7 +469,7 @@ Public Class Restores
             ' CopyDirectory without overwrite merges into an existing folder but throws if any
             ' file it copies already exists there. It relies on the current folder having been
             ' renamed away first.
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "/IMG", Form1.localpath + "/Images")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/IMG", localpath + "/Images")
             Invoke(Sub()
                        Imagesok.Text = "STATUS - OK - File Has Been restored as requested"
                        Imagesok.ForeColor = Color.Green
@@ -489,7 +490,7 @@ Public Class Restores
                        Docsok.Text = "RESTORING DATA NOW ..........."
                        Docsok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "/DOC", Form1.localpath + "/Documents")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/DOC", localpath + "/Documents")
             Invoke(Sub()
                        Docsok.Text = "STATUS - OK - File Has Been restored as requested"
                        Docsok.ForeColor = Color.Green
@@ -510,7 +511,7 @@ Public Class Restores
                        Dataok.Text = "RESTORING DATA NOW ..........."
                        Dataok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyDirectory(backupfolder + "/DAT", Form1.localpath + "/Data")
+            My.Computer.FileSystem.CopyDirectory(backupfolder + "/DAT", localpath + "/Data")
             Invoke(Sub()
                        Dataok.Text = "STATUS - OK - File Has Been restored as requested"
                        Dataok.ForeColor = Color.Green
@@ -531,7 +532,7 @@ Public Class Restores
                        filesok.Text = "RESTORING DATA NOW ..........."
                        filesok.ForeColor = Color.Yellow
                    End Sub)
-            My.Computer.FileSystem.CopyFile(backupfolder + "/settingsini.bak", Form1.localpath + "/settings.ini")
+            My.Computer.FileSystem.CopyFile(backupfolder + "/settingsini.bak", localpath + "/settings.ini")
             Invoke(Sub()
                        filesok.Text = "STATUS - OK - File Has Been restored as requested"
                        filesok.ForeColor = Color.Green
@@ -550,7 +551,7 @@ Public Class Restores
             ' Conn.bak is optional. If it exists but cannot be copied, that counts as an error and
             ' is shown on filesok.
             If My.Computer.FileSystem.FileExists(backupfolder + "/Conn.bak") Then
-                My.Computer.FileSystem.CopyFile(backupfolder + "/conn.bak", Form1.localpath + "/conn.djl")
+                My.Computer.FileSystem.CopyFile(backupfolder + "/conn.bak", localpath + "/conn.djl")
                 Invoke(Sub() Logbox.Items.Add(thedate & " - conn.djl file has been restored"))
             Else
                 Invoke(Sub() Logbox.Items.Add(thedate & " - Conn file not found - NO big deal assume stand alone version"))
@@ -582,7 +583,7 @@ Public Class Restores
         Invoke(Sub() Logbox.Items.Add(thedate & " ********************** BACKUP COMPLETE SUCCESSFULLY - TIDY UP STARTED *************************"))
         Dim thisdir As String
         Dim errorcount As Integer = 0
-        Dim seldir As String = Form1.localpath
+        Dim seldir As String = localpath
         Try
             ' String.Replace is case-sensitive and replaces every match, so the stored path must
             ' contain "Datasheets.accdb" in exactly this casing to yield the .old name. Example:
@@ -718,7 +719,7 @@ Public Class Restores
         ' THIS ROUTINGE WILL SIMPLY REVERT ALL BACK TO HOW IT WAS
         Dim thisdir As String = ""
         Try
-            thisdir = Form1.gamesdata.Replace("Games.accdb", "Games.old")
+            thisdir = gamesdata.Replace("Games.accdb", "Games.old")
             ' This throws if Games.accdb already exists, which happens when the copy step wrote it
             ' before another step failed. The error is only logged.
             My.Computer.FileSystem.RenameFile(thisdir, "Games.accdb")
@@ -730,7 +731,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = Form1.datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
+            thisdir = datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Datasheets.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Datasheets.accdb"))
         Catch ex As Exception
@@ -740,7 +741,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = Form1.notesdata.Replace("Notes.accdb", "Notes.old")
+            thisdir = notesdata.Replace("Notes.accdb", "Notes.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Notes.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Notes Data Renamed to notes.accdb"))
         Catch ex As Exception
@@ -750,7 +751,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = Form1.repairdata.Replace("Repairs.accdb", "Repairs.old")
+            thisdir = repairdata.Replace("Repairs.accdb", "Repairs.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Repairs.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Repairs.accdb"))
         Catch ex As Exception
@@ -760,7 +761,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = Form1.romsdata.Replace("Roms.accdb", "Roms.old")
+            thisdir = romsdata.Replace("Roms.accdb", "Roms.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Roms.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Roms.accdb"))
         Catch ex As Exception
@@ -770,7 +771,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = Form1.settingsdata.Replace("Settings.accdb", "Settings.old")
+            thisdir = settingsdata.Replace("Settings.accdb", "Settings.old")
             My.Computer.FileSystem.RenameFile(thisdir, "Settings.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Settings Data Renamed to Settings.accdb"))
         Catch ex As Exception
@@ -780,7 +781,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            My.Computer.FileSystem.RenameFile(Form1.localpath + "settingsini.old", "settings.ini")
+            My.Computer.FileSystem.RenameFile(localpath + "settingsini.old", "settings.ini")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED settings Renamed to settings.ini"))
         Catch ex As Exception
             Invoke(Sub()
@@ -790,8 +791,8 @@ Public Class Restores
         End Try
         Try
             ' PUT THE CONN FILE BACK
-            If My.Computer.FileSystem.FileExists(Form1.localpath + "conn.old") Then
-                My.Computer.FileSystem.RenameFile(Form1.localpath + "conn.old", "conn.djl")
+            If My.Computer.FileSystem.FileExists(localpath + "conn.old") Then
+                My.Computer.FileSystem.RenameFile(localpath + "conn.old", "conn.djl")
                 Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED conn.old Renamed to conn.djl"))
             Else
                 Invoke(Sub() Logbox.Items.Add(thedate & " - Conn file not found so this is not a network version - No worries not needed"))
@@ -803,7 +804,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Data-old", "Data")
+            My.Computer.FileSystem.RenameDirectory(dataloc + "/Data-old", "Data")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED Data Folder Renamed to data"))
         Catch ex As Exception
             Invoke(Sub()
@@ -812,7 +813,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Images-old", "Images")
+            My.Computer.FileSystem.RenameDirectory(dataloc + "/Images-old", "Images")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED Images Folder Renamed to images"))
         Catch ex As Exception
             Invoke(Sub()
@@ -821,7 +822,7 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            My.Computer.FileSystem.RenameDirectory(Form1.dataloc + "/Documents-old", "Documents")
+            My.Computer.FileSystem.RenameDirectory(dataloc + "/Documents-old", "Documents")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVRETED Documents Folder Renamed to Documents"))
         Catch ex As Exception
             Invoke(Sub()
