@@ -5,7 +5,7 @@
 # Each casing of C:, ProgramData and the program's folder that the code names is a link to the one
 # folder, so every path reaches a file through the same folder (exfat-fuse can serve stale data when
 # one file is opened through two casings of its folder).
-# With --data the seven databases are made there from 002_RepairsDB/src/Schema.sql (the .accdb files
+# With --data the seven databases are made there from RepairsDB/Schema.sql (the .accdb files
 # are SQLite files, see stubs/OleDb.vb).
 # Usage: stubs/drive.sh [--data] DIR [PROGRAM.exe [ARGS...]]   runs PROGRAM from DIR under mono
 #        stubs/drive.sh --stop DIR                            unmounts DIR/.drive
@@ -37,7 +37,7 @@ ln -sfn ../.drive/Backups "$dir/C:/Backups"
 ln -sfn C: "$dir/c:"
 if [ $data = 1 ]; then
   for db in Games Repairs Roms Settings Notes Datasheets Parts; do
-    [ -s "$home/$db.accdb" ] || sqlite3 "$home/$db.accdb" < "$here/002_RepairsDB/src/Schema.sql"
+    [ -s "$home/$db.accdb" ] || sqlite3 "$home/$db.accdb" < "$here/RepairsDB/Schema.sql"
   done
 fi
 if [ $# -gt 0 ]; then

@@ -7,7 +7,7 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Module Main
     Public Const Home As String = "C:/ProgramData/Syvovex ArcadeBase/"
-    ReadOnly schema As String = Path.Combine(Path.GetDirectoryName(GetType(Main).Assembly.Location), "../../../../002_RepairsDB/src/Schema.sql")
+    ReadOnly schema As String = Path.Combine(Path.GetDirectoryName(GetType(Main).Assembly.Location), "../../../../RepairsDB/Schema.sql")
 
     ''' <summary>Empties the program's folder and makes the seven databases from Schema.sql.</summary>
     Sub NewData()

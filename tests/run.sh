@@ -8,7 +8,7 @@ run=$root/run/tests
 dotnet build "$root/tests/Tests.vbproj" -c Release -nologo -v q
 "$root/stubs/drive.sh" --stop "$run"
 rm -rf "$run"
-data=; [ -f "$root/002_RepairsDB/src/Schema.sql" ] && data=--data
+data=; [ -f "$root/RepairsDB/Schema.sql" ] && data=--data
 "$root/stubs/drive.sh" $data "$run"
 trap '"$root/stubs/drive.sh" --stop "$run"' EXIT
 cd "$run"
