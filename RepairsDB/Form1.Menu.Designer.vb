@@ -1,6 +1,8 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' The rest of the Datasheets tab, the menu and the form itself.
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -1,6 +1,8 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' The board info panels, the tab control and the Datasheets tab.
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -1,6 +1,8 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' The repair boxes' panel and the Boards tab: its games and roms grids and the colour keys.
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()
         Me.Spare2DataGridViewTextBoxColumn3.Name = "Spare2DataGridViewTextBoxColumn3"
