@@ -53,7 +53,7 @@ Partial Public Class Form1
             GamesTableAdapter.Update(GamesDataSet.Games)
             GamesBindingSource.Position = Math.Min(row, GamesBindingSource.Count - 1)
             CountTheRows()
-            colourgrid2()
+            colourgrids()
         End If
     End Sub
 
@@ -65,7 +65,7 @@ Partial Public Class Form1
         RomsTableAdapter.Fill(RomsDataSet.Roms)
         If id IsNot Nothing Then GamesBindingSource.Position = GamesBindingSource.Find("ID", id)
         CountTheRows()
-        colourgrid2()
+        colourgrids()
     End Sub
 
     Private Sub Refreshbutt_Click(sender As Object, e As EventArgs) Handles Refreshbutt.Click
@@ -97,7 +97,7 @@ Partial Public Class Form1
         If GamesBindingSource.Filter <> filter Then
             FilterFromFirstRow(GamesBindingSource, filter)
             CountTheRows()
-            colourgrid2()
+            colourgrids()
         End If
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public Class Form1
         Next
         refcolourpanel.Visible = showthecolours = "True"
         refrepaircolourpanel.Visible = showtherepaircolours = "True"
-        colourgrid2()
+        colourgrids()
     End Sub
 
     ''' <summary>
@@ -71,7 +71,7 @@ Partial Public Class Form1
     ''' Colours the games rows by Board_Status and the repairs rows by Current_Status, each while
     ''' its colours are switched on in the settings; otherwise the rows stay white.
     ''' </summary>
-    Private Sub colourgrid2()
+    Private Sub colourgrids()
         For Each row As DataGridViewRow In DataGridView1.Rows
             row.DefaultCellStyle.BackColor = StatusColour(showthecolours, row.DataBoundItem("Board_Status").ToString)
         Next

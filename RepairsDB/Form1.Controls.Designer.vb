@@ -27,7 +27,7 @@ Partial Class Form1
     Friend WithEvents Label48 As System.Windows.Forms.Label
     Friend WithEvents boardbutt As System.Windows.Forms.Button
     Friend WithEvents piclist As System.Windows.Forms.ListBox
-    Friend WithEvents deletepicdutt As System.Windows.Forms.Button
+    Friend WithEvents deletepicbutt As System.Windows.Forms.Button
     Friend WithEvents Importimg As System.Windows.Forms.Button
     Friend WithEvents numberfiles As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
@@ -499,9 +499,9 @@ Partial Class Form1
     Friend WithEvents CancelDataButt As Button
     Friend WithEvents BackupDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RestoreDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ForceUpgrdadeOnStartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ABoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReomoteSupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForceUpgradeOnStartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoteSupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SupportContactToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteNote As System.Windows.Forms.Button

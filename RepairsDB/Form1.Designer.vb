@@ -164,9 +164,9 @@ Partial Class Form1
         Me.CancelDataButt = New System.Windows.Forms.Button()
         Me.BackupDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RestoreDatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ForceUpgrdadeOnStartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ABoutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ReomoteSupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ForceUpgradeOnStartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoteSupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SupportContactToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DonateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeleteNote = New System.Windows.Forms.Button()
@@ -218,7 +218,7 @@ Partial Class Form1
         Me.Label48 = New System.Windows.Forms.Label()
         Me.boardbutt = New System.Windows.Forms.Button()
         Me.piclist = New System.Windows.Forms.ListBox()
-        Me.deletepicdutt = New System.Windows.Forms.Button()
+        Me.deletepicbutt = New System.Windows.Forms.Button()
         Me.Importimg = New System.Windows.Forms.Button()
         Me.numberfiles = New System.Windows.Forms.Label()
         Me.Label52 = New System.Windows.Forms.Label()
@@ -750,7 +750,7 @@ Partial Class Form1
         Me.TabPage2.Controls.Add(Me.Pastebutt)
         Me.TabPage2.Controls.Add(Me.Importimg)
         Me.TabPage2.Controls.Add(Me.RenameIMGbutt)
-        Me.TabPage2.Controls.Add(Me.deletepicdutt)
+        Me.TabPage2.Controls.Add(Me.deletepicbutt)
         Me.TabPage2.Controls.Add(Me.RotateBUTT)
         Me.TabPage2.Controls.Add(Me.nextimg)
         Me.TabPage2.Controls.Add(Me.prevpic)
@@ -801,17 +801,17 @@ Partial Class Form1
         Me.RotateBUTT.TabIndex = 3
         Me.RotateBUTT.UseVisualStyleBackColor = True
         '
-        'deletepicdutt
+        'deletepicbutt
         '
-        Me.deletepicdutt.BackgroundImage = My.Resources.Resources.deleteimgbutton
-        Me.deletepicdutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.deletepicdutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.deletepicdutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.deletepicdutt.Location = New System.Drawing.Point(231, 585)
-        Me.deletepicdutt.Name = "deletepicdutt"
-        Me.deletepicdutt.Size = New System.Drawing.Size(70, 70)
-        Me.deletepicdutt.TabIndex = 4
-        Me.deletepicdutt.UseVisualStyleBackColor = True
+        Me.deletepicbutt.BackgroundImage = My.Resources.Resources.deleteimgbutton
+        Me.deletepicbutt.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.deletepicbutt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.deletepicbutt.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.deletepicbutt.Location = New System.Drawing.Point(231, 585)
+        Me.deletepicbutt.Name = "deletepicbutt"
+        Me.deletepicbutt.Size = New System.Drawing.Size(70, 70)
+        Me.deletepicbutt.TabIndex = 4
+        Me.deletepicbutt.UseVisualStyleBackColor = True
         '
         'RenameIMGbutt
         '

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' file paths, fills the six datasets, binds controls to their records and shapes the grids. A
     ''' newer version ends it early, before any of the data setup runs.
     ''' </summary>
-    Private Sub Actuallload()
+    Private Sub Actualload()
         RR6.Sorted = True
         B6.Sorted = True
         romspanel.Visible = False
@@ -583,9 +583,9 @@ Partial Public Class Form1
         TabControl1.SelectTab("TabPage3")
         TabControl1.SelectTab("TabPage1")
 
-        colourgrid2()
+        colourgrids()
 
-        ' This runs after colourgrid2 and leaves the games grid with no selected cell at start,
+        ' This runs after colourgrids and leaves the games grid with no selected cell at start,
         ' even though row 0 was made current above.
         DataGridView1.CurrentCell = Nothing
 

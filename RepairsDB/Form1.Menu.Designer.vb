@@ -160,7 +160,7 @@ Partial Class Form1
         '
         'maintenanceToolStripMenuItem
         '
-        Me.maintenanceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackupDatabaseToolStripMenuItem, Me.RestoreDatabaseToolStripMenuItem, Me.ForceUpgrdadeOnStartToolStripMenuItem})
+        Me.maintenanceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackupDatabaseToolStripMenuItem, Me.RestoreDatabaseToolStripMenuItem, Me.ForceUpgradeOnStartToolStripMenuItem})
         Me.maintenanceToolStripMenuItem.Name = "maintenanceToolStripMenuItem"
         Me.maintenanceToolStripMenuItem.Size = New System.Drawing.Size(88, 20)
         Me.maintenanceToolStripMenuItem.Text = "Maintenance"
@@ -177,11 +177,11 @@ Partial Class Form1
         Me.RestoreDatabaseToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
         Me.RestoreDatabaseToolStripMenuItem.Text = "Restore Database"
         '
-        'ForceUpgrdadeOnStartToolStripMenuItem
+        'ForceUpgradeOnStartToolStripMenuItem
         '
-        Me.ForceUpgrdadeOnStartToolStripMenuItem.Name = "ForceUpgrdadeOnStartToolStripMenuItem"
-        Me.ForceUpgrdadeOnStartToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
-        Me.ForceUpgrdadeOnStartToolStripMenuItem.Text = "Force Upgrdade On Start"
+        Me.ForceUpgradeOnStartToolStripMenuItem.Name = "ForceUpgradeOnStartToolStripMenuItem"
+        Me.ForceUpgradeOnStartToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
+        Me.ForceUpgradeOnStartToolStripMenuItem.Text = "Force Upgrdade On Start"
         '
         'ToolsToolStripMenuItem
         '
@@ -198,16 +198,16 @@ Partial Class Form1
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ABoutToolStripMenuItem, Me.InstructionsToolStripMenuItem, Me.DonateToolStripMenuItem, Me.WebsiteToolStripMenuItem1, Me.SupportContactToolStripMenuItem, Me.ReomoteSupportToolStripMenuItem, Me.ReleaseLogToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.InstructionsToolStripMenuItem, Me.DonateToolStripMenuItem, Me.WebsiteToolStripMenuItem1, Me.SupportContactToolStripMenuItem, Me.RemoteSupportToolStripMenuItem, Me.ReleaseLogToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'ABoutToolStripMenuItem
+        'AboutToolStripMenuItem
         '
-        Me.ABoutToolStripMenuItem.Name = "ABoutToolStripMenuItem"
-        Me.ABoutToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
-        Me.ABoutToolStripMenuItem.Text = "About"
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.AboutToolStripMenuItem.Text = "About"
         '
         'InstructionsToolStripMenuItem
         '
@@ -233,11 +233,11 @@ Partial Class Form1
         Me.SupportContactToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.SupportContactToolStripMenuItem.Text = "Support Contact"
         '
-        'ReomoteSupportToolStripMenuItem
+        'RemoteSupportToolStripMenuItem
         '
-        Me.ReomoteSupportToolStripMenuItem.Name = "ReomoteSupportToolStripMenuItem"
-        Me.ReomoteSupportToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
-        Me.ReomoteSupportToolStripMenuItem.Text = "Reomote Support"
+        Me.RemoteSupportToolStripMenuItem.Name = "RemoteSupportToolStripMenuItem"
+        Me.RemoteSupportToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.RemoteSupportToolStripMenuItem.Text = "Reomote Support"
         '
         'ReleaseLogToolStripMenuItem
         '

@@ -19,9 +19,9 @@ Partial Public Class Form1
         Restores.Show()
     End Sub
 
-    ' Actuallload runs VersionCheck when version is above the stored oldversion, so storing the
+    ' Actualload runs VersionCheck when version is above the stored oldversion, so storing the
     ' earlier version makes the next start upgrade again.
-    Private Sub ForceUpgrdadeOnStartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForceUpgrdadeOnStartToolStripMenuItem.Click
+    Private Sub ForceUpgradeOnStartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForceUpgradeOnStartToolStripMenuItem.Click
         My.Settings.oldversion = "1.1"
         My.Settings.Save()
         MsgBox("The upgrade will run the next time the software starts", MsgBoxStyle.Information, "ArcadeBase")
@@ -31,7 +31,7 @@ Partial Public Class Form1
         Extras.Show()
     End Sub
 
-    Private Sub ABoutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ABoutToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         MsgBox(versiontext & vbCrLf & vbCrLf & "Build Date :- " & builddate, MsgBoxStyle.Information, "About")
     End Sub
 
@@ -44,7 +44,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ReomoteSupportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReomoteSupportToolStripMenuItem.Click
+    Private Sub RemoteSupportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoteSupportToolStripMenuItem.Click
         Try
             System.Diagnostics.Process.Start(localpath + "Remote.exe", remotesupportno)
         Catch ex As Exception

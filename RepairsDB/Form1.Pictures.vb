@@ -111,7 +111,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub deletepicdutt_Click(sender As Object, e As EventArgs) Handles deletepicdutt.Click
+    Private Sub deletepicbutt_Click(sender As Object, e As EventArgs) Handles deletepicbutt.Click
         If piclist.SelectedIndex < 0 Then Exit Sub
         If MsgBox("Are you sure you want to delete " & piclist.SelectedItem & " ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             picbox.BackgroundImage = Nothing

@@ -27,7 +27,7 @@ Partial Public Class Form1
         Next
         TotalCost.Text = "Total Cost £" & cost
 
-        colourgrid2()
+        colourgrids()
         ShowNotes()
     End Sub
 

@@ -159,7 +159,7 @@ Partial Public Class Form1
     ''' Load fires after New has run InitializeComponent, so controls already exist here.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Actuallload()
+        Actualload()
 
     End Sub
 

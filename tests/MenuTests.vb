@@ -184,7 +184,7 @@ Public Class MenuTests
         Dim extras = Repairs_DB.My.MyProject.Forms.Extras
         Dim texts = Answer("OK", "OK", "OK")
         extras.CompareButt.PerformClick()
-        extras.dummfilelocation.Text = folder
+        extras.dummyfilelocation.Text = folder
         extras.dummysizedrop.Text = "1"
         extras.Createdummybutt.PerformClick()
         extras.compfile1text.Text = folder & "/a.bin"
@@ -210,7 +210,7 @@ Public Class MenuTests
         Start().RomToolsToolStripMenuItem.PerformClick()
         Dim extras = Repairs_DB.My.MyProject.Forms.Extras
         Dim texts = Answer("OK", "OK")
-        extras.dummfilelocation.Text = "C:/Backups"
+        extras.dummyfilelocation.Text = "C:/Backups"
         extras.dummysizedrop.Text = ""
         extras.Createdummybutt.PerformClick()
         extras.splitfiletext.Text = "C:/Backups/none.bin"
@@ -254,7 +254,7 @@ Public Class MenuTests
     <Fact>
     Sub ForceUpgradeRunsVersionCheckOnTheNextStart()
         Dim texts = Answer("OK", "OK")
-        Start().ForceUpgrdadeOnStartToolStripMenuItem.PerformClick()
+        Start().ForceUpgradeOnStartToolStripMenuItem.PerformClick()
         Assert.Equal("1.1", Repairs_DB.My.Settings.oldversion)
         Finish()
 
@@ -268,11 +268,11 @@ Public Class MenuTests
     Sub HelpItemsAndExit()
         Dim main = Start()
         Dim texts = Answer("OK", "OK")
-        main.ABoutToolStripMenuItem.PerformClick()
+        main.AboutToolStripMenuItem.PerformClick()
         main.ReleaseLogToolStripMenuItem.PerformClick()
         main.InstructionsToolStripMenuItem.PerformClick()
         main.SupportContactToolStripMenuItem.PerformClick()
-        main.ReomoteSupportToolStripMenuItem.PerformClick()
+        main.RemoteSupportToolStripMenuItem.PerformClick()
         GetType(Control).GetMethod("OnClick", Hidden).Invoke(main.Label59, {EventArgs.Empty})
         Pump()
         main.ExitToolStripMenuItem.PerformClick()
