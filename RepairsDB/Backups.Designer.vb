@@ -48,7 +48,7 @@ Partial Class Backups
         Me.Datasheetok = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Logbox = New System.Windows.Forms.ListBox()
-        Me.Lastbacktuptext = New System.Windows.Forms.Label()
+        Me.Lastbackuptext = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
@@ -300,15 +300,15 @@ Partial Class Backups
         Me.Logbox.Size = New System.Drawing.Size(820, 277)
         Me.Logbox.TabIndex = 58
         '
-        'Lastbacktuptext
+        'Lastbackuptext
         '
-        Me.Lastbacktuptext.AutoSize = True
-        Me.Lastbacktuptext.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Lastbacktuptext.Location = New System.Drawing.Point(12, 38)
-        Me.Lastbacktuptext.Name = "Lastbacktuptext"
-        Me.Lastbacktuptext.Size = New System.Drawing.Size(39, 13)
-        Me.Lastbacktuptext.TabIndex = 59
-        Me.Lastbacktuptext.Text = "Label2"
+        Me.Lastbackuptext.AutoSize = True
+        Me.Lastbackuptext.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Lastbackuptext.Location = New System.Drawing.Point(12, 38)
+        Me.Lastbackuptext.Name = "Lastbackuptext"
+        Me.Lastbackuptext.Size = New System.Drawing.Size(39, 13)
+        Me.Lastbackuptext.TabIndex = 59
+        Me.Lastbackuptext.Text = "Label2"
         '
         'Label21
         '
@@ -422,7 +422,7 @@ Partial Class Backups
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.doneyet)
-        Me.Controls.Add(Me.Lastbacktuptext)
+        Me.Controls.Add(Me.Lastbackuptext)
         Me.Controls.Add(Me.Logbox)
         Me.Controls.Add(Me.filesok)
         Me.Controls.Add(Me.Label16)
@@ -482,7 +482,7 @@ Partial Class Backups
     Friend WithEvents Datasheetok As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Logbox As System.Windows.Forms.ListBox
-    Friend WithEvents Lastbacktuptext As System.Windows.Forms.Label
+    Friend WithEvents Lastbackuptext As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label

@@ -14,19 +14,19 @@ Public Class Backups
     ''' </summary>
     Dim thedate As Date
     Dim backuperror As Integer = 0
-    Dim dir1 As String = Form1.datasheetdata
-    Dim dir2 As String = Form1.gamesdata
-    Dim dir3 As String = Form1.notesdata
-    Dim dir4 As String = Form1.repairdata
-    Dim dir5 As String = Form1.romsdata
-    Dim dir6 As String = Form1.settingsdata
+    Dim datasheetdata As String = Form1.datasheetdata
+    Dim gamesdata As String = Form1.gamesdata
+    Dim notesdata As String = Form1.notesdata
+    Dim repairdata As String = Form1.repairdata
+    Dim romsdata As String = Form1.romsdata
+    Dim settingsdata As String = Form1.settingsdata
     ''' <summary>
     ''' Plain concatenation with no separator, so picdata, docdata and dataloc must already end with
     ''' a backslash.
     ''' </summary>
-    Dim dir7 As String = Form1.picdata & "Images"
-    Dim dir8 As String = Form1.docdata & "Documents"
-    Dim dir9 As String = Form1.dataloc & "Data"
+    Dim imagesfolder As String = Form1.picdata & "Images"
+    Dim documentsfolder As String = Form1.docdata & "Documents"
+    Dim datafolder As String = Form1.dataloc & "Data"
     Dim maindir As String = Form1.localpath
     Dim cantclose As Integer = 0
     Dim thread As System.Threading.Thread
@@ -46,9 +46,9 @@ Public Class Backups
         End If
         thedate = Now
         If My.Settings.lastbackup = Nothing Then
-            Lastbacktuptext.Text = "There has been no backups done"
+            Lastbackuptext.Text = "There has been no backups done"
         Else
-            Lastbacktuptext.Text = "The last backup was completeed on :- " & lastbackup
+            Lastbackuptext.Text = "The last backup was completeed on :- " & lastbackup
         End If
         Logbox.Items.Add(thedate & " - Last Good Backup Date = " & lastbackup)
         Logbox.Items.Add(thedate & " - Waiting for input")
@@ -140,12 +140,12 @@ Public Class Backups
             ' Each item follows the same pattern. The label goes yellow while copying and green on
             ' success. A missing source or any exception adds one to backuperror, turns the label
             ' red and writes a log line. One failed item never stops the items after it.
-            If My.Computer.FileSystem.FileExists(dir1) = True Then
+            If My.Computer.FileSystem.FileExists(datasheetdata) = True Then
                 Invoke(Sub()
                            Datasheetok.Text = "BACKING UP DATA NOW ..........."
                            Datasheetok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyFile(dir1, selectedfolder & "/" & foldername & "/Datasheets.bak")
+                My.Computer.FileSystem.CopyFile(datasheetdata, selectedfolder & "/" & foldername & "/Datasheets.bak")
                 Invoke(Sub()
                            Datasheetok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Datasheetok.ForeColor = Color.Green
@@ -177,12 +177,12 @@ Public Class Backups
                    doneyet.Value = Convert.ToInt32(countcomplete)
                End Sub)
         Try
-            If My.Computer.FileSystem.FileExists(dir2) = True Then
+            If My.Computer.FileSystem.FileExists(gamesdata) = True Then
                 Invoke(Sub()
                            Gamesok.Text = "BACKING UP DATA NOW ..........."
                            Gamesok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyFile(dir2, selectedfolder & "/" & foldername & "/Games.bak")
+                My.Computer.FileSystem.CopyFile(gamesdata, selectedfolder & "/" & foldername & "/Games.bak")
                 Invoke(Sub()
                            Gamesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Gamesok.ForeColor = Color.Green
@@ -212,12 +212,12 @@ Public Class Backups
                    doneyet.Value = Convert.ToInt32(countcomplete)
                End Sub)
         Try
-            If My.Computer.FileSystem.FileExists(dir3) = True Then
+            If My.Computer.FileSystem.FileExists(notesdata) = True Then
                 Invoke(Sub()
                            Notesok.Text = "BACKING UP DATA NOW ..........."
                            Notesok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyFile(dir3, selectedfolder & "/" & foldername & "/Notes.bak")
+                My.Computer.FileSystem.CopyFile(notesdata, selectedfolder & "/" & foldername & "/Notes.bak")
                 Invoke(Sub()
                            Notesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Notesok.ForeColor = Color.Green
@@ -246,12 +246,12 @@ Public Class Backups
                    doneyet.Value = Convert.ToInt32(countcomplete)
                End Sub)
         Try
-            If My.Computer.FileSystem.FileExists(dir4) = True Then
+            If My.Computer.FileSystem.FileExists(repairdata) = True Then
                 Invoke(Sub()
                            Repairsok.Text = "BACKING UP DATA NOW ..........."
                            Repairsok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyFile(dir4, selectedfolder & "/" & foldername & "/Repairs.bak")
+                My.Computer.FileSystem.CopyFile(repairdata, selectedfolder & "/" & foldername & "/Repairs.bak")
                 Invoke(Sub()
                            Repairsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Repairsok.ForeColor = Color.Green
@@ -280,12 +280,12 @@ Public Class Backups
                    doneyet.Value = Convert.ToInt32(countcomplete)
                End Sub)
         Try
-            If My.Computer.FileSystem.FileExists(dir5) = True Then
+            If My.Computer.FileSystem.FileExists(romsdata) = True Then
                 Invoke(Sub()
                            romsok.Text = "BACKING UP DATA NOW ..........."
                            romsok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyFile(dir5, selectedfolder & "/" & foldername & "/Roms.bak")
+                My.Computer.FileSystem.CopyFile(romsdata, selectedfolder & "/" & foldername & "/Roms.bak")
                 Invoke(Sub()
                            romsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            romsok.ForeColor = Color.Green
@@ -314,12 +314,12 @@ Public Class Backups
                    doneyet.Value = Convert.ToInt32(countcomplete)
                End Sub)
         Try
-            If My.Computer.FileSystem.FileExists(dir6) = True Then
+            If My.Computer.FileSystem.FileExists(settingsdata) = True Then
                 Invoke(Sub()
                            Settingsok.Text = "BACKING UP DATA NOW ..........."
                            Settingsok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyFile(dir6, selectedfolder & "/" & foldername & "/Settings.bak")
+                My.Computer.FileSystem.CopyFile(settingsdata, selectedfolder & "/" & foldername & "/Settings.bak")
                 Invoke(Sub()
                            Settingsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Settingsok.ForeColor = Color.Green
@@ -350,12 +350,12 @@ Public Class Backups
         Try
             ' The three folders are copied whole, with their subfolders, into IMG, DOC and DAT
             ' under the dated folder.
-            If My.Computer.FileSystem.DirectoryExists(dir7) = True Then
+            If My.Computer.FileSystem.DirectoryExists(imagesfolder) = True Then
                 Invoke(Sub()
                            Imagesok.Text = "BACKING UP DATA NOW ..........."
                            Imagesok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyDirectory(dir7, selectedfolder & "/" & foldername & "/IMG")
+                My.Computer.FileSystem.CopyDirectory(imagesfolder, selectedfolder & "/" & foldername & "/IMG")
                 Invoke(Sub()
                            Imagesok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Imagesok.ForeColor = Color.Green
@@ -384,12 +384,12 @@ Public Class Backups
                    doneyet.Value = Convert.ToInt32(countcomplete)
                End Sub)
         Try
-            If My.Computer.FileSystem.DirectoryExists(dir8) = True Then
+            If My.Computer.FileSystem.DirectoryExists(documentsfolder) = True Then
                 Invoke(Sub()
                            Docsok.Text = "BACKING UP DATA NOW ..........."
                            Docsok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyDirectory(dir8, selectedfolder & "/" & foldername & "/DOC")
+                My.Computer.FileSystem.CopyDirectory(documentsfolder, selectedfolder & "/" & foldername & "/DOC")
                 Invoke(Sub()
                            Docsok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Docsok.ForeColor = Color.Green
@@ -418,12 +418,12 @@ Public Class Backups
                    doneyet.Value = Convert.ToInt32(countcomplete)
                End Sub)
         Try
-            If My.Computer.FileSystem.DirectoryExists(dir9) = True Then
+            If My.Computer.FileSystem.DirectoryExists(datafolder) = True Then
                 Invoke(Sub()
                            Dataok.Text = "BACKING UP DATA NOW ..........."
                            Dataok.ForeColor = Color.Yellow
                        End Sub)
-                My.Computer.FileSystem.CopyDirectory(dir9, selectedfolder & "/" & foldername & "/DAT")
+                My.Computer.FileSystem.CopyDirectory(datafolder, selectedfolder & "/" & foldername & "/DAT")
                 Invoke(Sub()
                            Dataok.Text = "STATUS - OK - File Has Been Backed up as requested"
                            Dataok.ForeColor = Color.Green

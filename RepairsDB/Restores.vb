@@ -78,7 +78,7 @@ Public Class Restores
         End If
     End Sub
 
-    Private Sub Backupnow_Click(sender As Object, e As EventArgs) Handles Restorenow.Click
+    Private Sub Restorenow_Click(sender As Object, e As EventArgs) Handles Restorenow.Click
         CheckBackup()
     End Sub
 
@@ -581,15 +581,15 @@ Public Class Restores
     Private Sub TidyUp()
         ' OK THEN LETS DELETE OLD STUFF
         Invoke(Sub() Logbox.Items.Add(thedate & " ********************** BACKUP COMPLETE SUCCESSFULLY - TIDY UP STARTED *************************"))
-        Dim thisdir As String
+        Dim oldfile As String
         Dim errorcount As Integer = 0
         Dim seldir As String = localpath
         Try
             ' String.Replace is case-sensitive and replaces every match, so the stored path must
             ' contain "Datasheets.accdb" in exactly this casing to yield the .old name. Example:
             ' "X\Datasheets.accdb" becomes "X\Datasheets.old".
-            thisdir = datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
-            My.Computer.FileSystem.DeleteFile(thisdir)
+            oldfile = datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
+            My.Computer.FileSystem.DeleteFile(oldfile)
             Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Datahseets.old"))
         Catch ex As Exception
             Invoke(Sub()
@@ -599,8 +599,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = gamesdata.Replace("Games.accdb", "Games.old")
-            My.Computer.FileSystem.DeleteFile(thisdir)
+            oldfile = gamesdata.Replace("Games.accdb", "Games.old")
+            My.Computer.FileSystem.DeleteFile(oldfile)
             Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Games.old"))
         Catch ex As Exception
             Invoke(Sub()
@@ -610,8 +610,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = notesdata.Replace("Notes.accdb", "Notes.old")
-            My.Computer.FileSystem.DeleteFile(thisdir)
+            oldfile = notesdata.Replace("Notes.accdb", "Notes.old")
+            My.Computer.FileSystem.DeleteFile(oldfile)
             Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Notes.old"))
         Catch ex As Exception
             Invoke(Sub()
@@ -621,8 +621,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = repairdata.Replace("Repairs.accdb", "Repairs.old")
-            My.Computer.FileSystem.DeleteFile(thisdir)
+            oldfile = repairdata.Replace("Repairs.accdb", "Repairs.old")
+            My.Computer.FileSystem.DeleteFile(oldfile)
             Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Repairs.old"))
         Catch ex As Exception
             Invoke(Sub()
@@ -632,8 +632,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = romsdata.Replace("Roms.accdb", "Roms.old")
-            My.Computer.FileSystem.DeleteFile(thisdir)
+            oldfile = romsdata.Replace("Roms.accdb", "Roms.old")
+            My.Computer.FileSystem.DeleteFile(oldfile)
             Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Roms.old"))
         Catch ex As Exception
             Invoke(Sub()
@@ -643,8 +643,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = settingsdata.Replace("Settings.accdb", "Settings.old")
-            My.Computer.FileSystem.DeleteFile(thisdir)
+            oldfile = settingsdata.Replace("Settings.accdb", "Settings.old")
+            My.Computer.FileSystem.DeleteFile(oldfile)
             Invoke(Sub() Logbox.Items.Add(thedate & " - Removed Our Backup of Settings.old"))
         Catch ex As Exception
             Invoke(Sub()
@@ -717,12 +717,12 @@ Public Class Restores
 
     Private Sub revertchanges()
         ' THIS ROUTINGE WILL SIMPLY REVERT ALL BACK TO HOW IT WAS
-        Dim thisdir As String = ""
+        Dim oldfile As String = ""
         Try
-            thisdir = gamesdata.Replace("Games.accdb", "Games.old")
+            oldfile = gamesdata.Replace("Games.accdb", "Games.old")
             ' This throws if Games.accdb already exists, which happens when the copy step wrote it
             ' before another step failed. The error is only logged.
-            My.Computer.FileSystem.RenameFile(thisdir, "Games.accdb")
+            My.Computer.FileSystem.RenameFile(oldfile, "Games.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Games Data Renamed to Games.accdb"))
         Catch ex As Exception
             Invoke(Sub()
@@ -731,8 +731,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
-            My.Computer.FileSystem.RenameFile(thisdir, "Datasheets.accdb")
+            oldfile = datasheetdata.Replace("Datasheets.accdb", "Datasheets.old")
+            My.Computer.FileSystem.RenameFile(oldfile, "Datasheets.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Datasheets.accdb"))
         Catch ex As Exception
             Invoke(Sub()
@@ -741,8 +741,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = notesdata.Replace("Notes.accdb", "Notes.old")
-            My.Computer.FileSystem.RenameFile(thisdir, "Notes.accdb")
+            oldfile = notesdata.Replace("Notes.accdb", "Notes.old")
+            My.Computer.FileSystem.RenameFile(oldfile, "Notes.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Notes Data Renamed to notes.accdb"))
         Catch ex As Exception
             Invoke(Sub()
@@ -751,8 +751,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = repairdata.Replace("Repairs.accdb", "Repairs.old")
-            My.Computer.FileSystem.RenameFile(thisdir, "Repairs.accdb")
+            oldfile = repairdata.Replace("Repairs.accdb", "Repairs.old")
+            My.Computer.FileSystem.RenameFile(oldfile, "Repairs.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Repairs.accdb"))
         Catch ex As Exception
             Invoke(Sub()
@@ -761,8 +761,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = romsdata.Replace("Roms.accdb", "Roms.old")
-            My.Computer.FileSystem.RenameFile(thisdir, "Roms.accdb")
+            oldfile = romsdata.Replace("Roms.accdb", "Roms.old")
+            My.Computer.FileSystem.RenameFile(oldfile, "Roms.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Datasheets Data Renamed to Roms.accdb"))
         Catch ex As Exception
             Invoke(Sub()
@@ -771,8 +771,8 @@ Public Class Restores
                    End Sub)
         End Try
         Try
-            thisdir = settingsdata.Replace("Settings.accdb", "Settings.old")
-            My.Computer.FileSystem.RenameFile(thisdir, "Settings.accdb")
+            oldfile = settingsdata.Replace("Settings.accdb", "Settings.old")
+            My.Computer.FileSystem.RenameFile(oldfile, "Settings.accdb")
             Invoke(Sub() Logbox.Items.Add(thedate & " - REVERTED Settings Data Renamed to Settings.accdb"))
         Catch ex As Exception
             Invoke(Sub()

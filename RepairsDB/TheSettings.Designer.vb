@@ -60,13 +60,13 @@ Partial Class TheSettings
         Me.Label6 = New System.Windows.Forms.Label()
         Me.G1 = New System.Windows.Forms.TextBox()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.checkgridrepircolours = New System.Windows.Forms.CheckBox()
+        Me.checkgridrepaircolours = New System.Windows.Forms.CheckBox()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.completedrop = New System.Windows.Forms.ComboBox()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.inprogdrop = New System.Windows.Forms.ComboBox()
-        Me.awaitidrop = New System.Windows.Forms.ComboBox()
+        Me.awaitingdrop = New System.Windows.Forms.ComboBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.Selbackfolder = New System.Windows.Forms.Button()
         Me.backupfoldertext = New System.Windows.Forms.TextBox()
@@ -426,13 +426,13 @@ Partial Class TheSettings
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.checkgridrepircolours)
+        Me.GroupBox4.Controls.Add(Me.checkgridrepaircolours)
         Me.GroupBox4.Controls.Add(Me.Label17)
         Me.GroupBox4.Controls.Add(Me.Label18)
         Me.GroupBox4.Controls.Add(Me.completedrop)
         Me.GroupBox4.Controls.Add(Me.Label19)
         Me.GroupBox4.Controls.Add(Me.inprogdrop)
-        Me.GroupBox4.Controls.Add(Me.awaitidrop)
+        Me.GroupBox4.Controls.Add(Me.awaitingdrop)
         Me.GroupBox4.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.GroupBox4.Location = New System.Drawing.Point(547, 12)
         Me.GroupBox4.Name = "GroupBox4"
@@ -441,15 +441,15 @@ Partial Class TheSettings
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Grid Colours - Repairs"
         '
-        'checkgridrepircolours
+        'checkgridrepaircolours
         '
-        Me.checkgridrepircolours.AutoSize = True
-        Me.checkgridrepircolours.Location = New System.Drawing.Point(22, 30)
-        Me.checkgridrepircolours.Name = "checkgridrepircolours"
-        Me.checkgridrepircolours.Size = New System.Drawing.Size(139, 17)
-        Me.checkgridrepircolours.TabIndex = 2
-        Me.checkgridrepircolours.Text = "Use Repair Grid Colours"
-        Me.checkgridrepircolours.UseVisualStyleBackColor = True
+        Me.checkgridrepaircolours.AutoSize = True
+        Me.checkgridrepaircolours.Location = New System.Drawing.Point(22, 30)
+        Me.checkgridrepaircolours.Name = "checkgridrepaircolours"
+        Me.checkgridrepaircolours.Size = New System.Drawing.Size(139, 17)
+        Me.checkgridrepaircolours.TabIndex = 2
+        Me.checkgridrepaircolours.Text = "Use Repair Grid Colours"
+        Me.checkgridrepaircolours.UseVisualStyleBackColor = True
         '
         'Label17
         '
@@ -496,14 +496,14 @@ Partial Class TheSettings
         Me.inprogdrop.Size = New System.Drawing.Size(110, 21)
         Me.inprogdrop.TabIndex = 6
         '
-        'awaitidrop
+        'awaitingdrop
         '
-        Me.awaitidrop.FormattingEnabled = True
-        Me.awaitidrop.Items.AddRange(New Object() {"Red", "Yellow", "Pink", "Green", "Orange", "Purple", "Blue", "White"})
-        Me.awaitidrop.Location = New System.Drawing.Point(104, 72)
-        Me.awaitidrop.Name = "awaitidrop"
-        Me.awaitidrop.Size = New System.Drawing.Size(110, 21)
-        Me.awaitidrop.TabIndex = 4
+        Me.awaitingdrop.FormattingEnabled = True
+        Me.awaitingdrop.Items.AddRange(New Object() {"Red", "Yellow", "Pink", "Green", "Orange", "Purple", "Blue", "White"})
+        Me.awaitingdrop.Location = New System.Drawing.Point(104, 72)
+        Me.awaitingdrop.Name = "awaitingdrop"
+        Me.awaitingdrop.Size = New System.Drawing.Size(110, 21)
+        Me.awaitingdrop.TabIndex = 4
         '
         'GroupBox5
         '
@@ -617,13 +617,13 @@ Partial Class TheSettings
     Friend WithEvents G7 As TextBox
     Friend WithEvents Label12 As Label
     Friend WithEvents GroupBox4 As GroupBox
-    Friend WithEvents checkgridrepircolours As CheckBox
+    Friend WithEvents checkgridrepaircolours As CheckBox
     Friend WithEvents Label17 As Label
     Friend WithEvents Label18 As Label
     Friend WithEvents completedrop As ComboBox
     Friend WithEvents Label19 As Label
     Friend WithEvents inprogdrop As ComboBox
-    Friend WithEvents awaitidrop As ComboBox
+    Friend WithEvents awaitingdrop As ComboBox
     Friend WithEvents GroupBox5 As GroupBox
     Friend WithEvents Selbackfolder As Button
     Friend WithEvents backupfoldertext As TextBox

@@ -23,9 +23,9 @@ Public Class TheSettings
         End If
 
         If Form1.showtherepaircolours = "True" Then
-            checkgridrepircolours.Checked = True
+            checkgridrepaircolours.Checked = True
         Else
-            checkgridrepircolours.Checked = False
+            checkgridrepaircolours.Checked = False
         End If
 
 
@@ -43,7 +43,7 @@ Public Class TheSettings
         notworksel.Text = Form1.colnotwork
         scrapsel.Text = Form1.colscrapped
         untestedsel.Text = Form1.coluntested
-        awaitidrop.Text = Form1.colawaitingrepair
+        awaitingdrop.Text = Form1.colawaitingrepair
         inprogdrop.Text = Form1.colinprogress
         completedrop.Text = Form1.colcomplete
         backupfoldertext.Text = Form1.backupfolder
@@ -116,9 +116,9 @@ Public Class TheSettings
             replacementsettings.WriteLine("")
             replacementsettings.WriteLine("Repair Grid Colours")
             replacementsettings.WriteLine("")
-            replacementsettings.WriteLine("Use Repair Coloured Grids: " & checkgridrepircolours.Checked)
+            replacementsettings.WriteLine("Use Repair Coloured Grids: " & checkgridrepaircolours.Checked)
             replacementsettings.WriteLine("")
-            replacementsettings.WriteLine("Awaiting Repair: " & awaitidrop.Text)
+            replacementsettings.WriteLine("Awaiting Repair: " & awaitingdrop.Text)
             replacementsettings.WriteLine("In Progress: " & inprogdrop.Text)
             replacementsettings.WriteLine("Complete: " & completedrop.Text)
             replacementsettings.WriteLine("")
