@@ -31,7 +31,7 @@ Partial Class Extras
         Me.Createdummybutt = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.dummysizedrop = New System.Windows.Forms.ComboBox()
-        Me.dummfilelocation = New System.Windows.Forms.TextBox()
+        Me.dummyfilelocation = New System.Windows.Forms.TextBox()
         Me.DummyButt = New System.Windows.Forms.Button()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -52,7 +52,7 @@ Partial Class Extras
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.compfile2text = New System.Windows.Forms.TextBox()
         Me.compfile2 = New System.Windows.Forms.Button()
-        Me.comfile1 = New System.Windows.Forms.Button()
+        Me.compfile1 = New System.Windows.Forms.Button()
         Me.compfile1text = New System.Windows.Forms.TextBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -130,7 +130,7 @@ Partial Class Extras
         Me.GroupBox6.Controls.Add(Me.Createdummybutt)
         Me.GroupBox6.Controls.Add(Me.Label1)
         Me.GroupBox6.Controls.Add(Me.dummysizedrop)
-        Me.GroupBox6.Controls.Add(Me.dummfilelocation)
+        Me.GroupBox6.Controls.Add(Me.dummyfilelocation)
         Me.GroupBox6.Controls.Add(Me.DummyButt)
         Me.GroupBox6.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.GroupBox6.Location = New System.Drawing.Point(202, 463)
@@ -171,12 +171,12 @@ Partial Class Extras
         Me.dummysizedrop.TabIndex = 16
         Me.dummysizedrop.Text = "32"
         '
-        'dummfilelocation
+        'dummyfilelocation
         '
-        Me.dummfilelocation.Location = New System.Drawing.Point(6, 42)
-        Me.dummfilelocation.Name = "dummfilelocation"
-        Me.dummfilelocation.Size = New System.Drawing.Size(360, 20)
-        Me.dummfilelocation.TabIndex = 15
+        Me.dummyfilelocation.Location = New System.Drawing.Point(6, 42)
+        Me.dummyfilelocation.Name = "dummyfilelocation"
+        Me.dummyfilelocation.Size = New System.Drawing.Size(360, 20)
+        Me.dummyfilelocation.TabIndex = 15
         '
         'DummyButt
         '
@@ -353,7 +353,7 @@ Partial Class Extras
         '
         Me.GroupBox3.Controls.Add(Me.compfile2text)
         Me.GroupBox3.Controls.Add(Me.compfile2)
-        Me.GroupBox3.Controls.Add(Me.comfile1)
+        Me.GroupBox3.Controls.Add(Me.compfile1)
         Me.GroupBox3.Controls.Add(Me.compfile1text)
         Me.GroupBox3.Controls.Add(Me.CompareButt)
         Me.GroupBox3.ForeColor = System.Drawing.SystemColors.ControlLightLight
@@ -383,17 +383,17 @@ Partial Class Extras
         Me.compfile2.TabIndex = 5
         Me.compfile2.UseVisualStyleBackColor = True
         '
-        'comfile1
+        'compfile1
         '
-        Me.comfile1.BackgroundImage = My.Resources.Resources.rom_file1
-        Me.comfile1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.comfile1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.comfile1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.comfile1.Location = New System.Drawing.Point(136, 12)
-        Me.comfile1.Name = "comfile1"
-        Me.comfile1.Size = New System.Drawing.Size(100, 25)
-        Me.comfile1.TabIndex = 4
-        Me.comfile1.UseVisualStyleBackColor = True
+        Me.compfile1.BackgroundImage = My.Resources.Resources.rom_file1
+        Me.compfile1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.compfile1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.compfile1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.compfile1.Location = New System.Drawing.Point(136, 12)
+        Me.compfile1.Name = "compfile1"
+        Me.compfile1.Size = New System.Drawing.Size(100, 25)
+        Me.compfile1.TabIndex = 4
+        Me.compfile1.UseVisualStyleBackColor = True
         '
         'compfile1text
         '
@@ -558,7 +558,7 @@ Partial Class Extras
     Friend WithEvents GroupBox3 As GroupBox
     Friend WithEvents compfile2text As TextBox
     Friend WithEvents compfile2 As Button
-    Friend WithEvents comfile1 As Button
+    Friend WithEvents compfile1 As Button
     Friend WithEvents compfile1text As TextBox
     Friend WithEvents GroupBox2 As GroupBox
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
@@ -571,7 +571,7 @@ Partial Class Extras
     Friend WithEvents Checksumtext As TextBox
     Friend WithEvents SHA1Text As TextBox
     Friend WithEvents GroupBox6 As GroupBox
-    Friend WithEvents dummfilelocation As TextBox
+    Friend WithEvents dummyfilelocation As TextBox
     Friend WithEvents DummyButt As Button
     Friend WithEvents Createdummybutt As Button
     Friend WithEvents Label1 As Label

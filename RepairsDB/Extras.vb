@@ -4,7 +4,7 @@ Imports System.Math
 
 Public Class Extras
 
-    Dim sizeInBytes As Long
+    Dim sizeInKB As Long
     Dim filesizeinfo As String
 
     Private Sub Extras_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -55,7 +55,7 @@ Public Class Extras
 
     End Sub
 
-    Private Sub comfile1_Click(sender As Object, e As EventArgs) Handles comfile1.Click
+    Private Sub compfile1_Click(sender As Object, e As EventArgs) Handles compfile1.Click
 
         Dim result As DialogResult = OpenFileDialog1.ShowDialog()
         If result = DialogResult.OK Then
@@ -98,9 +98,7 @@ Public Class Extras
         Try
 
             ' Checksumtext, labelled CHECKSUM, receives the MD5 as 32 uppercase hex digits.
-            Dim D1 = CreateMD5Sum(detailfiletext.Text)
-
-            Checksumtext.Text = D1
+            Checksumtext.Text = CreateMD5Sum(detailfiletext.Text)
 
             Dim file As System.IO.FileStream
             Dim sha As System.Security.Cryptography.SHA1CryptoServiceProvider
@@ -109,23 +107,16 @@ Public Class Extras
             sha = New System.Security.Cryptography.SHA1CryptoServiceProvider
             Dim SB As New StringBuilder
             Dim hash() As Byte = sha.ComputeHash(file)
-            Dim s As String
             For Each b As Byte In hash
                 ' X2 gives two uppercase hex digits per byte, so SHA1 shows as 40 characters.
                 SB.Append(String.Format("{0:X2}", b))
             Next
-            s = SB.ToString
-
             SHA1Text.Text = SB.ToString
 
             ' This stream is closed before GetCRC32 opens the file again.
             file.Close()
 
-            Dim crcvalue As String
-
-            crcvalue = GetCRC32(detailfiletext.Text)
-
-            CRC32btext.Text = crcvalue
+            CRC32btext.Text = GetCRC32(detailfiletext.Text)
 
         Catch ex As Exception
 
@@ -223,7 +214,7 @@ Public Class Extras
         Dim result As DialogResult = FolderBrowserDialog1.ShowDialog()
         If result = DialogResult.OK Then
 
-            dummfilelocation.Text = Path.GetFullPath(FolderBrowserDialog1.SelectedPath)
+            dummyfilelocation.Text = Path.GetFullPath(FolderBrowserDialog1.SelectedPath)
         Else
             Exit Sub
         End If
@@ -232,7 +223,7 @@ Public Class Extras
 
     Private Sub Createdummybutt_Click(sender As Object, e As EventArgs) Handles Createdummybutt.Click
 
-        If My.Computer.FileSystem.DirectoryExists(dummfilelocation.Text) = False Then
+        If My.Computer.FileSystem.DirectoryExists(dummyfilelocation.Text) = False Then
 
             MessageBox.Show("Directory Does NOT exist - Please correct", "Rom Tools", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -248,7 +239,7 @@ Public Class Extras
             Dim dummyString As New String(Chr(0), 1024 * sze)
             ' The file is named like "DUMMY - 32KB" with no extension. WriteAllBytes overwrites an
             ' existing file of that name.
-            File.WriteAllBytes(dummfilelocation.Text & "/" & "DUMMY - " & dummysizedrop.Text & "KB", encoding.GetBytes(dummyString))
+            File.WriteAllBytes(dummyfilelocation.Text & "/" & "DUMMY - " & dummysizedrop.Text & "KB", encoding.GetBytes(dummyString))
 
         Catch ex As Exception
 
@@ -329,7 +320,7 @@ Public Class Extras
 
     End Sub
 
-    Private Sub splitfile_Click(sender As Object, e As EventArgs) Handles splitfileinputbutt.Click
+    Private Sub splitfileinputbutt_Click(sender As Object, e As EventArgs) Handles splitfileinputbutt.Click
 
         Dim result As DialogResult = OpenFileDialog1.ShowDialog()
         If result = DialogResult.OK Then
@@ -339,8 +330,8 @@ Public Class Extras
             splitfileoutputtext.Text = Path.GetDirectoryName(OpenFileDialog1.FileName)
             splitoutputname.Text = Path.GetFileName(OpenFileDialog1.FileName)
             Dim fileSize As FileInfo = New FileInfo(Path.GetFullPath(OpenFileDialog1.FileName))
-            ' Despite its name, this holds the size in KB, rounded up as the last part holds the rest.
-            sizeInBytes = Ceiling(fileSize.Length / 1024)
+            ' Rounded up, as the last part holds the rest.
+            sizeInKB = Ceiling(fileSize.Length / 1024)
             CalculateSplit()
         Else
             Exit Sub
@@ -355,8 +346,8 @@ Public Class Extras
             ' The result is rounded up, as the split writes the rest in a last part. For example,
             ' 100 KB / 32 = 3.125 shows 4. Any failure, such as non-numeric or zero size text, is
             ' swallowed and leaves the label unchanged.
-            Dim amount As Integer = Ceiling(sizeInBytes / splitdrop.Text)
-            Splitsize.Text = "With the selected data file @ " & sizeInBytes & " It Would Be Split Into " & amount
+            Dim amount As Integer = Ceiling(sizeInKB / splitdrop.Text)
+            Splitsize.Text = "With the selected data file @ " & sizeInKB & " It Would Be Split Into " & amount
 
         Catch ex As Exception
 
@@ -432,19 +423,18 @@ Public Class Extras
         End If
 
         Dim counter As Integer = 0
-        Dim counter2 As Integer = 1
+        Dim partnumber As Integer = 1
         Dim StartPos As Integer = 0
-        Dim Position As Integer = 0
         Dim ActualLength As Integer = 0
 
         Dim Totalcount As Integer = 0
 
-        Dim exit2 As Integer = 0
+        Dim nomoreparts As Integer = 0
 
         Dim filenumber As Integer = 1
 
         'first lets find out how many files we have then create a byte array of size to be used later
-        Do While exit2 = 0
+        Do While nomoreparts = 0
 
             Try
 
@@ -457,11 +447,9 @@ Public Class Extras
 
                     fileBytes = My.Computer.FileSystem.ReadAllBytes(joinfolder & "/" & joinname & "." & Name)
 
-                    Position = fileBytes.Length
-
                     ActualLength = ActualLength + fileBytes.Length
 
-                    exit2 = 0
+                    nomoreparts = 0
 
                     filenumber = filenumber + 1
 
@@ -469,7 +457,7 @@ Public Class Extras
 
                 Else
 
-                    exit2 = 1
+                    nomoreparts = 1
 
                 End If
 
@@ -490,14 +478,14 @@ Public Class Extras
 
             While counter <> Totalcount
 
-                Dim Namez As String = (counter2.ToString("000"))
-                Dim bytes As Byte() = IO.File.ReadAllBytes(joinfolder & "/" & joinname & "." & Namez)
+                Dim Name As String = (partnumber.ToString("000"))
+                Dim bytes As Byte() = IO.File.ReadAllBytes(joinfolder & "/" & joinname & "." & Name)
                 ' This relies on the parts being unchanged since the counting pass. If a part grew
                 ' in between, CopyTo would overrun the buffer and throw.
                 bytes.CopyTo(bigbuffer, StartPos)
                 StartPos = StartPos + bytes.Length
                 counter = counter + 1
-                counter2 = counter2 + 1
+                partnumber = partnumber + 1
 
             End While
 
