@@ -17,7 +17,7 @@ Public Class Screen3
     End Sub
 
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Backbutt.Click
+    Private Sub Backbutt_Click(sender As Object, e As EventArgs) Handles Backbutt.Click
         Me.Hide()
         Screen2.Visible = True
 
@@ -40,7 +40,7 @@ Public Class Screen3
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles cancelbutt.Click
+    Private Sub cancelbutt_Click(sender As Object, e As EventArgs) Handles cancelbutt.Click
         Screen1.Close()
     End Sub
 
@@ -162,7 +162,7 @@ Public Class Screen3
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles installbutt.Click
+    Private Sub installbutt_Click(sender As Object, e As EventArgs) Handles installbutt.Click
         bepatient.Visible = True
         Timer1.Start()
 
